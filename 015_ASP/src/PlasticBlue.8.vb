@@ -1,0 +1,50 @@
+Namespace ASP
+Partial Public Class PlasticBlue
+    Inherits System.Web.UI.PageTheme
+
+    ''' <summary>
+    ''' Shifts the error text 4px to the right, the same amount as the image spacing below.
+    ''' </summary>
+    Private Sub __BuildControl__control313(ByVal __ctrl As DevExpress.Web.ASPxClasses.Paddings)
+        __ctrl.PaddingLeft = New System.Web.UI.WebControls.Unit(4, System.Web.UI.WebControls.UnitType.Pixel)
+
+    End Sub
+
+    Private Sub __BuildControl__control312(ByVal __ctrl As DevExpress.Web.ASPxEditors.ErrorFrameStyle)
+        __ctrl.ImageSpacing = New System.Web.UI.WebControls.Unit(4, System.Web.UI.WebControls.UnitType.Pixel)
+        __BuildControl__control313(__ctrl.ErrorTextPaddings)
+
+    End Sub
+
+    ''' <summary>
+    ''' Only the error frame is customized; the rest of the validation settings keep their values.
+    ''' </summary>
+    Private Sub __BuildControl__control311(ByVal __ctrl As DevExpress.Web.ASPxEditors.ValidationSettings)
+        __BuildControl__control312(__ctrl.ErrorFrameStyle)
+
+    End Sub
+
+    Private Sub __BuildControl__control314(ByVal __ctrl As DevExpress.Web.ASPxClasses.ImageProperties)
+        ' This is the same loading image that the other editors use, taken from the Editors
+        ' folder.
+        __ctrl.Url = "~/App_Themes/PlasticBlue/Editors/Loading.gif"
+
+    End Sub
+
+    ''' <summary>
+    ''' Applies the theme to the scheduler's month editor. The cast throws if the control passed in
+    ''' is a different type.
+    ''' </summary>
+    Private Function __BuildControl__control310(ByVal ctrl As System.Web.UI.Control) As System.Web.UI.Control
+                Dim __ctrl As DevExpress.Web.ASPxScheduler.Controls.MonthEdit
+            __ctrl = CType(ctrl,DevExpress.Web.ASPxScheduler.Controls.MonthEdit)
+        __ctrl.SpriteCssFilePath = "~/App_Themes/PlasticBlue/{0}/sprite.css"
+        __ctrl.CssFilePath = "~/App_Themes/PlasticBlue/{0}/styles.css"
+        __ctrl.CssPostfix = "PlasticBlue"
+        __BuildControl__control311(__ctrl.ValidationSettings)
+        __BuildControl__control314(__ctrl.LoadingPanelImage)
+        Return __ctrl
+    End Function
+
+End Class
+End Namespace

@@ -1,0 +1,6 @@
+namespace DevExpress.XtraCharts.Web {
+    internal class ResFinder {
+        public ResFinder() {
+        }
+    }
+}
