@@ -11,6 +11,7 @@ Public Class ThemeTests
     ' type, and what it sets lands there: the theme's CssPostfix, which the control then renders in its class.
     <Theory>
     <InlineData(GetType(ASP.Aqua), "Aqua")>
+    <InlineData(GetType(ASP.BlackGlass), "BlackGlass")>
     <InlineData(GetType(ASP.DevEx), "DevEx")>
     <InlineData(GetType(ASP.Glass), "Glass")>
     <InlineData(GetType(ASP.iOS), "iOS")>
@@ -24,6 +25,7 @@ Public Class ThemeTests
     <InlineData(GetType(ASP.Office2010Blue), "Office2010Blue")>
     <InlineData(GetType(ASP.Office2010Silver), "Office2010Silver")>
     <InlineData(GetType(ASP.PlasticBlue), "PlasticBlue")>
+    <InlineData(GetType(ASP.RedWine), "RedWine")>
     <InlineData(GetType(ASP.SoftOrange), "SoftOrange")>
     <InlineData(GetType(ASP.Youthful), "Youthful")>
     Public Sub SkinsApplyToTheirControls(themeType As Type, name As String)
