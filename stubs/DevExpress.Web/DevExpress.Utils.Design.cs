@@ -1,5 +1,4 @@
 // Stand-in for the third-party ASP.NET control suite, written from the project's callers (themes 001-018, site 019-023, part 026).
-
 namespace DevExpress.Utils.Design {
     // Marks a styles property that an auto-format carries.
     [System.AttributeUsage(System.AttributeTargets.Property)]

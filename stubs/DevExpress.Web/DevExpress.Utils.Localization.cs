@@ -1,5 +1,4 @@
 // Stand-in for the third-party ASP.NET control suite, written from the project's callers (themes 001-018, site 019-023, part 026).
-
 namespace DevExpress.Utils.Localization {
     // Part 026 names this namespace in a using line and uses nothing from it.
     internal static class NamespaceAnchor { }

@@ -1,28 +1,30 @@
 // Stand-in for the third-party ASP.NET control suite, written from the project's callers (themes 001-018, site 019-023, part 026).
-
+using System.Drawing;
+using System.Web.UI;
+using System.Web.UI.WebControls;
 namespace DevExpress.Web.ASPxClasses {
     public class AppearanceSelectedStyle : AppearanceStyle {
         public BackgroundImage BackgroundImage { get; } = new BackgroundImage();
         public Border BorderBottom { get; } = new Border();
     }
     public class AppearanceStyle : AppearanceStyleBase {
-        public System.Web.UI.WebControls.Unit ImageSpacing { get; set; }
+        public Unit ImageSpacing { get; set; }
         public Paddings Paddings { get; } = new Paddings();
-        public System.Web.UI.WebControls.Unit Spacing { get; set; }
+        public Unit Spacing { get; set; }
     }
-    public class AppearanceStyleBase : System.Web.UI.WebControls.Style {
+    public class AppearanceStyleBase : Style {
         public BorderWrapper Border { get; } = new BorderWrapper();
         public string Cursor { get; set; }
-        public System.Web.UI.WebControls.HorizontalAlign HorizontalAlign { get; set; }
-        public System.Web.UI.WebControls.VerticalAlign VerticalAlign { get; set; }
+        public HorizontalAlign HorizontalAlign { get; set; }
+        public VerticalAlign VerticalAlign { get; set; }
     }
-    public class ASPxWebControl : System.Web.UI.WebControls.WebControl, global::DevExpress.Web.ASPxClasses.Internal.ISkinOwner {
+    public class ASPxWebControl : WebControl, DevExpress.Web.ASPxClasses.Internal.ISkinOwner {
         public string CssFilePath { get; set; }
         public string CssPostfix { get; set; }
         public DisabledStyle DisabledStyle { get; } = new DisabledStyle();
         public bool EnableDefaultAppearance { get; set; }
         public string Theme { get; set; }
-        protected override System.Web.UI.HtmlTextWriterTag TagKey => System.Web.UI.HtmlTextWriterTag.Div;
+        protected override HtmlTextWriterTag TagKey => HtmlTextWriterTag.Div;
         // The compiled pages call this after ApplyStyleSheetSkin; the stand-in keeps no style sheet theme of its own.
         public void ApplyStyleSheetThemeInternal() { }
         // The class that carries the skin: "dx" + the control's name, then "_" + CssPostfix when a skin set one.
@@ -34,16 +36,16 @@ namespace DevExpress.Web.ASPxClasses {
             }
         }
         protected virtual string DisplayText => null;
-        protected override void AddAttributesToRender(System.Web.UI.HtmlTextWriter writer) {
-            if (ID != null) writer.AddAttribute(System.Web.UI.HtmlTextWriterAttribute.Id, ClientID);
-            writer.AddAttribute(System.Web.UI.HtmlTextWriterAttribute.Class, (CssClass + " " + SkinCssClass).Trim());
-            var style = new System.Web.UI.WebControls.Style();
+        protected override void AddAttributesToRender(HtmlTextWriter writer) {
+            if (ID != null) writer.AddAttribute(HtmlTextWriterAttribute.Id, ClientID);
+            writer.AddAttribute(HtmlTextWriterAttribute.Class, (CssClass + " " + SkinCssClass).Trim());
+            var style = new Style();
             style.CopyFrom(ControlStyle);
             style.CssClass = string.Empty;
             style.AddAttributesToRender(writer, this);
             if (HasAttributes) Attributes.AddAttributes(writer);
         }
-        protected override void RenderContents(System.Web.UI.HtmlTextWriter writer) {
+        protected override void RenderContents(HtmlTextWriter writer) {
             if (!string.IsNullOrEmpty(DisplayText)) writer.WriteEncodedText(DisplayText);
             base.RenderContents(writer);
         }
@@ -58,27 +60,27 @@ namespace DevExpress.Web.ASPxClasses {
     public class BackToTopStyle : AppearanceStyle {
     }
     public class Border {
-        public System.Drawing.Color BorderColor { get; set; }
-        public System.Web.UI.WebControls.BorderStyle BorderStyle { get; set; }
-        public System.Web.UI.WebControls.Unit BorderWidth { get; set; }
+        public Color BorderColor { get; set; }
+        public BorderStyle BorderStyle { get; set; }
+        public Unit BorderWidth { get; set; }
     }
     public class BorderWrapper {
-        public System.Drawing.Color BorderColor { get; set; }
-        public System.Web.UI.WebControls.BorderStyle BorderStyle { get; set; }
-        public System.Web.UI.WebControls.Unit BorderWidth { get; set; }
+        public Color BorderColor { get; set; }
+        public BorderStyle BorderStyle { get; set; }
+        public Unit BorderWidth { get; set; }
     }
     public class CallbackClientSideEvents {
         public string EndCallback { get; set; }
     }
-    public class CallbackEventArgsBase {
+    public class CallbackEventArgsBase : System.EventArgs {
         public string Parameter { get; set; }
     }
     public delegate void CallbackEventHandlerBase(object sender, CallbackEventArgsBase e);
     public class CheckedButtonImageProperties : ImageProperties {
     }
     public enum CloseAction { CloseButton, None }
-    public class ContentControlCollection : System.Web.UI.ControlCollection {
-        public ContentControlCollection(System.Web.UI.Control owner) : base(owner) { }
+    public class ContentControlCollection : ControlCollection {
+        public ContentControlCollection(Control owner) : base(owner) { }
     }
     public class DisabledStyle : AppearanceStyle {
     }
@@ -89,9 +91,9 @@ namespace DevExpress.Web.ASPxClasses {
         public ImageSpriteProperties SpriteProperties { get; } = new ImageSpriteProperties();
     }
     public class ImagePropertiesBase {
-        public System.Web.UI.WebControls.Unit Height { get; set; }
+        public Unit Height { get; set; }
         public string Url { get; set; }
-        public System.Web.UI.WebControls.Unit Width { get; set; }
+        public Unit Width { get; set; }
     }
     public class ImagesBase {
         public ImageProperties LoadingPanel { get; } = new ImageProperties();
@@ -110,20 +112,20 @@ namespace DevExpress.Web.ASPxClasses {
         public string CssClass { get; set; }
     }
     public class LinkStyle : AppearanceStyle {
-        public System.Drawing.Color Color { get; set; }
+        public Color Color { get; set; }
     }
     public class LoadingPanelStyle : AppearanceStyle {
     }
     public class Margins {
-        public System.Web.UI.WebControls.Unit MarginLeft { get; set; }
-        public System.Web.UI.WebControls.Unit MarginRight { get; set; }
+        public Unit MarginLeft { get; set; }
+        public Unit MarginRight { get; set; }
     }
     public class Paddings {
-        public System.Web.UI.WebControls.Unit Padding { get; set; }
-        public System.Web.UI.WebControls.Unit PaddingBottom { get; set; }
-        public System.Web.UI.WebControls.Unit PaddingLeft { get; set; }
-        public System.Web.UI.WebControls.Unit PaddingRight { get; set; }
-        public System.Web.UI.WebControls.Unit PaddingTop { get; set; }
+        public Unit Padding { get; set; }
+        public Unit PaddingBottom { get; set; }
+        public Unit PaddingLeft { get; set; }
+        public Unit PaddingRight { get; set; }
+        public Unit PaddingTop { get; set; }
     }
     public enum PopupHorizontalAlign { OutsideRight, WindowCenter }
     public enum PopupVerticalAlign { TopSides, WindowCenter }

@@ -1,23 +1,24 @@
 // Stand-in for the third-party ASP.NET control suite, written from the project's callers (themes 001-018, site 019-023, part 026).
-
+using System.Drawing;
+using System.Web.UI.WebControls;
 namespace DevExpress.Web.ASPxCloudControl {
-    public class ASPxCloudControl : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
-        public System.Web.UI.WebControls.HorizontalAlign HorizontalAlign { get; set; }
-        public System.Drawing.Color ItemBeginEndTextColor { get; set; }
+    public class ASPxCloudControl : DevExpress.Web.ASPxClasses.ASPxWebControl {
+        public HorizontalAlign HorizontalAlign { get; set; }
+        public Color ItemBeginEndTextColor { get; set; }
         public string ItemBeginText { get; set; }
         public string ItemEndText { get; set; }
-        public global::DevExpress.Web.ASPxClasses.LinkStyle LinkStyle { get; } = new global::DevExpress.Web.ASPxClasses.LinkStyle();
-        public System.Drawing.Color MaxColor { get; set; }
-        public System.Drawing.Color MinColor { get; set; }
-        public global::DevExpress.Web.ASPxClasses.Paddings Paddings { get; } = new global::DevExpress.Web.ASPxClasses.Paddings();
+        public DevExpress.Web.ASPxClasses.LinkStyle LinkStyle { get; } = new DevExpress.Web.ASPxClasses.LinkStyle();
+        public Color MaxColor { get; set; }
+        public Color MinColor { get; set; }
+        public DevExpress.Web.ASPxClasses.Paddings Paddings { get; } = new DevExpress.Web.ASPxClasses.Paddings();
         public RankPropertiesCollection RankProperties { get; } = new RankPropertiesCollection();
-        public System.Web.UI.WebControls.FontUnit SpacerFontSize { get; set; }
-        public System.Drawing.Color ValueColor { get; set; }
+        public FontUnit SpacerFontSize { get; set; }
+        public Color ValueColor { get; set; }
     }
-    public class RankProperties : System.Web.UI.WebControls.Style {
-        public System.Drawing.Color ItemBeginEndTextColor { get; set; }
-        public System.Drawing.Color ValueColor { get; set; }
+    public class RankProperties : Style {
+        public Color ItemBeginEndTextColor { get; set; }
+        public Color ValueColor { get; set; }
     }
-    public class RankPropertiesCollection : global::DevExpress.Web.ASPxClasses.Collection<DevExpress.Web.ASPxCloudControl.RankProperties> {
+    public class RankPropertiesCollection : DevExpress.Web.ASPxClasses.Collection<DevExpress.Web.ASPxCloudControl.RankProperties> {
     }
 }

@@ -1,25 +1,26 @@
 // Stand-in for the third-party ASP.NET control suite, written from the project's callers (themes 001-018, site 019-023, part 026).
-
+using System.Drawing;
+using System.Web.UI.WebControls;
 namespace DevExpress.Web.ASPxEditors.Captcha {
-    public class CaptchaImageProperties : global::DevExpress.Web.ASPxClasses.ImageProperties {
-        public System.Drawing.Color BackgroundColor { get; set; }
-        public global::DevExpress.Web.ASPxClasses.BackgroundImage BackgroundImage { get; } = new global::DevExpress.Web.ASPxClasses.BackgroundImage();
-        public System.Drawing.Color BorderColor { get; set; }
-        public System.Web.UI.WebControls.Unit BorderWidth { get; set; }
-        public System.Drawing.Color ForegroundColor { get; set; }
+    public class CaptchaImageProperties : DevExpress.Web.ASPxClasses.ImageProperties {
+        public Color BackgroundColor { get; set; }
+        public DevExpress.Web.ASPxClasses.BackgroundImage BackgroundImage { get; } = new DevExpress.Web.ASPxClasses.BackgroundImage();
+        public Color BorderColor { get; set; }
+        public Unit BorderWidth { get; set; }
+        public Color ForegroundColor { get; set; }
     }
     public class CaptchaTextBoxProperties {
         public string LabelText { get; set; }
         public string NullText { get; set; }
         public ControlPosition Position { get; set; }
     }
-    public class CaptchaTextBoxStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
+    public class CaptchaTextBoxStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
     }
     public enum ControlPosition { Bottom, Right }
     public class RefreshButtonProperties {
         public ControlPosition Position { get; set; }
         public string Text { get; set; }
     }
-    public class RefreshButtonStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
+    public class RefreshButtonStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
     }
 }

@@ -1,13 +1,14 @@
 // Stand-in for the third-party ASP.NET control suite, written from the project's callers (themes 001-018, site 019-023, part 026).
-
+using System.Web.UI;
+using System.Web.UI.WebControls;
 namespace DevExpress.Web.ASPxEditors {
     public class ASPxAutoCompleteBoxBase : ASPxButtonEditBase {
         public ListEditItemCollection Items { get; } = new ListEditItemCollection();
-        public global::DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new global::DevExpress.Web.ASPxClasses.ImageProperties();
-        public global::DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanelStyle { get; } = new global::DevExpress.Web.ASPxClasses.LoadingPanelStyle();
+        public DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
+        public DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanelStyle { get; } = new DevExpress.Web.ASPxClasses.LoadingPanelStyle();
         public string LoadingPanelText { get; set; }
     }
-    public class ASPxButton : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxButton : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public bool AutoPostBack { get; set; }
         public bool CausesValidation { get; set; }
         public event System.EventHandler Click;
@@ -15,66 +16,66 @@ namespace DevExpress.Web.ASPxEditors {
         public ButtonClientSideEvents ClientSideEvents { get; } = new ButtonClientSideEvents();
         public bool EnableClientSideAPI { get; set; }
         public string GroupName { get; set; }
-        public System.Web.UI.WebControls.HorizontalAlign HorizontalAlign { get; set; }
-        public global::DevExpress.Web.ASPxClasses.AppearanceSelectedStyle HoverStyle { get; } = new global::DevExpress.Web.ASPxClasses.AppearanceSelectedStyle();
-        public global::DevExpress.Web.ASPxClasses.CheckedButtonImageProperties Image { get; } = new global::DevExpress.Web.ASPxClasses.CheckedButtonImageProperties();
+        public HorizontalAlign HorizontalAlign { get; set; }
+        public DevExpress.Web.ASPxClasses.AppearanceSelectedStyle HoverStyle { get; } = new DevExpress.Web.ASPxClasses.AppearanceSelectedStyle();
+        public DevExpress.Web.ASPxClasses.CheckedButtonImageProperties Image { get; } = new DevExpress.Web.ASPxClasses.CheckedButtonImageProperties();
         public string SpriteCssFilePath { get; set; }
         public string Text { get; set; }
         public bool UseSubmitBehavior { get; set; }
         public string ValidationGroup { get; set; }
-        public global::DevExpress.Utils.DefaultBoolean Wrap { get; set; }
+        public DevExpress.Utils.DefaultBoolean Wrap { get; set; }
         protected override string DisplayText => Text;
     }
     public class ASPxButtonEdit : ASPxButtonEditBase {
     }
     public class ASPxButtonEditBase : ASPxEdit {
         public EditButtonStyle ButtonStyle { get; } = new EditButtonStyle();
-        public System.Web.UI.WebControls.Unit Spacing { get; set; }
+        public Unit Spacing { get; set; }
     }
     public class ASPxCalendar : ASPxEdit {
         public CalendarHeaderFooterStyle FastNavFooterStyle { get; } = new CalendarHeaderFooterStyle();
         public CalendarFastNavStyle FastNavStyle { get; } = new CalendarFastNavStyle();
         public CalendarHeaderFooterStyle FooterStyle { get; } = new CalendarHeaderFooterStyle();
         public CalendarHeaderFooterStyle HeaderStyle { get; } = new CalendarHeaderFooterStyle();
-        public global::DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new global::DevExpress.Web.ASPxClasses.ImageProperties();
-        public global::DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanelStyle { get; } = new global::DevExpress.Web.ASPxClasses.LoadingPanelStyle();
-        public global::DevExpress.Web.ASPxClasses.SettingsLoadingPanel SettingsLoadingPanel { get; } = new global::DevExpress.Web.ASPxClasses.SettingsLoadingPanel();
+        public DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
+        public DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanelStyle { get; } = new DevExpress.Web.ASPxClasses.LoadingPanelStyle();
+        public DevExpress.Web.ASPxClasses.SettingsLoadingPanel SettingsLoadingPanel { get; } = new DevExpress.Web.ASPxClasses.SettingsLoadingPanel();
     }
-    public class ASPxCaptcha : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
-        public global::DevExpress.Web.ASPxEditors.Captcha.CaptchaImageProperties ChallengeImage { get; } = new global::DevExpress.Web.ASPxEditors.Captcha.CaptchaImageProperties();
-        public global::DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new global::DevExpress.Web.ASPxClasses.ImageProperties();
-        public global::DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanelStyle { get; } = new global::DevExpress.Web.ASPxClasses.LoadingPanelStyle();
-        public global::DevExpress.Web.ASPxEditors.Captcha.RefreshButtonProperties RefreshButton { get; } = new global::DevExpress.Web.ASPxEditors.Captcha.RefreshButtonProperties();
-        public global::DevExpress.Web.ASPxEditors.Captcha.RefreshButtonStyle RefreshButtonStyle { get; } = new global::DevExpress.Web.ASPxEditors.Captcha.RefreshButtonStyle();
+    public class ASPxCaptcha : DevExpress.Web.ASPxClasses.ASPxWebControl {
+        public DevExpress.Web.ASPxEditors.Captcha.CaptchaImageProperties ChallengeImage { get; } = new DevExpress.Web.ASPxEditors.Captcha.CaptchaImageProperties();
+        public DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
+        public DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanelStyle { get; } = new DevExpress.Web.ASPxClasses.LoadingPanelStyle();
+        public DevExpress.Web.ASPxEditors.Captcha.RefreshButtonProperties RefreshButton { get; } = new DevExpress.Web.ASPxEditors.Captcha.RefreshButtonProperties();
+        public DevExpress.Web.ASPxEditors.Captcha.RefreshButtonStyle RefreshButtonStyle { get; } = new DevExpress.Web.ASPxEditors.Captcha.RefreshButtonStyle();
         public string SpriteCssFilePath { get; set; }
-        public global::DevExpress.Web.ASPxEditors.Captcha.CaptchaTextBoxProperties TextBox { get; } = new global::DevExpress.Web.ASPxEditors.Captcha.CaptchaTextBoxProperties();
-        public global::DevExpress.Web.ASPxEditors.Captcha.CaptchaTextBoxStyle TextBoxStyle { get; } = new global::DevExpress.Web.ASPxEditors.Captcha.CaptchaTextBoxStyle();
+        public DevExpress.Web.ASPxEditors.Captcha.CaptchaTextBoxProperties TextBox { get; } = new DevExpress.Web.ASPxEditors.Captcha.CaptchaTextBoxProperties();
+        public DevExpress.Web.ASPxEditors.Captcha.CaptchaTextBoxStyle TextBoxStyle { get; } = new DevExpress.Web.ASPxEditors.Captcha.CaptchaTextBoxStyle();
     }
     public class ASPxCheckBox : ASPxEdit {
         public bool AllowGrayed { get; set; }
         public EditorDecorationStyle CheckBoxFocusedStyle { get; } = new EditorDecorationStyle();
         public EditorDecorationStyle CheckBoxStyle { get; } = new EditorDecorationStyle();
         public event System.EventHandler CheckedChanged;
-        public global::DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties CheckedImage { get; } = new global::DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
+        public DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties CheckedImage { get; } = new DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
         public string Text { get; set; }
-        public System.Web.UI.WebControls.TextAlign TextAlign { get; set; }
-        public System.Web.UI.WebControls.Unit TextSpacing { get; set; }
-        public global::DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties UncheckedImage { get; } = new global::DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
+        public TextAlign TextAlign { get; set; }
+        public Unit TextSpacing { get; set; }
+        public DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties UncheckedImage { get; } = new DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
         protected override string DisplayText => Text;
     }
     public class ASPxCheckBoxList : ASPxEdit {
         public EditorDecorationStyle CheckBoxFocusedStyle { get; } = new EditorDecorationStyle();
         public EditorDecorationStyle CheckBoxStyle { get; } = new EditorDecorationStyle();
-        public global::DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties CheckedImage { get; } = new global::DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
-        public System.Web.UI.WebControls.TextAlign TextAlign { get; set; }
-        public System.Web.UI.WebControls.Unit TextSpacing { get; set; }
-        public global::DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties UncheckedImage { get; } = new global::DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
+        public DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties CheckedImage { get; } = new DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
+        public TextAlign TextAlign { get; set; }
+        public Unit TextSpacing { get; set; }
+        public DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties UncheckedImage { get; } = new DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
     }
     public class ASPxColorEdit : ASPxButtonEditBase {
     }
     public class ASPxComboBox : ASPxAutoCompleteBoxBase {
         public ComboBoxClientSideEvents ClientSideEvents { get; } = new ComboBoxClientSideEvents();
-        public global::DevExpress.Web.ASPxClasses.ImagePosition LoadingPanelImagePosition { get; set; }
+        public DevExpress.Web.ASPxClasses.ImagePosition LoadingPanelImagePosition { get; set; }
         public int SelectedIndex { get; set; }
         public event System.EventHandler SelectedIndexChanged;
         public string Text { get; set; }
@@ -94,54 +95,54 @@ namespace DevExpress.Web.ASPxEditors {
         public string SpriteCssFilePath { get; set; }
         public ValidationSettings ValidationSettings { get; } = new ValidationSettings();
     }
-    public class ASPxEditBase : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxEditBase : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public string ClientInstanceName { get; set; }
         public bool EnableClientSideAPI { get; set; }
     }
-    public class ASPxFilterControl : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxFilterControl : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public FilterControlImages Images { get; } = new FilterControlImages();
-        public global::DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanelStyle { get; } = new global::DevExpress.Web.ASPxClasses.LoadingPanelStyle();
-        public global::DevExpress.Web.ASPxClasses.SettingsLoadingPanel SettingsLoadingPanel { get; } = new global::DevExpress.Web.ASPxClasses.SettingsLoadingPanel();
+        public DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanelStyle { get; } = new DevExpress.Web.ASPxClasses.LoadingPanelStyle();
+        public DevExpress.Web.ASPxClasses.SettingsLoadingPanel SettingsLoadingPanel { get; } = new DevExpress.Web.ASPxClasses.SettingsLoadingPanel();
         public FilterControlStyles Styles { get; } = new FilterControlStyles();
         public EditorStyles StylesEditors { get; } = new EditorStyles();
     }
-    public class ASPxHyperLink : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxHyperLink : DevExpress.Web.ASPxClasses.ASPxWebControl {
     }
-    public class ASPxLabel : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxLabel : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public string AssociatedControlID { get; set; }
         public string ClientInstanceName { get; set; }
         public bool EncodeHtml { get; set; }
         public string Text { get; set; }
-        protected override System.Web.UI.HtmlTextWriterTag TagKey => System.Web.UI.HtmlTextWriterTag.Span;
+        protected override HtmlTextWriterTag TagKey => HtmlTextWriterTag.Span;
         protected override string DisplayText => Text;
     }
-    public class ASPxListBox : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
-        public global::DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new global::DevExpress.Web.ASPxClasses.ImageProperties();
-        public global::DevExpress.Web.ASPxClasses.ImagePosition LoadingPanelImagePosition { get; set; }
-        public global::DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanelStyle { get; } = new global::DevExpress.Web.ASPxClasses.LoadingPanelStyle();
+    public class ASPxListBox : DevExpress.Web.ASPxClasses.ASPxWebControl {
+        public DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
+        public DevExpress.Web.ASPxClasses.ImagePosition LoadingPanelImagePosition { get; set; }
+        public DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanelStyle { get; } = new DevExpress.Web.ASPxClasses.LoadingPanelStyle();
         public string SpriteCssFilePath { get; set; }
         public ValidationSettings ValidationSettings { get; } = new ValidationSettings();
     }
-    public class ASPxMemo : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxMemo : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public string SpriteCssFilePath { get; set; }
         public ValidationSettings ValidationSettings { get; } = new ValidationSettings();
     }
-    public class ASPxProgressBar : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxProgressBar : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public string CustomDisplayFormat { get; set; }
         public bool ShowPosition { get; set; }
     }
-    public class ASPxRadioButton : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxRadioButton : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public string SpriteCssFilePath { get; set; }
-        public System.Web.UI.WebControls.Unit TextSpacing { get; set; }
+        public Unit TextSpacing { get; set; }
         public ValidationSettings ValidationSettings { get; } = new ValidationSettings();
     }
-    public class ASPxRadioButtonList : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
-        public global::DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties CheckedImage { get; } = new global::DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
+    public class ASPxRadioButtonList : DevExpress.Web.ASPxClasses.ASPxWebControl {
+        public DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties CheckedImage { get; } = new DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
         public int SelectedIndex { get; set; }
         public string SpriteCssFilePath { get; set; }
-        public System.Web.UI.WebControls.TextAlign TextAlign { get; set; }
-        public System.Web.UI.WebControls.Unit TextSpacing { get; set; }
-        public global::DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties UncheckedImage { get; } = new global::DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
+        public TextAlign TextAlign { get; set; }
+        public Unit TextSpacing { get; set; }
+        public DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties UncheckedImage { get; } = new DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
         public ValidationSettings ValidationSettings { get; } = new ValidationSettings();
     }
     public class ASPxSpinEdit : ASPxButtonEditBase {
@@ -152,35 +153,35 @@ namespace DevExpress.Web.ASPxEditors {
         public TextBoxClientSideEvents ClientSideEvents { get; } = new TextBoxClientSideEvents();
         public bool Password { get; set; }
         public string Text { get; set; }
-        protected override System.Web.UI.HtmlTextWriterTag TagKey => System.Web.UI.HtmlTextWriterTag.Input;
-        protected override void AddAttributesToRender(System.Web.UI.HtmlTextWriter writer) {
+        protected override HtmlTextWriterTag TagKey => HtmlTextWriterTag.Input;
+        protected override void AddAttributesToRender(HtmlTextWriter writer) {
             base.AddAttributesToRender(writer);
-            writer.AddAttribute(System.Web.UI.HtmlTextWriterAttribute.Type, Password ? "password" : "text");
-            writer.AddAttribute(System.Web.UI.HtmlTextWriterAttribute.Name, UniqueID);
-            if (!Password && Text != null) writer.AddAttribute(System.Web.UI.HtmlTextWriterAttribute.Value, Text);
+            writer.AddAttribute(HtmlTextWriterAttribute.Type, Password ? "password" : "text");
+            writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID);
+            if (!Password && Text != null) writer.AddAttribute(HtmlTextWriterAttribute.Value, Text);
         }
     }
     public class ASPxTimeEdit : ASPxButtonEditBase {
     }
     public class ASPxTokenBox : ASPxButtonEditBase {
-        public global::DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new global::DevExpress.Web.ASPxClasses.ImageProperties();
-        public global::DevExpress.Web.ASPxClasses.ImagePosition LoadingPanelImagePosition { get; set; }
-        public global::DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanelStyle { get; } = new global::DevExpress.Web.ASPxClasses.LoadingPanelStyle();
+        public DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
+        public DevExpress.Web.ASPxClasses.ImagePosition LoadingPanelImagePosition { get; set; }
+        public DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanelStyle { get; } = new DevExpress.Web.ASPxClasses.LoadingPanelStyle();
         public bool ShowShadow { get; set; }
     }
-    public class ASPxTrackBar : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxTrackBar : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public string SpriteCssFilePath { get; set; }
-        public global::DevExpress.Web.ASPxClasses.ValueToolTipPosition ValueToolTipPosition { get; set; }
+        public DevExpress.Web.ASPxClasses.ValueToolTipPosition ValueToolTipPosition { get; set; }
     }
-    public class ASPxValidationSummary : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxValidationSummary : DevExpress.Web.ASPxClasses.ASPxWebControl {
     }
     public class ButtonClientSideEvents {
         public string Click { get; set; }
     }
-    public class CalendarFastNavStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
-        public System.Web.UI.WebControls.Unit MonthYearSpacing { get; set; }
+    public class CalendarFastNavStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
+        public Unit MonthYearSpacing { get; set; }
     }
-    public class CalendarHeaderFooterStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
+    public class CalendarHeaderFooterStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
     }
     public class CalendarProperties {
         public CalendarHeaderFooterStyle FastNavFooterStyle { get; } = new CalendarHeaderFooterStyle();
@@ -192,7 +193,7 @@ namespace DevExpress.Web.ASPxEditors {
         public string SelectedIndexChanged { get; set; }
     }
     public class DateEditCalendarProperties : CalendarProperties {
-        public global::DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new global::DevExpress.Web.ASPxClasses.ImageProperties();
+        public DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
         public bool ShowClearButton { get; set; }
         public bool ShowWeekNumbers { get; set; }
         public EditStyleBase Style { get; } = new EditStyleBase();
@@ -205,41 +206,41 @@ namespace DevExpress.Web.ASPxEditors {
         public bool AllowUserInput { get; set; }
         public string DisplayFormatString { get; set; }
         public bool EncodeHtml { get; set; }
-        public System.Web.UI.WebControls.Unit Width { get; set; }
+        public Unit Width { get; set; }
     }
-    public class DropDownWindowStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
+    public class DropDownWindowStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
     }
-    public class EditButtonStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyleBase {
+    public class EditButtonStyle : DevExpress.Web.ASPxClasses.AppearanceStyleBase {
     }
     public enum EditFormat { Custom }
-    public class EditorDecorationStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
+    public class EditorDecorationStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
     }
-    public class EditorImages : global::DevExpress.Web.ASPxClasses.ImagesBase {
+    public class EditorImages : DevExpress.Web.ASPxClasses.ImagesBase {
     }
-    public class EditorStyles : global::DevExpress.Web.ASPxClasses.StylesBase {
+    public class EditorStyles : DevExpress.Web.ASPxClasses.StylesBase {
         public short ButtonEditCellSpacing { get; set; }
-        public global::DevExpress.Web.ASPxClasses.AppearanceStyleBase Calendar { get; } = new global::DevExpress.Web.ASPxClasses.AppearanceStyleBase();
+        public DevExpress.Web.ASPxClasses.AppearanceStyleBase Calendar { get; } = new DevExpress.Web.ASPxClasses.AppearanceStyleBase();
         public CalendarHeaderFooterStyle CalendarHeader { get; } = new CalendarHeaderFooterStyle();
         public ProgressBarStyle ProgressBar { get; } = new ProgressBarStyle();
     }
     public class EditStyleBase {
-        public global::DevExpress.Web.ASPxClasses.BorderWrapper Border { get; } = new global::DevExpress.Web.ASPxClasses.BorderWrapper();
+        public DevExpress.Web.ASPxClasses.BorderWrapper Border { get; } = new DevExpress.Web.ASPxClasses.BorderWrapper();
     }
     public enum ErrorDisplayMode { ImageWithText, ImageWithTooltip }
-    public class ErrorFrameStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
-        public global::DevExpress.Web.ASPxClasses.Paddings ErrorTextPaddings { get; } = new global::DevExpress.Web.ASPxClasses.Paddings();
+    public class ErrorFrameStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
+        public DevExpress.Web.ASPxClasses.Paddings ErrorTextPaddings { get; } = new DevExpress.Web.ASPxClasses.Paddings();
     }
-    public class FilterControlImages : global::DevExpress.Web.ASPxClasses.ImagesBase {
+    public class FilterControlImages : DevExpress.Web.ASPxClasses.ImagesBase {
     }
-    public class FilterControlStyles : global::DevExpress.Web.ASPxClasses.StylesBase {
+    public class FilterControlStyles : DevExpress.Web.ASPxClasses.StylesBase {
     }
     public class ListEditItem {
         public string Text { get; set; }
         public string ValueString { get; set; }
     }
-    public class ListEditItemCollection : global::DevExpress.Web.ASPxClasses.Collection<DevExpress.Web.ASPxEditors.ListEditItem> {
+    public class ListEditItemCollection : DevExpress.Web.ASPxClasses.Collection<DevExpress.Web.ASPxEditors.ListEditItem> {
     }
-    public class ProgressBarStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
+    public class ProgressBarStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
     }
     public class RegularExpressionValidationPattern {
         public string ErrorText { get; set; }
@@ -267,7 +268,7 @@ namespace DevExpress.Web.ASPxEditors {
         public ErrorDisplayMode ErrorDisplayMode { get; set; }
         public ErrorFrameStyle ErrorFrameStyle { get; } = new ErrorFrameStyle();
         public string ErrorText { get; set; }
-        public global::DevExpress.Web.ASPxClasses.ErrorTextPosition ErrorTextPosition { get; set; }
+        public DevExpress.Web.ASPxClasses.ErrorTextPosition ErrorTextPosition { get; set; }
         public RegularExpressionValidationPattern RegularExpression { get; } = new RegularExpressionValidationPattern();
         public RequiredFieldValidationPattern RequiredField { get; } = new RequiredFieldValidationPattern();
         public bool SetFocusOnError { get; set; }

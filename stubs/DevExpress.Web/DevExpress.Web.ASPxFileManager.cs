@@ -1,7 +1,7 @@
 // Stand-in for the third-party ASP.NET control suite, written from the project's callers (themes 001-018, site 019-023, part 026).
-
+using System.Web.UI.WebControls;
 namespace DevExpress.Web.ASPxFileManager {
-    public class ASPxFileManager : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxFileManager : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public FileManagerImages Images { get; } = new FileManagerImages();
         public FileManagerDetailsViewImages ImagesDetailsView { get; } = new FileManagerDetailsViewImages();
         public FileManagerSettingsFileList SettingsFileList { get; } = new FileManagerSettingsFileList();
@@ -10,20 +10,20 @@ namespace DevExpress.Web.ASPxFileManager {
         public FileManagerStyles Styles { get; } = new FileManagerStyles();
         public FileManagerDetailsViewStyles StylesDetailsView { get; } = new FileManagerDetailsViewStyles();
     }
-    public class FileManagerDetailsViewImages : global::DevExpress.Web.ASPxGridView.GridViewImages {
+    public class FileManagerDetailsViewImages : DevExpress.Web.ASPxGridView.GridViewImages {
     }
-    public class FileManagerDetailsViewStyles : global::DevExpress.Web.ASPxClasses.StylesBase {
+    public class FileManagerDetailsViewStyles : DevExpress.Web.ASPxClasses.StylesBase {
         public FileManagerGridViewCommandColumnStyle CommandColumn { get; } = new FileManagerGridViewCommandColumnStyle();
     }
     public class FileManagerFileListDetailsViewSettings {
-        public System.Web.UI.WebControls.Unit ThumbnailSize { get; set; }
+        public Unit ThumbnailSize { get; set; }
     }
-    public class FileManagerGridViewCommandColumnStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
+    public class FileManagerGridViewCommandColumnStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
     }
-    public class FileManagerImages : global::DevExpress.Web.ASPxClasses.ImagesBase {
-        public global::DevExpress.Web.ASPxClasses.ImageProperties FolderContainerNodeLoadingPanel { get; } = new global::DevExpress.Web.ASPxClasses.ImageProperties();
+    public class FileManagerImages : DevExpress.Web.ASPxClasses.ImagesBase {
+        public DevExpress.Web.ASPxClasses.ImageProperties FolderContainerNodeLoadingPanel { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
     }
-    public class FileManagerPanelStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
+    public class FileManagerPanelStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
     }
     public class FileManagerSettingsFileList {
         public FileManagerFileListDetailsViewSettings DetailsViewSettings { get; } = new FileManagerFileListDetailsViewSettings();
@@ -34,11 +34,11 @@ namespace DevExpress.Web.ASPxFileManager {
     public class FileManagerSettingsUpload {
         public string NullText { get; set; }
     }
-    public class FileManagerStyles : global::DevExpress.Web.ASPxClasses.StylesBase {
-        public global::DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanel { get; } = new global::DevExpress.Web.ASPxClasses.LoadingPanelStyle();
+    public class FileManagerStyles : DevExpress.Web.ASPxClasses.StylesBase {
+        public DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanel { get; } = new DevExpress.Web.ASPxClasses.LoadingPanelStyle();
         public FileManagerToolbarStyle Toolbar { get; } = new FileManagerToolbarStyle();
         public FileManagerPanelStyle UploadPanel { get; } = new FileManagerPanelStyle();
     }
-    public class FileManagerToolbarStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
+    public class FileManagerToolbarStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
     }
 }

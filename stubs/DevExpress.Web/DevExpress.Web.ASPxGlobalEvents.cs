@@ -1,7 +1,6 @@
 // Stand-in for the third-party ASP.NET control suite, written from the project's callers (themes 001-018, site 019-023, part 026).
-
 namespace DevExpress.Web.ASPxGlobalEvents {
-    public class ASPxGlobalEvents : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxGlobalEvents : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public GlobalEventsClientSideEvents ClientSideEvents { get; } = new GlobalEventsClientSideEvents();
     }
     public class GlobalEventsClientSideEvents {

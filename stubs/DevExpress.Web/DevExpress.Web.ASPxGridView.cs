@@ -1,7 +1,8 @@
 // Stand-in for the third-party ASP.NET control suite, written from the project's callers (themes 001-018, site 019-023, part 026).
-
+using System.Web.UI;
+using System.Web.UI.WebControls;
 namespace DevExpress.Web.ASPxGridView {
-    public class ASPxGridView : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxGridView : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public bool AutoGenerateColumns { get; set; }
         public string Caption { get; set; }
         public string ClientInstanceName { get; set; }
@@ -11,9 +12,9 @@ namespace DevExpress.Web.ASPxGridView {
         public event ASPxGridViewTableDataCellEventHandler HtmlDataCellPrepared;
         public GridViewImages Images { get; } = new GridViewImages();
         public GridViewEditorImages ImagesEditors { get; } = new GridViewEditorImages();
-        public global::DevExpress.Web.ASPxEditors.FilterControlImages ImagesFilterControl { get; } = new global::DevExpress.Web.ASPxEditors.FilterControlImages();
+        public DevExpress.Web.ASPxEditors.FilterControlImages ImagesFilterControl { get; } = new DevExpress.Web.ASPxEditors.FilterControlImages();
         public string KeyFieldName { get; set; }
-        public global::DevExpress.Web.ASPxClasses.Paddings Paddings { get; } = new global::DevExpress.Web.ASPxClasses.Paddings();
+        public DevExpress.Web.ASPxClasses.Paddings Paddings { get; } = new DevExpress.Web.ASPxClasses.Paddings();
         public WebDataSelection Selection { get; } = new WebDataSelection();
         public ASPxGridViewSettings Settings { get; } = new ASPxGridViewSettings();
         public ASPxGridViewBehaviorSettings SettingsBehavior { get; } = new ASPxGridViewBehaviorSettings();
@@ -23,6 +24,48 @@ namespace DevExpress.Web.ASPxGridView {
         public GridViewStyles Styles { get; } = new GridViewStyles();
         public GridViewEditorStyles StylesEditors { get; } = new GridViewEditorStyles();
         public GridViewPagerStyles StylesPager { get; } = new GridViewPagerStyles();
+        private readonly System.Collections.Generic.List<object> rows = new System.Collections.Generic.List<object>();
+        // The rows are the records the data source named by DataSourceID selects when the grid binds.
+        protected override void OnDataBinding(System.EventArgs e) {
+            base.OnDataBinding(e);
+            rows.Clear();
+            var source = FindDataSource();
+            if (source != null)
+                source.GetView(string.Empty).Select(DataSourceSelectArguments.Empty, data => {
+                    if (data != null) foreach (object row in data) rows.Add(row);
+                });
+        }
+        private IDataSource FindDataSource() {
+            if (string.IsNullOrEmpty(DataSourceID)) return null;
+            for (Control container = NamingContainer; container != null; container = container.NamingContainer) {
+                var source = container.FindControl(DataSourceID) as IDataSource;
+                if (source != null) return source;
+            }
+            return null;
+        }
+        public int FindVisibleIndexByKeyValue(object keyValue) {
+            string key = System.Convert.ToString(keyValue, System.Globalization.CultureInfo.InvariantCulture);
+            return rows.FindIndex(row => System.Convert.ToString(DataBinder.Eval(row, KeyFieldName), System.Globalization.CultureInfo.InvariantCulture) == key);
+        }
+        public object GetRowValuesByKeyValue(object keyValue, string fieldName) {
+            int index = FindVisibleIndexByKeyValue(keyValue);
+            return index < 0 ? null : DataBinder.Eval(rows[index], fieldName);
+        }
+        // The key of the master row whose detail row holds this grid.
+        public object GetMasterRowKeyValue() {
+            for (Control parent = Parent; parent != null; parent = parent.Parent) {
+                var detail = parent as GridViewDetailRowTemplateContainer;
+                if (detail != null) return detail.KeyValue;
+            }
+            return null;
+        }
+        public Control FindDetailRowTemplateControl(int visibleIndex, string id) {
+            foreach (Control child in Controls) {
+                var detail = child as GridViewDetailRowTemplateContainer;
+                if (detail != null && detail.VisibleIndex == visibleIndex) return detail.FindControl(id);
+            }
+            return null;
+        }
     }
     public class ASPxGridViewBehaviorSettings {
         public bool AllowDragDrop { get; set; }
@@ -31,11 +74,11 @@ namespace DevExpress.Web.ASPxGridView {
         public bool AllowSort { get; set; }
     }
     public delegate void ASPxGridViewCustomCallbackEventHandler(object sender, ASPxGridViewCustomCallbackEventArgs e);
-    public class ASPxGridViewLoadingPanelSettings : global::DevExpress.Web.ASPxClasses.SettingsLoadingPanel {
+    public class ASPxGridViewLoadingPanelSettings : DevExpress.Web.ASPxClasses.SettingsLoadingPanel {
     }
-    public class ASPxGridViewPagerSettings : global::DevExpress.Web.ASPxPager.PagerSettingsEx {
+    public class ASPxGridViewPagerSettings : DevExpress.Web.ASPxPager.PagerSettingsEx {
         public int PageSize { get; set; }
-        public global::DevExpress.Web.ASPxPager.PageSizeItemSettings PageSizeItemSettings { get; } = new global::DevExpress.Web.ASPxPager.PageSizeItemSettings();
+        public DevExpress.Web.ASPxPager.PageSizeItemSettings PageSizeItemSettings { get; } = new DevExpress.Web.ASPxPager.PageSizeItemSettings();
         public bool ShowDefaultImages { get; set; }
         public bool Visible { get; set; }
     }
@@ -45,118 +88,102 @@ namespace DevExpress.Web.ASPxGridView {
         public GridViewHeaderFilterPopupSettings HeaderFilter { get; } = new GridViewHeaderFilterPopupSettings();
     }
     public class ASPxGridViewSettings {
-        public System.Web.UI.WebControls.GridLines GridLines { get; set; }
+        public GridLines GridLines { get; set; }
         public GridViewStatusBarMode ShowFilterBar { get; set; }
         public bool ShowGroupButtons { get; set; }
     }
     public delegate void ASPxGridViewTableDataCellEventHandler(object sender, ASPxGridViewTableDataCellEventArgs e);
-    public class ASPxGridViewTableRowEventArgs {
+    public class ASPxGridViewTableRowEventArgs : System.EventArgs {
         public object KeyValue { get; set; }
-        public System.Web.UI.WebControls.TableRow Row { get; set; }
+        public TableRow Row { get; set; }
         public GridViewRowType RowType { get; set; }
     }
     public class GridColumnEditFormSettings {
-        public global::DevExpress.Utils.DefaultBoolean Visible { get; set; }
+        public DevExpress.Utils.DefaultBoolean Visible { get; set; }
     }
-    public class GridViewAlternatingRowStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
+    public class GridViewAlternatingRowStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
     }
-    public class GridViewCellStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
-        public global::DevExpress.Utils.DefaultBoolean Wrap { get; set; }
+    public class GridViewCellStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
+        public DevExpress.Utils.DefaultBoolean Wrap { get; set; }
     }
     public class GridViewColumn {
-    }
-    public class GridViewColumnCollection : global::DevExpress.Web.ASPxClasses.Collection<DevExpress.Web.ASPxGridView.GridViewColumn> {
-    }
-    public class GridViewCommandColumn {
         public bool Visible { get; set; }
         public int VisibleIndex { get; set; }
+        public string FieldName { get; set; }
+        public bool ShowInCustomizationForm { get; set; }
+        public string Caption { get; set; }
+        public GridViewCellStyle CellStyle { get; } = new GridViewCellStyle();
+        public GridViewHeaderStyle HeaderStyle { get; } = new GridViewHeaderStyle();
+        public string Name { get; set; }
+        public bool ReadOnly { get; set; }
+        public Unit Width { get; set; }
+    }
+    public class GridViewColumnCollection : DevExpress.Web.ASPxClasses.Collection<DevExpress.Web.ASPxGridView.GridViewColumn> {
+    }
+    public class GridViewCommandColumn : GridViewColumn {
     }
     public class GridViewCustomizationWindowPopupSettings {
-        public System.Web.UI.WebControls.Unit Width { get; set; }
+        public Unit Width { get; set; }
     }
-    public class GridViewDataCheckColumn {
-        public string FieldName { get; set; }
-        public bool ShowInCustomizationForm { get; set; }
-        public bool Visible { get; set; }
-        public int VisibleIndex { get; set; }
+    public class GridViewDataCheckColumn : GridViewColumn {
     }
-    public class GridViewDataDateColumn {
-        public string Caption { get; set; }
-        public GridViewCellStyle CellStyle { get; } = new GridViewCellStyle();
-        public string FieldName { get; set; }
-        public GridViewHeaderStyle HeaderStyle { get; } = new GridViewHeaderStyle();
-        public string Name { get; set; }
-        public global::DevExpress.Web.ASPxEditors.DateEditProperties PropertiesDateEdit { get; } = new global::DevExpress.Web.ASPxEditors.DateEditProperties();
-        public bool ReadOnly { get; set; }
-        public bool ShowInCustomizationForm { get; set; }
+    public class GridViewDataDateColumn : GridViewColumn {
+        public DevExpress.Web.ASPxEditors.DateEditProperties PropertiesDateEdit { get; } = new DevExpress.Web.ASPxEditors.DateEditProperties();
         public int SortIndex { get; set; }
-        public global::DevExpress.Data.ColumnSortOrder SortOrder { get; set; }
+        public DevExpress.Data.ColumnSortOrder SortOrder { get; set; }
         public string ToolTip { get; set; }
-        public bool Visible { get; set; }
-        public int VisibleIndex { get; set; }
-        public System.Web.UI.WebControls.Unit Width { get; set; }
     }
-    public class GridViewDataRowStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
+    public class GridViewDataRowStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
     }
-    public class GridViewDataTextColumn {
-        public string Caption { get; set; }
-        public GridViewCellStyle CellStyle { get; } = new GridViewCellStyle();
-        public System.Web.UI.ITemplate DataItemTemplate { get; set; }
+    public class GridViewDataTextColumn : GridViewColumn {
+        public ITemplate DataItemTemplate { get; set; }
         public GridColumnEditFormSettings EditFormSettings { get; } = new GridColumnEditFormSettings();
-        public string FieldName { get; set; }
-        public GridViewHeaderStyle HeaderStyle { get; } = new GridViewHeaderStyle();
-        public string Name { get; set; }
-        public global::DevExpress.Web.ASPxEditors.TextBoxProperties PropertiesTextEdit { get; } = new global::DevExpress.Web.ASPxEditors.TextBoxProperties();
-        public bool ReadOnly { get; set; }
-        public bool ShowInCustomizationForm { get; set; }
-        public bool Visible { get; set; }
-        public int VisibleIndex { get; set; }
-        public System.Web.UI.WebControls.Unit Width { get; set; }
+        public DevExpress.Web.ASPxEditors.TextBoxProperties PropertiesTextEdit { get; } = new DevExpress.Web.ASPxEditors.TextBoxProperties();
     }
     public class GridViewEditFormPopupSettings {
-        public System.Web.UI.WebControls.Unit Width { get; set; }
+        public Unit Width { get; set; }
     }
-    public class GridViewEditorImages : global::DevExpress.Web.ASPxClasses.ImagesBase {
-        public global::DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties CheckBoxChecked { get; } = new global::DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
-        public global::DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties CheckBoxUnchecked { get; } = new global::DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
+    public class GridViewEditorImages : DevExpress.Web.ASPxClasses.ImagesBase {
+        public DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties CheckBoxChecked { get; } = new DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
+        public DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties CheckBoxUnchecked { get; } = new DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
     }
-    public class GridViewEditorStyles : global::DevExpress.Web.ASPxEditors.EditorStyles {
-        public global::DevExpress.Web.ASPxEditors.CalendarHeaderFooterStyle CalendarFooter { get; } = new global::DevExpress.Web.ASPxEditors.CalendarHeaderFooterStyle();
-        public global::DevExpress.Web.ASPxEditors.EditorDecorationStyle CheckBox { get; } = new global::DevExpress.Web.ASPxEditors.EditorDecorationStyle();
-        public global::DevExpress.Web.ASPxEditors.EditorDecorationStyle CheckBoxFocused { get; } = new global::DevExpress.Web.ASPxEditors.EditorDecorationStyle();
+    public class GridViewEditorStyles : DevExpress.Web.ASPxEditors.EditorStyles {
+        public DevExpress.Web.ASPxEditors.CalendarHeaderFooterStyle CalendarFooter { get; } = new DevExpress.Web.ASPxEditors.CalendarHeaderFooterStyle();
+        public DevExpress.Web.ASPxEditors.EditorDecorationStyle CheckBox { get; } = new DevExpress.Web.ASPxEditors.EditorDecorationStyle();
+        public DevExpress.Web.ASPxEditors.EditorDecorationStyle CheckBoxFocused { get; } = new DevExpress.Web.ASPxEditors.EditorDecorationStyle();
         public short SpinButtonsHorizontalSpacing { get; set; }
     }
     public class GridViewHeaderFilterPopupSettings {
-        public System.Web.UI.WebControls.Unit MinHeight { get; set; }
-        public System.Web.UI.WebControls.Unit MinWidth { get; set; }
+        public Unit MinHeight { get; set; }
+        public Unit MinWidth { get; set; }
     }
-    public class GridViewHeaderStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
-        public System.Web.UI.WebControls.Unit SortingImageSpacing { get; set; }
-        public global::DevExpress.Utils.DefaultBoolean Wrap { get; set; }
+    public class GridViewHeaderStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
+        public Unit SortingImageSpacing { get; set; }
+        public DevExpress.Utils.DefaultBoolean Wrap { get; set; }
     }
-    public class GridViewImages : global::DevExpress.Web.ASPxClasses.ImagesBase {
-        public global::DevExpress.Web.ASPxClasses.ImageProperties HeaderActiveFilter { get; } = new global::DevExpress.Web.ASPxClasses.ImageProperties();
-        public global::DevExpress.Web.ASPxClasses.ImageProperties HeaderFilter { get; } = new global::DevExpress.Web.ASPxClasses.ImageProperties();
-        public global::DevExpress.Web.ASPxClasses.ImageProperties HeaderSortDown { get; } = new global::DevExpress.Web.ASPxClasses.ImageProperties();
-        public global::DevExpress.Web.ASPxClasses.ImageProperties HeaderSortUp { get; } = new global::DevExpress.Web.ASPxClasses.ImageProperties();
-        public global::DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelOnStatusBar { get; } = new global::DevExpress.Web.ASPxClasses.ImageProperties();
+    public class GridViewImages : DevExpress.Web.ASPxClasses.ImagesBase {
+        public DevExpress.Web.ASPxClasses.ImageProperties HeaderActiveFilter { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
+        public DevExpress.Web.ASPxClasses.ImageProperties HeaderFilter { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
+        public DevExpress.Web.ASPxClasses.ImageProperties HeaderSortDown { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
+        public DevExpress.Web.ASPxClasses.ImageProperties HeaderSortUp { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
+        public DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelOnStatusBar { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
     }
-    public class GridViewPagerStyles : global::DevExpress.Web.ASPxClasses.StylesBase {
-        public global::DevExpress.Web.ASPxPager.PagerTextStyle CurrentPageNumber { get; } = new global::DevExpress.Web.ASPxPager.PagerTextStyle();
-        public global::DevExpress.Web.ASPxPager.PagerTextStyle Ellipsis { get; } = new global::DevExpress.Web.ASPxPager.PagerTextStyle();
-        public global::DevExpress.Web.ASPxPager.PagerTextStyle PageNumber { get; } = new global::DevExpress.Web.ASPxPager.PagerTextStyle();
-        public global::DevExpress.Web.ASPxPager.PagerPageSizeItemStyle PageSizeItem { get; } = new global::DevExpress.Web.ASPxPager.PagerPageSizeItemStyle();
-        public global::DevExpress.Web.ASPxPager.PagerStyle Pager { get; } = new global::DevExpress.Web.ASPxPager.PagerStyle();
-        public global::DevExpress.Web.ASPxPager.PagerTextStyle Summary { get; } = new global::DevExpress.Web.ASPxPager.PagerTextStyle();
+    public class GridViewPagerStyles : DevExpress.Web.ASPxClasses.StylesBase {
+        public DevExpress.Web.ASPxPager.PagerTextStyle CurrentPageNumber { get; } = new DevExpress.Web.ASPxPager.PagerTextStyle();
+        public DevExpress.Web.ASPxPager.PagerTextStyle Ellipsis { get; } = new DevExpress.Web.ASPxPager.PagerTextStyle();
+        public DevExpress.Web.ASPxPager.PagerTextStyle PageNumber { get; } = new DevExpress.Web.ASPxPager.PagerTextStyle();
+        public DevExpress.Web.ASPxPager.PagerPageSizeItemStyle PageSizeItem { get; } = new DevExpress.Web.ASPxPager.PagerPageSizeItemStyle();
+        public DevExpress.Web.ASPxPager.PagerStyle Pager { get; } = new DevExpress.Web.ASPxPager.PagerStyle();
+        public DevExpress.Web.ASPxPager.PagerTextStyle Summary { get; } = new DevExpress.Web.ASPxPager.PagerTextStyle();
     }
     public enum GridViewRowType { Data }
     public enum GridViewStatusBarMode { Visible }
-    public class GridViewStyles : global::DevExpress.Web.ASPxClasses.StylesBase {
+    public class GridViewStyles : DevExpress.Web.ASPxClasses.StylesBase {
         public GridViewAlternatingRowStyle AlternatingRow { get; } = new GridViewAlternatingRowStyle();
         public GridViewDataRowStyle FocusedRow { get; } = new GridViewDataRowStyle();
         public int GroupButtonWidth { get; set; }
         public GridViewHeaderStyle Header { get; } = new GridViewHeaderStyle();
-        public global::DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanel { get; } = new global::DevExpress.Web.ASPxClasses.LoadingPanelStyle();
+        public DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanel { get; } = new DevExpress.Web.ASPxClasses.LoadingPanelStyle();
     }
     // The grid's selected rows, by key.
     public class WebDataSelection {
@@ -166,5 +193,11 @@ namespace DevExpress.Web.ASPxGridView {
     public class ASPxGridViewCustomCallbackEventArgs : System.EventArgs {
     }
     public class ASPxGridViewTableDataCellEventArgs : System.EventArgs {
+    }
+    // Holds the controls of one master row's detail row.
+    public class GridViewDetailRowTemplateContainer : Control, INamingContainer {
+        public GridViewDetailRowTemplateContainer(int visibleIndex, object keyValue) { VisibleIndex = visibleIndex; KeyValue = keyValue; }
+        public int VisibleIndex { get; }
+        public object KeyValue { get; }
     }
 }

@@ -1,7 +1,7 @@
 // Stand-in for the third-party ASP.NET control suite, written from the project's callers (themes 001-018, site 019-023, part 026).
-
+using System.Web.UI.WebControls;
 namespace DevExpress.Web.ASPxHeadline {
-    public class ASPxHeadline : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxHeadline : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public HeadlineContentStyle ContentStyle { get; } = new HeadlineContentStyle();
         public DateHorizontalPosition DateHorizontalPosition { get; set; }
         public HeadlineDateStyle DateStyle { get; } = new HeadlineDateStyle();
@@ -16,17 +16,17 @@ namespace DevExpress.Web.ASPxHeadline {
     }
     public enum DateHorizontalPosition { OutsideRight, Right }
     public enum DateVerticalPosition { BelowHeader, Bottom, Header, Top }
-    public class HeadlineContentStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
-        public System.Web.UI.WebControls.Unit LineHeight { get; set; }
+    public class HeadlineContentStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
+        public Unit LineHeight { get; set; }
     }
-    public class HeadlineDateStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
+    public class HeadlineDateStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
     }
-    public class HeadlinePanelStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
+    public class HeadlinePanelStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
     }
-    public class HeadlineStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
+    public class HeadlineStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
     }
-    public class HeadlineTailImageProperties : global::DevExpress.Web.ASPxClasses.ImageProperties {
-        public System.Web.UI.WebControls.ImageAlign Align { get; set; }
+    public class HeadlineTailImageProperties : DevExpress.Web.ASPxClasses.ImageProperties {
+        public ImageAlign Align { get; set; }
     }
     public enum TailPosition { KeepWithLastWord, None }
 }

@@ -1,9 +1,7 @@
 // Stand-in for the third-party ASP.NET control suite, written from the project's callers (themes 001-018, site 019-023, part 026).
-
 namespace DevExpress.Web.ASPxHiddenField {
-    public class ASPxHiddenField {
+    public class ASPxHiddenField : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public string ClientInstanceName { get; set; }
-        public string ID { get; set; }
         public bool SyncWithServer { get; set; }
     }
 }

@@ -1,35 +1,36 @@
 // Stand-in for the third-party ASP.NET control suite, written from the project's callers (themes 001-018, site 019-023, part 026).
-
+using System.Drawing;
+using System.Web.UI.WebControls;
 namespace DevExpress.Web.ASPxMenu {
-    public class ASPxMenu : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxMenu : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public AutoSeparatorMode AutoSeparators { get; set; }
-        public global::DevExpress.Web.ASPxClasses.BorderWrapper Border { get; } = new global::DevExpress.Web.ASPxClasses.BorderWrapper();
+        public DevExpress.Web.ASPxClasses.BorderWrapper Border { get; } = new DevExpress.Web.ASPxClasses.BorderWrapper();
         public BorderBetweenItemAndSubMenuMode BorderBetweenItemAndSubMenu { get; set; }
-        public System.Web.UI.WebControls.Unit GutterImageSpacing { get; set; }
+        public Unit GutterImageSpacing { get; set; }
         public bool ItemAutoWidth { get; set; }
-        public System.Web.UI.WebControls.Unit ItemSpacing { get; set; }
+        public Unit ItemSpacing { get; set; }
         public MenuItemStyle ItemStyle { get; } = new MenuItemStyle();
         public ItemSubMenuOffset ItemSubMenuOffset { get; } = new ItemSubMenuOffset();
-        public global::DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new global::DevExpress.Web.ASPxClasses.ImageProperties();
-        public global::DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanelStyle { get; } = new global::DevExpress.Web.ASPxClasses.LoadingPanelStyle();
+        public DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
+        public DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanelStyle { get; } = new DevExpress.Web.ASPxClasses.LoadingPanelStyle();
         public ItemSubMenuOffset RootItemSubMenuOffset { get; } = new ItemSubMenuOffset();
-        public System.Drawing.Color SeparatorColor { get; set; }
-        public System.Web.UI.WebControls.Unit SeparatorHeight { get; set; }
-        public System.Web.UI.WebControls.Unit SeparatorWidth { get; set; }
-        public global::DevExpress.Utils.DefaultBoolean ShowPopOutImages { get; set; }
+        public Color SeparatorColor { get; set; }
+        public Unit SeparatorHeight { get; set; }
+        public Unit SeparatorWidth { get; set; }
+        public DevExpress.Utils.DefaultBoolean ShowPopOutImages { get; set; }
         public bool ShowSubMenuShadow { get; set; }
         public string SpriteCssFilePath { get; set; }
         public MenuItemStyle SubMenuItemStyle { get; } = new MenuItemStyle();
         public MenuStyle SubMenuStyle { get; } = new MenuStyle();
     }
-    public class ASPxPopupMenu : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxPopupMenu : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public MenuItemStyle ItemStyle { get; } = new MenuItemStyle();
         public ItemSubMenuOffset ItemSubMenuOffset { get; } = new ItemSubMenuOffset();
-        public global::DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new global::DevExpress.Web.ASPxClasses.ImageProperties();
-        public global::DevExpress.Web.ASPxClasses.ImagePosition LoadingPanelImagePosition { get; set; }
-        public global::DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanelStyle { get; } = new global::DevExpress.Web.ASPxClasses.LoadingPanelStyle();
+        public DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
+        public DevExpress.Web.ASPxClasses.ImagePosition LoadingPanelImagePosition { get; set; }
+        public DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanelStyle { get; } = new DevExpress.Web.ASPxClasses.LoadingPanelStyle();
         public ItemSubMenuOffset RootItemSubMenuOffset { get; } = new ItemSubMenuOffset();
-        public global::DevExpress.Utils.DefaultBoolean ShowPopOutImages { get; set; }
+        public DevExpress.Utils.DefaultBoolean ShowPopOutImages { get; set; }
         public bool ShowSubMenuShadow { get; set; }
         public string SpriteCssFilePath { get; set; }
         public MenuItemStyle SubMenuItemStyle { get; } = new MenuItemStyle();
@@ -44,19 +45,19 @@ namespace DevExpress.Web.ASPxMenu {
         public int X { get; set; }
         public short Y { get; set; }
     }
-    public class MenuItemStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
-        public System.Web.UI.WebControls.Unit DropDownButtonSpacing { get; set; }
-        public System.Web.UI.WebControls.Unit PopOutImageSpacing { get; set; }
-        public System.Web.UI.WebControls.Unit ToolbarDropDownButtonSpacing { get; set; }
-        public System.Web.UI.WebControls.Unit ToolbarPopOutImageSpacing { get; set; }
-        public global::DevExpress.Utils.DefaultBoolean Wrap { get; set; }
+    public class MenuItemStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
+        public Unit DropDownButtonSpacing { get; set; }
+        public Unit PopOutImageSpacing { get; set; }
+        public Unit ToolbarDropDownButtonSpacing { get; set; }
+        public Unit ToolbarPopOutImageSpacing { get; set; }
+        public DevExpress.Utils.DefaultBoolean Wrap { get; set; }
     }
-    public class MenuStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
-        public System.Web.UI.WebControls.Unit GutterWidth { get; set; }
-        public System.Web.UI.WebControls.Unit ItemSpacing { get; set; }
-        public System.Drawing.Color SeparatorColor { get; set; }
-        public System.Web.UI.WebControls.Unit SeparatorHeight { get; set; }
-        public global::DevExpress.Web.ASPxClasses.Paddings SeparatorPaddings { get; } = new global::DevExpress.Web.ASPxClasses.Paddings();
-        public System.Web.UI.WebControls.Unit SeparatorWidth { get; set; }
+    public class MenuStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
+        public Unit GutterWidth { get; set; }
+        public Unit ItemSpacing { get; set; }
+        public Color SeparatorColor { get; set; }
+        public Unit SeparatorHeight { get; set; }
+        public DevExpress.Web.ASPxClasses.Paddings SeparatorPaddings { get; } = new DevExpress.Web.ASPxClasses.Paddings();
+        public Unit SeparatorWidth { get; set; }
     }
 }

@@ -1,19 +1,19 @@
 // Stand-in for the third-party ASP.NET control suite, written from the project's callers (themes 001-018, site 019-023, part 026).
-
+using System.Web.UI.WebControls;
 namespace DevExpress.Web.ASPxPager {
     public class AllButtonProperties : ButtonProperties {
         public string Text { get; set; }
     }
-    public class ASPxPager : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxPager : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public AllButtonProperties AllButton { get; } = new AllButtonProperties();
         public string CurrentPageNumberFormat { get; set; }
         public FirstButtonProperties FirstPageButton { get; } = new FirstButtonProperties();
-        public System.Web.UI.WebControls.Unit ItemSpacing { get; set; }
+        public Unit ItemSpacing { get; set; }
         public LastButtonProperties LastPageButton { get; } = new LastButtonProperties();
         public NextButtonProperties NextPageButton { get; } = new NextButtonProperties();
         public PageSizeItemSettings PageSizeItemSettings { get; } = new PageSizeItemSettings();
         public PrevButtonProperties PrevPageButton { get; } = new PrevButtonProperties();
-        public global::DevExpress.Web.ASPxClasses.Paddings SeparatorPaddings { get; } = new global::DevExpress.Web.ASPxClasses.Paddings();
+        public DevExpress.Web.ASPxClasses.Paddings SeparatorPaddings { get; } = new DevExpress.Web.ASPxClasses.Paddings();
         public bool ShowDefaultImages { get; set; }
         public bool ShowNumericButtons { get; set; }
         public bool ShowSeparators { get; set; }
@@ -28,7 +28,7 @@ namespace DevExpress.Web.ASPxPager {
         public bool Visible { get; set; }
     }
     public class LastButtonProperties {
-        public global::DevExpress.Web.ASPxClasses.ImagePosition ImagePosition { get; set; }
+        public DevExpress.Web.ASPxClasses.ImagePosition ImagePosition { get; set; }
         public string Text { get; set; }
         public bool Visible { get; set; }
     }
@@ -37,9 +37,9 @@ namespace DevExpress.Web.ASPxPager {
         public bool Visible { get; set; }
     }
     public enum PagerButtonPosition { Inside, Right }
-    public class PagerComboBoxStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
+    public class PagerComboBoxStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
     }
-    public class PagerPageSizeItemStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
+    public class PagerPageSizeItemStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
         public PagerComboBoxStyle ComboBoxStyle { get; } = new PagerComboBoxStyle();
     }
     public class PagerSettingsEx {
@@ -51,10 +51,10 @@ namespace DevExpress.Web.ASPxPager {
         public PrevButtonProperties PrevPageButton { get; } = new PrevButtonProperties();
         public SummaryProperties Summary { get; } = new SummaryProperties();
     }
-    public class PagerStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
-        public System.Web.UI.WebControls.Unit ItemSpacing { get; set; }
+    public class PagerStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
+        public Unit ItemSpacing { get; set; }
     }
-    public class PagerStyles : global::DevExpress.Web.ASPxClasses.StylesBase {
+    public class PagerStyles : DevExpress.Web.ASPxClasses.StylesBase {
         public PagerTextStyle CurrentPageNumber { get; } = new PagerTextStyle();
         public PagerTextStyle Ellipsis { get; } = new PagerTextStyle();
         public PagerTextStyle PageNumber { get; } = new PagerTextStyle();
@@ -62,7 +62,7 @@ namespace DevExpress.Web.ASPxPager {
         public PagerStyle Pager { get; } = new PagerStyle();
         public PagerTextStyle Summary { get; } = new PagerTextStyle();
     }
-    public class PagerTextStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
+    public class PagerTextStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
     }
     public class PageSizeItemSettings {
         public bool ShowPopupShadow { get; set; }

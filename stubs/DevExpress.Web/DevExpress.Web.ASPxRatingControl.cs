@@ -1,7 +1,6 @@
 // Stand-in for the third-party ASP.NET control suite, written from the project's callers (themes 001-018, site 019-023, part 026).
-
 namespace DevExpress.Web.ASPxRatingControl {
-    public class ASPxRatingControl : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxRatingControl : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public string ImageMapUrl { get; set; }
         public short ItemHeight { get; set; }
         public short ItemWidth { get; set; }

@@ -1,16 +1,16 @@
 // Stand-in for the third-party ASP.NET control suite, written from the project's callers (themes 001-018, site 019-023, part 026).
-
+using System.Web.UI.WebControls;
 namespace DevExpress.Web.ASPxScheduler.Controls {
-    public class MonthEdit : global::DevExpress.Web.ASPxEditors.ASPxAutoCompleteBoxBase {
-        public global::DevExpress.Web.ASPxClasses.ImagePosition LoadingPanelImagePosition { get; set; }
+    public class MonthEdit : DevExpress.Web.ASPxEditors.ASPxAutoCompleteBoxBase {
+        public DevExpress.Web.ASPxClasses.ImagePosition LoadingPanelImagePosition { get; set; }
     }
-    public class RecurrenceTypeEdit : global::DevExpress.Web.ASPxEditors.ASPxEdit {
-        public System.Web.UI.WebControls.Unit TextSpacing { get; set; }
+    public class RecurrenceTypeEdit : DevExpress.Web.ASPxEditors.ASPxEdit {
+        public Unit TextSpacing { get; set; }
     }
-    public class WeekDaysEdit : global::DevExpress.Web.ASPxEditors.ASPxAutoCompleteBoxBase {
-        public global::DevExpress.Web.ASPxClasses.ImagePosition LoadingPanelImagePosition { get; set; }
+    public class WeekDaysEdit : DevExpress.Web.ASPxEditors.ASPxAutoCompleteBoxBase {
+        public DevExpress.Web.ASPxClasses.ImagePosition LoadingPanelImagePosition { get; set; }
     }
-    public class WeekOfMonthEdit : global::DevExpress.Web.ASPxEditors.ASPxAutoCompleteBoxBase {
-        public global::DevExpress.Web.ASPxClasses.ImagePosition LoadingPanelImagePosition { get; set; }
+    public class WeekOfMonthEdit : DevExpress.Web.ASPxEditors.ASPxAutoCompleteBoxBase {
+        public DevExpress.Web.ASPxClasses.ImagePosition LoadingPanelImagePosition { get; set; }
     }
 }

@@ -1,7 +1,6 @@
 // Stand-in for the third-party ASP.NET control suite, written from the project's callers (themes 001-018, site 019-023, part 026).
-
 namespace DevExpress.Web.ASPxTimer {
-    public class ASPxTimer : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxTimer : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public string ClientInstanceName { get; set; }
         public TimerClientSideEvents ClientSideEvents { get; } = new TimerClientSideEvents();
         public int Interval { get; set; }

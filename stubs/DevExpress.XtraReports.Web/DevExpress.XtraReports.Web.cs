@@ -1,28 +1,28 @@
 // Stand-in for the third-party ASP.NET control suite, written from the project's callers (themes 001-018, site 019-023, part 026).
-
+using System.Web.UI.WebControls;
 namespace DevExpress.XtraReports.Web {
-    public class ASPxDocumentViewer : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
-        public global::DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new global::DevExpress.Web.ASPxClasses.ImageProperties();
+    public class ASPxDocumentViewer : DevExpress.Web.ASPxClasses.ASPxWebControl {
+        public DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
         public string SpriteCssFilePath { get; set; }
-        public global::DevExpress.XtraReports.Web.DocumentViewer.DocumentViewerSplitterStyles StylesSplitter { get; } = new global::DevExpress.XtraReports.Web.DocumentViewer.DocumentViewerSplitterStyles();
-        public global::DevExpress.XtraReports.Web.DocumentViewer.DocumentViewerReportToolbarStyles StylesToolbar { get; } = new global::DevExpress.XtraReports.Web.DocumentViewer.DocumentViewerReportToolbarStyles();
+        public DevExpress.XtraReports.Web.DocumentViewer.DocumentViewerSplitterStyles StylesSplitter { get; } = new DevExpress.XtraReports.Web.DocumentViewer.DocumentViewerSplitterStyles();
+        public DevExpress.XtraReports.Web.DocumentViewer.DocumentViewerReportToolbarStyles StylesToolbar { get; } = new DevExpress.XtraReports.Web.DocumentViewer.DocumentViewerReportToolbarStyles();
     }
     public class ListElement {
         public string Text { get; set; }
         public string Value { get; set; }
     }
-    public class ListElementCollection : global::DevExpress.Web.ASPxClasses.Collection<DevExpress.XtraReports.Web.ListElement> {
+    public class ListElementCollection : DevExpress.Web.ASPxClasses.Collection<DevExpress.XtraReports.Web.ListElement> {
     }
-    public class ReportDocumentMap : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
-        public global::DevExpress.Web.ASPxTreeView.TreeViewImages Images { get; } = new global::DevExpress.Web.ASPxTreeView.TreeViewImages();
+    public class ReportDocumentMap : DevExpress.Web.ASPxClasses.ASPxWebControl {
+        public DevExpress.Web.ASPxTreeView.TreeViewImages Images { get; } = new DevExpress.Web.ASPxTreeView.TreeViewImages();
         public ReportDocumentMapStyles Styles { get; } = new ReportDocumentMapStyles();
     }
-    public class ReportDocumentMapStyles : global::DevExpress.Web.ASPxClasses.StylesBase {
+    public class ReportDocumentMapStyles : DevExpress.Web.ASPxClasses.StylesBase {
     }
-    public class ReportParametersPanel : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ReportParametersPanel : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public string SpriteCssFilePath { get; set; }
     }
-    public class ReportToolbar : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ReportToolbar : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public ReportToolbarImages Images { get; } = new ReportToolbarImages();
         public ReportToolbarItemCollection Items { get; } = new ReportToolbarItemCollection();
         public ReportViewer ReportViewer { get; set; }
@@ -35,38 +35,38 @@ namespace DevExpress.XtraReports.Web {
     }
     public class ReportToolbarComboBox : ReportToolbarItem {
         public ListElementCollection Elements { get; } = new ListElementCollection();
-        public System.Web.UI.WebControls.Unit Width { get; set; }
+        public Unit Width { get; set; }
     }
-    public class ReportToolbarComboBoxStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
+    public class ReportToolbarComboBoxStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
         public short CellSpacing { get; set; }
     }
-    public class ReportToolbarImages : global::DevExpress.Web.ASPxClasses.ImagesBase {
+    public class ReportToolbarImages : DevExpress.Web.ASPxClasses.ImagesBase {
     }
     public class ReportToolbarItem {
         public ReportToolbarItemKind ItemKind { get; set; }
     }
-    public class ReportToolbarItemCollection : global::DevExpress.Web.ASPxClasses.Collection<DevExpress.XtraReports.Web.ReportToolbarItem> {
+    public class ReportToolbarItemCollection : DevExpress.Web.ASPxClasses.Collection<DevExpress.XtraReports.Web.ReportToolbarItem> {
     }
     public enum ReportToolbarItemKind { FirstPage, LastPage, NextPage, PageCount, PageNumber, PreviousPage, PrintPage, PrintReport, SaveFormat, SaveToDisk, SaveToWindow, Search }
     public class ReportToolbarLabel : ReportToolbarItem {
         public string Text { get; set; }
     }
-    public class ReportToolbarLabelStyle : global::DevExpress.Web.ASPxClasses.AppearanceStyle {
-        public global::DevExpress.Web.ASPxClasses.Margins Margins { get; } = new global::DevExpress.Web.ASPxClasses.Margins();
+    public class ReportToolbarLabelStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
+        public DevExpress.Web.ASPxClasses.Margins Margins { get; } = new DevExpress.Web.ASPxClasses.Margins();
     }
     public class ReportToolbarSeparator : ReportToolbarItem {
     }
-    public class ReportToolbarStyles : global::DevExpress.Web.ASPxClasses.StylesBase {
+    public class ReportToolbarStyles : DevExpress.Web.ASPxClasses.StylesBase {
         public ReportToolbarComboBoxStyle ComboBoxStyle { get; } = new ReportToolbarComboBoxStyle();
         public ReportToolbarLabelStyle LabelStyle { get; } = new ReportToolbarLabelStyle();
     }
     public class ReportToolbarTextBox : ReportToolbarItem {
         public bool IsReadOnly { get; set; }
     }
-    public class ReportViewer : global::DevExpress.Web.ASPxClasses.ASPxWebControl {
-        public global::DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new global::DevExpress.Web.ASPxClasses.ImageProperties();
-        public global::DevExpress.Web.ASPxClasses.ImagePosition LoadingPanelImagePosition { get; set; }
-        public global::DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanelStyle { get; } = new global::DevExpress.Web.ASPxClasses.LoadingPanelStyle();
+    public class ReportViewer : DevExpress.Web.ASPxClasses.ASPxWebControl {
+        public DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
+        public DevExpress.Web.ASPxClasses.ImagePosition LoadingPanelImagePosition { get; set; }
+        public DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanelStyle { get; } = new DevExpress.Web.ASPxClasses.LoadingPanelStyle();
         public string LoadingPanelText { get; set; }
         public string ReportName { get; set; }
         public string SpriteCssFilePath { get; set; }
