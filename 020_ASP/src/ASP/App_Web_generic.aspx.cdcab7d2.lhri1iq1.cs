@@ -13,12 +13,8 @@ namespace ASP {
     using System.Web.UI.HtmlControls;
     using System.Web.UI.WebControls;
     using System.Web.UI.WebControls.WebParts;
-    using System.Web.UI.WebControls.DynamicData;
-    using AjaxControlToolkit;
-    using AjaxControlToolkit.HTMLEditor;
     using CalleRio;
     using System.Web.Routing;
-    using Microsoft.AspNet.FriendlyUrls;
 
     [global::System.Runtime.CompilerServices.CompilerGlobalScopeAttribute()]
     public class errorpages_generic_aspx : global::CalleRio.ErrorPages.Generic, global::System.Web.SessionState.IRequiresSessionState, global::System.Web.IHttpHandler {

@@ -12,12 +12,8 @@ namespace __ASP {
     using System.Web.UI.HtmlControls;
     using System.Web.UI.WebControls;
     using System.Web.UI.WebControls.WebParts;
-    using System.Web.UI.WebControls.DynamicData;
-    using AjaxControlToolkit;
-    using AjaxControlToolkit.HTMLEditor;
     using CalleRio;
     using System.Web.Routing;
-    using Microsoft.AspNet.FriendlyUrls;
     
     internal class FastObjectFactory_app_web_lhri1iq1 {
         

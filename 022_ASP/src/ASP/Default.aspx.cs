@@ -17,7 +17,6 @@ using DevExpress.Xpo;
 using DevExpress.Web.ASPxUploadControl;
 using DevExpress.Data.Linq.Helpers;
 using System.Data.SqlClient;
-using Cyroto.Entities;
 using DevExpress.Data.Filtering;
 using System.Web.Configuration;
 

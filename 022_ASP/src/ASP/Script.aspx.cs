@@ -384,14 +384,6 @@ namespace __ASP {
             return new ASP.mypassword_aspx();
         }
         
-        private static object Create_ASP_accountdetails_aspx() {
-            return new ASP.accountdetails_aspx();
-        }
-        
-        private static object Create_ASP_events_aspx() {
-            return new ASP.events_aspx();
-        }
-        
         private static object Create_ASP_default_aspx() {
             return new ASP.default_aspx();
         }

@@ -4,7 +4,6 @@ namespace ASP {
     using System.Web;
     using System.Web.Caching;
     using System.Web.DynamicData;
-    using System.Web.HtmlControls;
     using System.Web.Mobile;
     using System.Web.Security;
     using System.Web.Profile;
@@ -213,7 +212,7 @@ namespace ASP {
             return null;
         }
 
-        private void @__PageInspector_SetTraceData(object[] @parameters) {
+        private void @__PageInspector_SetTraceData(params object[] @parameters) {
             if ((global::ASP.default_aspx.@__PageInspector_SetTraceDataMethod != null)) {
                 global::ASP.default_aspx.@__PageInspector_SetTraceDataMethod.Invoke(null, @parameters);
             }

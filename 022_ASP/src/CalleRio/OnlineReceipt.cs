@@ -1,0 +1,7 @@
+namespace CalleRio
+{
+    // The booking and payment receipt the report viewers show (ReportName "CalleRio.OnlineReceipt").
+    public class OnlineReceipt : DevExpress.XtraReports.UI.XtraReport
+    {
+    }
+}
