@@ -25,6 +25,7 @@ mkdir -p "$site/App_Data" "$run/mail" "$run/tmp"
 find "$site" -mindepth 1 -maxdepth 1 ! -name App_Data -exec rm -rf {} +
 cp -r site/. "$site/"
 sed -i "s|@MAILDIR@|$run/mail|" "$site/web.config"
+cp -r 0[12][0-9]_ASP/src/App_Data "$site/" 2>/dev/null || true
 cp 022_ASP/src/CalleRio/AccountDetails.aspx 022_ASP/src/CalleRio/Events.aspx 023_ASP/src/CalleRio/MyMembershipDetails.aspx "$site/"
 mkdir -p "$site/bin"
 cp 019_ASP/src/bin/Debug/net48/*.dll 0[01][0-9]_ASP/src/bin/Debug/net48/App_Theme_*.dll "$site/bin/"
