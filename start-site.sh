@@ -44,6 +44,8 @@ awk 'match($0, /class [a-z0-9_]+_(aspx|master|ascx)/) { c = substr($0, RSTART + 
      match($0, /AppRelativeVirtualPath = "~\/[^"]+"/) { print c, substr($0, RSTART + 27, RLENGTH - 28) }' \
   $(find 019_ASP 020_ASP 021_ASP 022_ASP 023_ASP -name '*.cs') | sort -u | while read -r class path; do
   compiled "$path" CalleRio "ASP.$class" 3
+  # The markup pages' MasterPageFile must name a file that exists; a marker file stands for the compiled master.
+  case $path in *.Master) echo "A marker file: the class in bin/ serves this master page." > "$site$path" ;; esac
 done
 # The application class (Global.asax).
 compiled /global.asax CalleRio ASP.global_asax 8

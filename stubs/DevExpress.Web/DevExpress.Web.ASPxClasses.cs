@@ -49,6 +49,14 @@ namespace DevExpress.Web.ASPxClasses {
             if (!string.IsNullOrEmpty(DisplayText)) writer.WriteEncodedText(DisplayText);
             base.RenderContents(writer);
         }
+        protected override void OnPreRender(System.EventArgs e) {
+            base.OnPreRender(e);
+            ClientScript.Register(this);
+        }
+        protected override void Render(HtmlTextWriter writer) {
+            base.Render(writer);
+            ClientScript.RenderInit(this, writer);
+        }
     }
     public class BackgroundImage {
         public string HorizontalPosition { get; set; }

@@ -73,14 +73,45 @@ namespace DevExpress.Web.ASPxEditors {
     }
     public class ASPxColorEdit : ASPxButtonEditBase {
     }
-    public class ASPxComboBox : ASPxAutoCompleteBoxBase {
+    public class ASPxComboBox : ASPxAutoCompleteBoxBase, IPostBackDataHandler {
         public ComboBoxClientSideEvents ClientSideEvents { get; } = new ComboBoxClientSideEvents();
         public DevExpress.Web.ASPxClasses.ImagePosition LoadingPanelImagePosition { get; set; }
-        public int SelectedIndex { get; set; }
+        public int SelectedIndex { get; set; } = -1;
         public event System.EventHandler SelectedIndexChanged;
         public string Text { get; set; }
         public System.Type ValueType { get; set; }
-        protected override string DisplayText => Text;
+        // A select element whose options are the items; the posted value picks the selected item.
+        protected override HtmlTextWriterTag TagKey => HtmlTextWriterTag.Select;
+        protected override void AddAttributesToRender(HtmlTextWriter writer) {
+            base.AddAttributesToRender(writer);
+            writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID);
+        }
+        protected override void RenderContents(HtmlTextWriter writer) {
+            for (int i = 0; i < Items.Count; i++) {
+                writer.AddAttribute(HtmlTextWriterAttribute.Value, Items[i].ValueString ?? Items[i].Text);
+                if (i == SelectedIndex) writer.AddAttribute(HtmlTextWriterAttribute.Selected, "selected");
+                writer.RenderBeginTag(HtmlTextWriterTag.Option);
+                writer.WriteEncodedText(Items[i].Text);
+                writer.RenderEndTag();
+            }
+        }
+        protected override void OnInit(System.EventArgs e) {
+            base.OnInit(e);
+            Page.RegisterRequiresPostBack(this);
+        }
+        public bool LoadPostData(string postDataKey, System.Collections.Specialized.NameValueCollection postCollection) {
+            string posted = postCollection[postDataKey];
+            for (int i = 0; i < Items.Count; i++)
+                if (posted == (Items[i].ValueString ?? Items[i].Text) && i != SelectedIndex) {
+                    SelectedIndex = i;
+                    Text = Items[i].Text;
+                    return true;
+                }
+            return false;
+        }
+        public void RaisePostDataChangedEvent() {
+            SelectedIndexChanged?.Invoke(this, System.EventArgs.Empty);
+        }
     }
     public class ASPxDateEdit : ASPxButtonEditBase {
         public DateEditCalendarProperties CalendarProperties { get; } = new DateEditCalendarProperties();
@@ -111,10 +142,14 @@ namespace DevExpress.Web.ASPxEditors {
     public class ASPxLabel : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public string AssociatedControlID { get; set; }
         public string ClientInstanceName { get; set; }
-        public bool EncodeHtml { get; set; }
+        public bool EncodeHtml { get; set; } = true;
         public string Text { get; set; }
         protected override HtmlTextWriterTag TagKey => HtmlTextWriterTag.Span;
-        protected override string DisplayText => Text;
+        protected override string DisplayText => EncodeHtml ? Text : null;
+        protected override void RenderContents(HtmlTextWriter writer) {
+            if (!EncodeHtml) writer.Write(Text);
+            base.RenderContents(writer);
+        }
     }
     public class ASPxListBox : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public DevExpress.Web.ASPxClasses.ImageProperties LoadingPanelImage { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();

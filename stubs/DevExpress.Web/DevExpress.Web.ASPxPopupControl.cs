@@ -34,6 +34,11 @@ namespace DevExpress.Web.ASPxPopupControl {
         public string SpriteCssFilePath { get; set; }
         public int Top { get; set; }
         public PopupWindowCollection Windows { get; } = new PopupWindowCollection();
+        // Hidden until the page shows it (client Show) unless it shows on page load.
+        protected override void AddAttributesToRender(HtmlTextWriter writer) {
+            if (!ShowOnPageLoad) writer.AddStyleAttribute(HtmlTextWriterStyle.Display, "none");
+            base.AddAttributesToRender(writer);
+        }
     }
     public class ASPxPopupControlBase : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public bool AllowDragging { get; set; }
@@ -46,6 +51,15 @@ namespace DevExpress.Web.ASPxPopupControl {
         // The popup's content is its child controls.
         public DevExpress.Web.ASPxClasses.ContentControlCollection ContentCollection => (DevExpress.Web.ASPxClasses.ContentControlCollection)Controls;
         protected override ControlCollection CreateControlCollection() { return new DevExpress.Web.ASPxClasses.ContentControlCollection(this); }
+        // The footer template's controls follow the content.
+        protected override void OnInit(System.EventArgs e) {
+            base.OnInit(e);
+            if (ShowFooter && FooterTemplate != null) {
+                var footer = new Control();
+                FooterTemplate.InstantiateIn(footer);
+                Controls.Add(footer);
+            }
+        }
     }
     public class HeaderButtonImageProperties : DevExpress.Web.ASPxClasses.ImageProperties {
     }

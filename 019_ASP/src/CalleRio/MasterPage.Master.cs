@@ -44,7 +44,7 @@ namespace CalleRio
         {
             foreach (string theme in Themes)
                 cbSkins.Items.Add(new DevExpress.Web.ASPxEditors.ListEditItem { Text = theme, ValueString = theme });
-            cbSkins.SelectedIndex = Array.IndexOf(Themes, Page.Theme);
+            cbSkins.SelectedIndex = Array.IndexOf(Themes, CookieSetting(Request.Cookies["TortaTra"], "Theme"));
         }
 
         protected void Page_Load(object sender, EventArgs e)
@@ -52,6 +52,12 @@ namespace CalleRio
             ASPxLabelClubName.Text = ConfigurationManager.AppSettings["ClubName"];
             ASPxLabelClubAddress.Text = ConfigurationManager.AppSettings["ClubAddress"];
             if (Page.User.Identity.IsAuthenticated) ASPxLabel1.Text = "Logged in as: " + Page.User.Identity.Name;
+            var facilities = ASPxNavBarMain.Groups[0];
+            facilities.Name = facilities.Text = "Facilities";
+            facilities.Items.Clear();
+            foreach (string facility in ConfigurationManager.AppSettings["Facilities"].Split(','))
+                facilities.Items.Add(new DevExpress.Web.ASPxNavBar.NavBarItem { Name = facility, Text = facility,
+                    NavigateUrl = "~/Default.aspx?facility=" + HttpUtility.UrlEncode(facility) });
         }
 
         protected void cbSkins_SelectedIndexChanged(object sender, EventArgs e)
