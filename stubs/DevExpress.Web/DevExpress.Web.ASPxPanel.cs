@@ -12,6 +12,7 @@ namespace DevExpress.Web.ASPxPanel {
     public class PanelCollection : ControlCollection {
         public PanelCollection(Control owner) : base(owner) { }
     }
+    [ParseChildren(false), PersistChildren(true)]
     public class PanelContent : DevExpress.Web.ASPxClasses.ASPxWebControl {
     }
 }

@@ -67,6 +67,7 @@ namespace DevExpress.Web.ASPxPopupControl {
         public string CloseButtonClick { get; set; }
         public string PopUp { get; set; }
     }
+    [ParseChildren(false), PersistChildren(true)]
     public class PopupControlContentControl : DevExpress.Web.ASPxClasses.ASPxWebControl {
     }
     public class PopupControlImages : DevExpress.Web.ASPxClasses.ImagesBase {

@@ -12,5 +12,15 @@ namespace CalleRio
         protected void ASPxButtonCloseWindow_Click(object sender, EventArgs e)
         {
         }
+
+        // The compiled page reads its string resource but writes nothing from it; TemplateControl's reader fails on Mono.
+        protected new object ReadStringResource()
+        {
+            return new byte[0];
+        }
+
+        protected new void SetStringResourcePointer(object stringResourcePointer, int maxResourceOffset)
+        {
+        }
     }
 }

@@ -11,5 +11,15 @@ namespace CalleRio
         protected void btnCloseWindow_Click(object sender, EventArgs e)
         {
         }
+
+        // The compiled page reads its string resource but writes nothing from it; TemplateControl's reader fails on Mono.
+        protected new object ReadStringResource()
+        {
+            return new byte[0];
+        }
+
+        protected new void SetStringResourcePointer(object stringResourcePointer, int maxResourceOffset)
+        {
+        }
     }
 }
