@@ -50,7 +50,7 @@ done
 # The application class (Global.asax).
 compiled /global.asax CalleRio ASP.global_asax 8
 
-# Mono's FastCGI server runs the site; nginx on 127.0.0.1 hands every request to it.
+# Mono's FastCGI server runs the site; nginx on 127.0.0.1 serves the static files and hands it the rest.
 nohup fastcgi-mono-server4 /applications=/:"$site" /socket=unix:"$run/fastcgi.sock" > "$run/fastcgi.log" 2>&1 &
 echo $! > "$run/fastcgi.pid"
 cat > "$run/nginx.conf" <<EOF
@@ -69,6 +69,8 @@ http {
   server {
     listen 127.0.0.1:$port;
     root $site;
+    location ^~ /App_Data/ { return 404; }
+    location ~* \.(css|js|png|gif|jpg|ico|htm|html)\$ { }
     location / {
       include /etc/nginx/fastcgi_params;
       fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name;
