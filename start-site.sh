@@ -82,7 +82,7 @@ http {
 EOF
 nginx -c "$run/nginx.conf" -e "$run/nginx-error.log"
 for i in $(seq 60); do
-  case $(curl -s -o /dev/null -w '%{http_code}' "http://127.0.0.1:$port/ErrorPages/Generic.aspx") in 000|502) ;; *) break ;; esac
+  [ -S "$run/fastcgi.sock" ] && break
   sleep 1
 done
 echo "The site is at http://127.0.0.1:$port/Default.aspx (stop it with: $0 stop)"
