@@ -54,6 +54,10 @@ namespace Site.Tests
                 return (response.StatusCode, reader.ReadToEnd(), response.Headers[HttpResponseHeader.SetCookie]);
         }
 
-        public void Dispose() => Script("stop", 0);
+        public void Dispose()
+        {
+            Script("stop", 0);
+            Directory.Delete(run, true);
+        }
     }
 }
