@@ -67,6 +67,15 @@ namespace Site.Tests
         }
 
         [Fact]
+        public void ACallbackReachesItsHandler()
+        {
+            var (_, text, _) = site.Request("Default.aspx",
+                form: "__EVENTTARGET=ctl00%24mainContent%24ASPxCallbackPanel1&__EVENTARGUMENT=facilityChanged%7CSquash%7CSquash+Courts");
+
+            Assert.Matches("id=\"ctl00_mainContent_ASPxLabelFacilities\"[^>]*>Squash Courts<", text);
+        }
+
+        [Fact]
         public void AnUnknownPageAnswersWithThe404Page()
         {
             var (_, text, _) = site.Request("NoSuchPage.aspx");

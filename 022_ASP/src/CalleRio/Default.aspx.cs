@@ -89,12 +89,27 @@ namespace CalleRio
         protected global::DevExpress.Web.ASPxEditors.ASPxDateEdit ASPxDateEditViewDate;
         protected global::DevExpress.Web.ASPxTabControl.ASPxTabControl groupsTabControl;
 
+        protected void Page_Load(object sender, EventArgs e)
+        {
+            // the master page's facilities menu links here as Default.aspx?facility=<name>
+            if (!IsPostBack && Request.QueryString["facility"] != null)
+                ShowFacility(Request.QueryString["facility"]);
+        }
+
         protected void ReportViewer1_Unload(object sender, EventArgs e)
         {
         }
 
         protected void ASPxCallbackPanel1_Callback(object sender, DevExpress.Web.ASPxClasses.CallbackEventArgsBase e)
         {
+            string[] parameters = e.Parameter.Split('|');
+            if (parameters[0] == "facilityChanged")
+                ShowFacility(parameters[parameters.Length - 1]);
+        }
+
+        private void ShowFacility(string facility)
+        {
+            ASPxLabelFacilities.Text = facility;
         }
 
         protected void ASPxGridView1_HtmlDataCellPrepared(object sender, DevExpress.Web.ASPxGridView.ASPxGridViewTableDataCellEventArgs e)
