@@ -9,7 +9,6 @@ using System.ServiceProcess;
 using System.Text;
 using System.Windows.Forms;
 using Gurock.SmartInspect;
-using PostSharp.Aspects;
 using VistaDB;
 using VistaDB.DDA;
 using VistaDB.Diagnostic;
