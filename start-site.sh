@@ -29,6 +29,9 @@ cp -r 0[12][0-9]_ASP/src/App_Data "$site/" 2>/dev/null || true
 cp 022_ASP/src/CalleRio/AccountDetails.aspx 022_ASP/src/CalleRio/Events.aspx 023_ASP/src/CalleRio/MyMembershipDetails.aspx "$site/"
 mkdir -p "$site/bin"
 cp 019_ASP/src/bin/Debug/net48/*.dll 0[01][0-9]_ASP/src/bin/Debug/net48/App_Theme_*.dll "$site/bin/"
+cp 025_VistaDBWeb/src/bin/Debug/net48/VistaDB.*.dll "$site/bin/"
+# The database: created from the shipped schema when it is missing.
+[ -f "$site/App_Data/TortaTra.vdb4" ] || sqlite3 "$site/App_Data/TortaTra.vdb4" < site/App_Data/TortaTra.sql
 
 # One .compiled file per compiled class maps its virtual path to the class (ASP.NET's precompiled-site layout).
 compiled() { # virtual path, assembly, type, result type

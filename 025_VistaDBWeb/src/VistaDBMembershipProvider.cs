@@ -429,6 +429,7 @@ namespace VistaDB.Web
 
                             AspNetMembership.UpdatePasswordQuestion(newPasswordQuestion, 
                                 answer, member);
+                            AspNetMembership.UpdateTableRow(member, membership);
                         }
 
                         AspNetUsers.UpdateActivity(user);
@@ -470,7 +471,7 @@ namespace VistaDB.Web
                                     requiresQuestionAndAnswer, false, 128, 
                                     "passwordAnswer");
 
-                                if (AspNetMembership.PasswordAnswerAttempt(
+                                if (!AspNetMembership.PasswordAnswerAttempt(
                                     encodedAnswer, PasswordAttemptWindow, MaxInvalidPasswordAttempts, 
                                     member, database))
                                 {
@@ -478,10 +479,10 @@ namespace VistaDB.Web
                                     throw new MembershipPasswordException(
                                         "Membership WrongAnswer");
                                 }
-
-                                return AspNetMembership.GetDecodedPassword(member, 
-                                    new AspNetMembership.PasswordDecoder(UnEncodePassword));
                             }
+
+                            return AspNetMembership.GetDecodedPassword(member, 
+                                new AspNetMembership.PasswordDecoder(UnEncodePassword));
                         }
                         else
                         {
@@ -524,7 +525,7 @@ namespace VistaDB.Web
                             Utils.CheckParameter(ref encodedAnswer, 
                                 RequiresQuestionAndAnswer, RequiresQuestionAndAnswer, 
                                 false, 128, "passwordAnswer");
-                            if (AspNetMembership.PasswordAnswerAttempt(encodedAnswer, 
+                            if (!AspNetMembership.PasswordAnswerAttempt(encodedAnswer, 
                                 PasswordAttemptWindow, MaxInvalidPasswordAttempts, 
                                 member, database))
                             {

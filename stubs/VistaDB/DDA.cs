@@ -33,7 +33,7 @@ namespace VistaDB.Diagnostic
 
 namespace VistaDB.DDA
 {
-    public interface IVistaDBDDA
+    public interface IVistaDBDDA : IDisposable
     {
         IVistaDBDatabase OpenDatabase(string fileName, VistaDBDatabaseOpenMode mode, string password);
         IVistaDBDatabase OpenIsolatedDatabase(string fileName, VistaDBDatabaseOpenMode mode, string password);
@@ -163,6 +163,8 @@ namespace VistaDB.DDA
                 Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "IsolatedStorage", fileName)));
 
         public void PackDatabase(string fileName) => PackDatabase(fileName, null, false, null);
+
+        public void Dispose() { }
 
         public void PackDatabase(string fileName, string password, bool backup, Action<int> progress)
         {

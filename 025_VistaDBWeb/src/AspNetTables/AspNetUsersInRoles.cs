@@ -237,8 +237,8 @@ namespace VistaDB.Web.AspNetTables {
         public static void FilterByUserId(long userId, IVistaDBTable table) {
             table.ActiveIndex = FKEY_USERS;
             table.GetScope(out IVistaDBRow top, out IVistaDBRow bottom);
-            top.InitBottom();
-            bottom.InitTop();
+            top.InitTop();
+            bottom.InitBottom();
             top[USER_ID].Value = userId;
             bottom[USER_ID].Value = userId;
             IVistaDBRow key = table.CurrentKey;
