@@ -22,7 +22,6 @@ namespace nsoftware.IPWorksZip
 
     public class ZipEndFileEventArgs : EventArgs
     {
-        public int Index { get; set; }
     }
 
     public class Zip : IDisposable

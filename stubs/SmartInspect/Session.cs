@@ -7,14 +7,13 @@ namespace Gurock.SmartInspect
     public class Session
     {
         private readonly object writing = new object();
+        private readonly string fileName;
 
         /// <param name="fileName">The log file the lines are appended to.</param>
         public Session(string fileName)
         {
-            FileName = fileName;
+            this.fileName = fileName;
         }
-
-        public string FileName { get; }
 
         public void LogMessage(string title, params object[] args)
         {
@@ -45,7 +44,7 @@ namespace Gurock.SmartInspect
         {
             lock (writing)
             {
-                File.AppendAllText(FileName, String.Format("{0:yyyy-MM-dd HH:mm:ss.fff} [{1}] {2}{3}", DateTime.Now, level, text, Environment.NewLine));
+                File.AppendAllText(fileName, String.Format("{0:yyyy-MM-dd HH:mm:ss.fff} [{1}] {2}{3}", DateTime.Now, level, text, Environment.NewLine));
             }
         }
     }
