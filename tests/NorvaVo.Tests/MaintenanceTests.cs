@@ -44,6 +44,7 @@ namespace NorvaVo.Tests
         {
             string path = Path.Combine(data, name);
             File.WriteAllText(path, name);
+            File.SetCreationTime(path, DateTime.Now.AddDays(-days));
             File.SetLastWriteTime(path, DateTime.Now.AddDays(-days));
             return path;
         }
