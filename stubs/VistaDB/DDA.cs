@@ -466,7 +466,7 @@ namespace VistaDB.DDA
                 return a.RowId.CompareTo(b.RowId);
             });
             if (rowId != null)
-                position = Math.Max(0, rows.FindIndex(r => r.RowId == rowId));
+                position = rows.FindIndex(r => r.RowId == rowId) is int i && i >= 0 ? i : Math.Min(position, rows.Count);
         }
 
         static Row ReadRow(SqliteDataReader reader)
@@ -511,10 +511,9 @@ namespace VistaDB.DDA
             }
             set
             {
+                // The row to post or delete next; the cursor stays where it is.
                 buffer = ((Row)value).Copy();
                 inserting = false;
-                int i = Rows.FindIndex(r => r.RowId == buffer.RowId);
-                if (i >= 0) position = i;
             }
         }
 
@@ -607,12 +606,13 @@ namespace VistaDB.DDA
             if (buffer == null)
                 return;
             long rowId = buffer.RowId;
+            long? cursor = EndOfTable ? (long?)null : rows[position].RowId;
             if (inserting)
             {
                 var set = buffer.Values.Where(p => p.Value.Value != null).ToList();
                 db.Execute($"INSERT INTO [{Name}] ({string.Join(", ", set.Select(p => "[" + p.Key + "]"))}) VALUES ("
                     + string.Join(", ", set.Select((p, i) => "@p" + i)) + ")", set.Select(p => p.Value.Value).ToArray());
-                rowId = (long)db.Query("SELECT last_insert_rowid()")[0][0];
+                cursor = rowId = (long)db.Query("SELECT last_insert_rowid()")[0][0];
             }
             else
             {
@@ -622,7 +622,7 @@ namespace VistaDB.DDA
             }
             buffer = null;
             inserting = false;
-            Load(rowId);
+            Load(cursor ?? -1);
         }
 
         public void Delete()
@@ -633,9 +633,8 @@ namespace VistaDB.DDA
             buffer = null;
             inserting = false;
             db.Execute($"DELETE FROM [{Name}] WHERE rowid = @p0", rowId);
-            int at = position;
-            Load(null);
-            position = Math.Min(at, rows.Count);
+            // The cursor stays on its row, or on the row after the deleted one.
+            Load(EndOfTable ? -1 : rows[position].RowId);
         }
 
         public void CreateIndex(string name, string keyExpression, bool primary, bool unique)
