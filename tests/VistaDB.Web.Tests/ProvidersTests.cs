@@ -150,7 +150,7 @@ namespace VistaDB.Web.Tests
         public void RolesAreAddedQueriedAndRemovedPerUser()
         {
             var membership = Membership("requiresQuestionAndAnswer", "false", "passwordFormat", "Clear");
-            var eve = Create(membership, "eve");
+            Create(membership, "eve");
             Create(membership, "fay");
             var roles = new VistaDBRoleProvider();
             roles.Initialize("roles", new NameValueCollection { ["connectionStringName"] = "VDBConnectionString2", ["applicationName"] = "/tests" });
@@ -165,11 +165,24 @@ namespace VistaDB.Web.Tests
             Assert.Equal(new[] { "Members", "Staff" }, Sorted(roles.GetRolesForUser("eve")));
             Assert.Equal(new[] { "Members" }, roles.GetRolesForUser("fay"));
             Assert.Equal(new[] { "eve", "fay" }, Sorted(roles.GetUsersInRole("Members")));
-            Assert.Equal("eve", membership.GetUser(eve.ProviderUserKey, false).UserName);
 
             roles.RemoveUsersFromRoles(new[] { "eve" }, new[] { "Staff" });
             Assert.False(roles.IsUserInRole("eve", "Staff"));
             Assert.Equal(new[] { "Members" }, roles.GetRolesForUser("eve"));
+        }
+
+        [Fact]
+        public void UsersAreFoundByIdAndByName()
+        {
+            var membership = Membership("requiresQuestionAndAnswer", "false", "passwordFormat", "Clear");
+            var eve = Create(membership, "eve");
+            Create(membership, "fay");
+            Create(membership, "eli");
+
+            Assert.Equal("eve", membership.GetUser(eve.ProviderUserKey, false).UserName);
+            var found = membership.FindUsersByName("E%", 1, 1, out int total);
+            Assert.Equal(2, total);
+            Assert.Equal("eli", found.Cast<MembershipUser>().Single().UserName);
         }
 
         static string[] Sorted(string[] values)
