@@ -184,7 +184,7 @@ namespace DevExpress.Web.ASPxEditors {
         public decimal LargeIncrement { get; set; }
         public SpinButtons SpinButtons { get; } = new SpinButtons();
     }
-    public class ASPxTextBox : ASPxEdit {
+    public class ASPxTextBox : ASPxEdit, IPostBackDataHandler {
         public TextBoxClientSideEvents ClientSideEvents { get; } = new TextBoxClientSideEvents();
         public bool Password { get; set; }
         public string Text { get; set; }
@@ -195,6 +195,12 @@ namespace DevExpress.Web.ASPxEditors {
             writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID);
             if (!Password && Text != null) writer.AddAttribute(HtmlTextWriterAttribute.Value, Text);
         }
+        // The posted value is the box's text.
+        public bool LoadPostData(string postDataKey, System.Collections.Specialized.NameValueCollection postCollection) {
+            Text = postCollection[postDataKey];
+            return false;
+        }
+        public void RaisePostDataChangedEvent() { }
     }
     public class ASPxTimeEdit : ASPxButtonEditBase {
     }

@@ -1,4 +1,7 @@
 using System;
+using System.Configuration;
+using System.Web.Security;
+using VistaDB.Provider;
 
 namespace CalleRio
 {
@@ -29,8 +32,47 @@ namespace CalleRio
         protected global::DevExpress.Web.ASPxRoundPanel.ASPxRoundPanel NewUserRoundPanel;
         protected global::System.Web.UI.HtmlControls.HtmlForm form1;
 
+        // Creates the account through the membership provider and the member's row; testLabel stays empty on success,
+        // and the page's script then moves on to NewUserAppCompleted.aspx.
         protected void cbPanel_Callback(object sender, DevExpress.Web.ASPxClasses.CallbackEventArgsBase e)
         {
+            testLabel.Text = "";
+            if (ASPxTextBoxPassword1.Text != ASPxTextBoxPassword2.Text)
+            {
+                testLabel.Text = "The passwords don't match.";
+                return;
+            }
+            MembershipCreateStatus status;
+            Membership.CreateUser(ASPxTextBoxUserName.Text, ASPxTextBoxPassword1.Text, ASPxTextBoxEmailAddress.Text, null, null, true, out status);
+            switch (status)
+            {
+                case MembershipCreateStatus.Success:
+                    break;
+                case MembershipCreateStatus.DuplicateUserName:
+                    testLabel.Text = "That user name is taken; please choose another.";
+                    return;
+                case MembershipCreateStatus.InvalidPassword:
+                    testLabel.Text = string.Format("The password must be at least {0} characters long, {1} of them neither letters nor digits.",
+                        Membership.MinRequiredPasswordLength, Membership.MinRequiredNonAlphanumericCharacters);
+                    return;
+                default:
+                    testLabel.Text = "The account could not be created (" + status + ").";
+                    return;
+            }
+            using (var connection = new VistaDBConnection(ConfigurationManager.ConnectionStrings["VDBConnectionString2"].ConnectionString))
+            using (var command = new VistaDBCommand("INSERT INTO Members (MembNumber, FirstName, LastName, UserName, ContactNumber, EmailAddress) " +
+                "SELECT CAST(COALESCE(MAX(MemberID), 0) + 1 AS NVARCHAR(20)), @FirstName, @LastName, @UserName, @ContactNumber, @EmailAddress FROM Members", connection))
+            {
+                command.Parameters.Add("@FirstName", VistaDBType.NVarChar).Value = ASPxTextBoxFirstName.Text;
+                command.Parameters.Add("@LastName", VistaDBType.NVarChar).Value = ASPxTextBoxLastName.Text;
+                command.Parameters.Add("@UserName", VistaDBType.NVarChar).Value = ASPxTextBoxUserName.Text;
+                command.Parameters.Add("@ContactNumber", VistaDBType.NVarChar).Value = ASPxTextBoxContactNumber.Text;
+                command.Parameters.Add("@EmailAddress", VistaDBType.NVarChar).Value = ASPxTextBoxEmailAddress.Text;
+                connection.Open();
+                command.ExecuteNonQuery();
+                command.CommandText = "SELECT MembNumber FROM Members WHERE UserName = @UserName";
+                Session["NewMembNumber"] = Convert.ToString(command.ExecuteScalar());
+            }
         }
 
         // The compiled page reads its string resource but writes nothing from it; TemplateControl's reader fails on Mono.

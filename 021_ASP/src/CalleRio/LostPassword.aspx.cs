@@ -1,4 +1,8 @@
 using System;
+using System.Configuration;
+using System.Net.Mail;
+using System.Web.Security;
+using VistaDB.Provider;
 
 namespace CalleRio
 {
@@ -14,8 +18,31 @@ namespace CalleRio
         protected global::DevExpress.Web.ASPxRoundPanel.ASPxRoundPanel ASPxRoundPanel1;
         protected global::System.Web.UI.HtmlControls.HtmlForm form1;
 
+        // Mails the member's user name and password; the button then reads "Continue", which the page's script
+        // takes to the sign-in page.
         protected void cbPanel_Callback(object sender, DevExpress.Web.ASPxClasses.CallbackEventArgsBase e)
         {
+            string userName;
+            using (var connection = new VistaDBConnection(ConfigurationManager.ConnectionStrings["VDBConnectionString2"].ConnectionString))
+            using (var command = new VistaDBCommand("SELECT UserName FROM Members WHERE MembNumber = @MembNumber", connection))
+            {
+                command.Parameters.Add("@MembNumber", VistaDBType.NVarChar).Value = tbMembNumber.Text.Trim();
+                connection.Open();
+                userName = command.ExecuteScalar() as string;
+            }
+            MembershipUser user = string.IsNullOrEmpty(userName) ? null : Membership.GetUser(userName);
+            if (user == null)
+            {
+                ASPxLabel1.Text = "There is no member with the number " + tbMembNumber.Text + ". Please check it and try again.";
+                return;
+            }
+            var message = new MailMessage();
+            message.To.Add(user.Email);
+            message.Subject = "Your login details";
+            message.Body = "Username: " + user.UserName + "\r\nPassword: " + user.GetPassword();
+            new SmtpClient().Send(message);
+            ASPxLabel1.Text = "Your username and password have been emailed to you.";
+            btnSubmit.Text = "Continue";
         }
     }
 }

@@ -1,4 +1,6 @@
 using System;
+using System.Web;
+using System.Web.Security;
 
 namespace CalleRio
 {
@@ -15,8 +17,28 @@ namespace CalleRio
         protected global::DevExpress.Web.ASPxPanel.PanelContent PanelContent1;
         protected global::DevExpress.Web.ASPxCallbackPanel.ASPxCallbackPanel ASPxCallbackPanel1;
 
+        // Changes the signed-in member's password; the page's popup tells how it went.
         protected void ASPxCallbackPanel1_Callback(object sender, DevExpress.Web.ASPxClasses.CallbackEventArgsBase e)
         {
+            string message;
+            MembershipUser user = Membership.GetUser();
+            if (ASPxTextBoxNewPassword.Text != ASPxTextBoxNewPasswordAgain.Text)
+                message = "The new passwords don't match.";
+            else
+            {
+                try
+                {
+                    message = user.ChangePassword(ASPxTextBoxCurrentPassword.Text, ASPxTextBoxNewPassword.Text)
+                        ? "Your password has been changed." : "Your current password is not correct.";
+                }
+                catch (ArgumentException ex)
+                {
+                    message = "The new password is not valid: " + ex.Message;
+                }
+            }
+            ASPxPopupControl1.HeaderText = "Update Password";
+            ASPxPopupControl1.ContentCollection[0].Controls.Add(new System.Web.UI.LiteralControl(HttpUtility.HtmlEncode(message)));
+            ASPxPopupControl1.ShowOnPageLoad = true;
         }
     }
 }

@@ -1,0 +1,24 @@
+using System;
+using System.Configuration;
+using VistaDB.Provider;
+
+namespace CalleRio
+{
+    // The sign-in page (UserLogin.aspx): ASP.NET's Login control over the membership provider.
+    public partial class UserLogin : System.Web.UI.Page
+    {
+        protected global::System.Web.UI.WebControls.Login Login1;
+
+        // The session keeps the member's number, which the other pages read.
+        protected void Login1_LoggedIn(object sender, EventArgs e)
+        {
+            using (var connection = new VistaDBConnection(ConfigurationManager.ConnectionStrings["VDBConnectionString2"].ConnectionString))
+            using (var command = new VistaDBCommand("SELECT MembNumber FROM Members WHERE UserName = @UserName", connection))
+            {
+                command.Parameters.Add("@UserName", VistaDBType.NVarChar).Value = Login1.UserName;
+                connection.Open();
+                Session["TortaTra"] = Convert.ToString(command.ExecuteScalar());
+            }
+        }
+    }
+}
