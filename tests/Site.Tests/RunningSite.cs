@@ -35,9 +35,11 @@ namespace Site.Tests
         }
 
         // Requests a page (following redirects) and answers its status, its text and the TortaTra cookie it sets.
-        public (HttpStatusCode Status, string Text, string Cookie) Request(string path, string cookie = null, string form = null)
+        // With a cookie container, the cookies the site sets (sign-in, session) go with the next requests.
+        public (HttpStatusCode Status, string Text, string Cookie) Request(string path, string cookie = null, string form = null, CookieContainer cookies = null)
         {
             var request = (HttpWebRequest)WebRequest.Create(Address + path);
+            request.CookieContainer = cookies;
             if (cookie != null) request.Headers[HttpRequestHeader.Cookie] = cookie;
             if (form != null)
             {
@@ -53,6 +55,9 @@ namespace Site.Tests
             using (var reader = new StreamReader(response.GetResponseStream()))
                 return (response.StatusCode, reader.ReadToEnd(), response.Headers[HttpResponseHeader.SetCookie]);
         }
+
+        // Where the site's mail goes (web.config's pickup directory).
+        public string MailFolder => Path.Combine(run, "mail");
 
         public void Dispose()
         {

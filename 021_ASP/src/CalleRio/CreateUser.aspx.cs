@@ -63,11 +63,11 @@ namespace CalleRio
             using (var command = new VistaDBCommand("INSERT INTO Members (MembNumber, FirstName, LastName, UserName, ContactNumber, EmailAddress) " +
                 "SELECT CAST(COALESCE(MAX(MemberID), 0) + 1 AS NVARCHAR(20)), @FirstName, @LastName, @UserName, @ContactNumber, @EmailAddress FROM Members", connection))
             {
-                command.Parameters.Add("@FirstName", VistaDBType.NVarChar).Value = ASPxTextBoxFirstName.Text;
-                command.Parameters.Add("@LastName", VistaDBType.NVarChar).Value = ASPxTextBoxLastName.Text;
-                command.Parameters.Add("@UserName", VistaDBType.NVarChar).Value = ASPxTextBoxUserName.Text;
-                command.Parameters.Add("@ContactNumber", VistaDBType.NVarChar).Value = ASPxTextBoxContactNumber.Text;
-                command.Parameters.Add("@EmailAddress", VistaDBType.NVarChar).Value = ASPxTextBoxEmailAddress.Text;
+                command.Parameters.AddWithValue("@FirstName", ASPxTextBoxFirstName.Text);
+                command.Parameters.AddWithValue("@LastName", ASPxTextBoxLastName.Text);
+                command.Parameters.AddWithValue("@UserName", ASPxTextBoxUserName.Text);
+                command.Parameters.AddWithValue("@ContactNumber", ASPxTextBoxContactNumber.Text);
+                command.Parameters.AddWithValue("@EmailAddress", ASPxTextBoxEmailAddress.Text);
                 connection.Open();
                 command.ExecuteNonQuery();
                 command.CommandText = "SELECT MembNumber FROM Members WHERE UserName = @UserName";

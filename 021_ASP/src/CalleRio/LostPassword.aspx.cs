@@ -26,7 +26,7 @@ namespace CalleRio
             using (var connection = new VistaDBConnection(ConfigurationManager.ConnectionStrings["VDBConnectionString2"].ConnectionString))
             using (var command = new VistaDBCommand("SELECT UserName FROM Members WHERE MembNumber = @MembNumber", connection))
             {
-                command.Parameters.Add("@MembNumber", VistaDBType.NVarChar).Value = tbMembNumber.Text.Trim();
+                command.Parameters.AddWithValue("@MembNumber", tbMembNumber.Text.Trim());
                 connection.Open();
                 userName = command.ExecuteScalar() as string;
             }

@@ -15,7 +15,7 @@ namespace CalleRio
             using (var connection = new VistaDBConnection(ConfigurationManager.ConnectionStrings["VDBConnectionString2"].ConnectionString))
             using (var command = new VistaDBCommand("SELECT MembNumber FROM Members WHERE UserName = @UserName", connection))
             {
-                command.Parameters.Add("@UserName", VistaDBType.NVarChar).Value = Login1.UserName;
+                command.Parameters.AddWithValue("@UserName", Login1.UserName);
                 connection.Open();
                 Session["TortaTra"] = Convert.ToString(command.ExecuteScalar());
             }
