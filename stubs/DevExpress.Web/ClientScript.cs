@@ -72,7 +72,7 @@ function ASPxClientControl(id, uid) { this.id = id; this.uid = uid; this.values 
 ASPxClientControl.prototype = {
     GetMainElement: function () { return document.getElementById(this.id); },
     RaiseEvent: function (name, e) { if (this.events[name]) ASPx.handler(this.events[name])(this, e); },
-    GetText: function () { var el = this.GetMainElement(); return 'value' in el && el.tagName != 'DIV' ? el.value : el.textContent; },
+    GetText: function () { var el = this.GetMainElement(); return 'value' in el && el.tagName != 'DIV' ? el.value : ASPxClientUtils.Trim(el.textContent); },
     SetText: function (text) { var el = this.GetMainElement(); if ('value' in el && el.tagName != 'DIV') el.value = text; else el.textContent = text; },
     GetValue: function () { return this.GetText(); },
     GetSelectedItem: function () {

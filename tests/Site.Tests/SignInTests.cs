@@ -20,7 +20,7 @@ namespace Site.Tests
         static string Form(params string[] pairs) =>
             string.Join("&", Enumerable.Range(0, pairs.Length / 2).Select(i => Uri.EscapeDataString(pairs[2 * i]) + "=" + Uri.EscapeDataString(pairs[2 * i + 1])));
 
-        static string Element(string text, string id) => Regex.Match(text, "id=\"" + id + "\"[^>]*>([^<]*)<").Groups[1].Value;
+        static string Element(string text, string id) => Regex.Match(text, "id=\"" + id + "\"[^>]*>([^<]*)<").Groups[1].Value.Trim();
 
         static string Hidden(string text, string name) => Regex.Match(text, "name=\"" + name + "\" id=\"" + name + "\" value=\"([^\"]*)\"").Groups[1].Value;
 
@@ -83,8 +83,8 @@ namespace Site.Tests
             string userName = NewUserName();
             NewMember(userName);
 
-            Assert.Contains("passwords don't match", CreateAccount(NewUserName(), Password, "secret#2").Label);
-            Assert.Contains("at least", CreateAccount(NewUserName(), "a#1", "a#1").Label);
+            Assert.Contains("passwords don&#39;t match", CreateAccount(NewUserName(), Password, "secret#2").Label);
+            Assert.Contains("needs at least", CreateAccount(NewUserName(), "a#1", "a#1").Label);
             Assert.Contains("user name is taken", CreateAccount(userName).Label);
         }
 

@@ -52,16 +52,16 @@ namespace CalleRio
                     testLabel.Text = "That user name is taken; please choose another.";
                     return;
                 case MembershipCreateStatus.InvalidPassword:
-                    testLabel.Text = string.Format("The password must be at least {0} characters long, {1} of them neither letters nor digits.",
-                        Membership.MinRequiredPasswordLength, Membership.MinRequiredNonAlphanumericCharacters);
+                    testLabel.Text = "The password needs at least " + Membership.MinRequiredPasswordLength + " characters" + (Membership.MinRequiredNonAlphanumericCharacters > 0
+                        ? ", " + Membership.MinRequiredNonAlphanumericCharacters + " of them neither letters nor digits." : ".");
                     return;
                 default:
                     testLabel.Text = "The account could not be created (" + status + ").";
                     return;
             }
             using (var connection = new VistaDBConnection(ConfigurationManager.ConnectionStrings["VDBConnectionString2"].ConnectionString))
-            using (var command = new VistaDBCommand("INSERT INTO Members (MembNumber, FirstName, LastName, UserName, ContactNumber, EmailAddress) " +
-                "SELECT CAST(COALESCE(MAX(MemberID), 0) + 1 AS NVARCHAR(20)), @FirstName, @LastName, @UserName, @ContactNumber, @EmailAddress FROM Members", connection))
+            using (var command = new VistaDBCommand("INSERT INTO Members (MemberID, MembNumber, FirstName, LastName, UserName, ContactNumber, EmailAddress) " +
+                "SELECT COALESCE(MAX(MemberID), 0) + 1, CAST(COALESCE(MAX(MemberID), 0) + 1 AS NVARCHAR(20)), @FirstName, @LastName, @UserName, @ContactNumber, @EmailAddress FROM Members", connection))
             {
                 command.Parameters.AddWithValue("@FirstName", ASPxTextBoxFirstName.Text);
                 command.Parameters.AddWithValue("@LastName", ASPxTextBoxLastName.Text);

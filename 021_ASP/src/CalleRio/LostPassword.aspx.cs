@@ -40,7 +40,9 @@ namespace CalleRio
             message.To.Add(user.Email);
             message.Subject = "Your login details";
             message.Body = "Username: " + user.UserName + "\r\nPassword: " + user.GetPassword();
-            new SmtpClient().Send(message);
+            // Mono's SmtpClient takes the sender from web.config's mailSettings but not the delivery method.
+            var settings = (System.Net.Configuration.SmtpSection)ConfigurationManager.GetSection("system.net/mailSettings/smtp");
+            new SmtpClient { DeliveryMethod = settings.DeliveryMethod, PickupDirectoryLocation = settings.SpecifiedPickupDirectory.PickupDirectoryLocation }.Send(message);
             ASPxLabel1.Text = "Your username and password have been emailed to you.";
             btnSubmit.Text = "Continue";
         }

@@ -9,9 +9,10 @@ namespace CalleRio
     {
         protected global::System.Web.UI.WebControls.Login Login1;
 
-        // The session keeps the member's number, which the other pages read.
+        // The session keeps the member's number and whether the club runs events (ClubEvents "E"), which the other pages read.
         protected void Login1_LoggedIn(object sender, EventArgs e)
         {
+            Session["ClubEvents"] = ConfigurationManager.AppSettings["ClubEvents"];
             using (var connection = new VistaDBConnection(ConfigurationManager.ConnectionStrings["VDBConnectionString2"].ConnectionString))
             using (var command = new VistaDBCommand("SELECT MembNumber FROM Members WHERE UserName = @UserName", connection))
             {
