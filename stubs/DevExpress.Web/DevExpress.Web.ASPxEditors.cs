@@ -79,6 +79,7 @@ namespace DevExpress.Web.ASPxEditors {
         public int SelectedIndex { get; set; } = -1;
         public event System.EventHandler SelectedIndexChanged;
         public string Text { get; set; }
+        [System.ComponentModel.TypeConverter(typeof(TypeNameConverter))]
         public System.Type ValueType { get; set; }
         // A select element whose options are the items; the posted value picks the selected item.
         protected override HtmlTextWriterTag TagKey => HtmlTextWriterTag.Select;
@@ -144,6 +145,7 @@ namespace DevExpress.Web.ASPxEditors {
         public string ClientInstanceName { get; set; }
         public bool EncodeHtml { get; set; } = true;
         public string Text { get; set; }
+        public DevExpress.Utils.DefaultBoolean Wrap { get; set; }
         protected override HtmlTextWriterTag TagKey => HtmlTextWriterTag.Span;
         protected override string DisplayText => EncodeHtml ? Text : null;
         protected override void RenderContents(HtmlTextWriter writer) {
@@ -173,6 +175,11 @@ namespace DevExpress.Web.ASPxEditors {
     }
     public class ASPxRadioButtonList : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties CheckedImage { get; } = new DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
+        public string ClientInstanceName { get; set; }
+        public ListEditItemCollection Items { get; } = new ListEditItemCollection();
+        public Unit ItemSpacing { get; set; }
+        public int RepeatColumns { get; set; }
+        public RepeatDirection RepeatDirection { get; set; }
         public int SelectedIndex { get; set; }
         public string SpriteCssFilePath { get; set; }
         public TextAlign TextAlign { get; set; }
@@ -261,7 +268,7 @@ namespace DevExpress.Web.ASPxEditors {
     public class EditStyleBase {
         public DevExpress.Web.ASPxClasses.BorderWrapper Border { get; } = new DevExpress.Web.ASPxClasses.BorderWrapper();
     }
-    public enum ErrorDisplayMode { ImageWithText, ImageWithTooltip }
+    public enum ErrorDisplayMode { ImageWithText, ImageWithTooltip, Text }
     public class ErrorFrameStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
         public DevExpress.Web.ASPxClasses.Paddings ErrorTextPaddings { get; } = new DevExpress.Web.ASPxClasses.Paddings();
     }
@@ -272,6 +279,8 @@ namespace DevExpress.Web.ASPxEditors {
     public class ListEditItem {
         public string Text { get; set; }
         public string ValueString { get; set; }
+        public bool Selected { get; set; }
+        public object Value { get { return ValueString; } set { ValueString = value?.ToString(); } }
     }
     public class ListEditItemCollection : DevExpress.Web.ASPxClasses.Collection<DevExpress.Web.ASPxEditors.ListEditItem> {
     }
@@ -292,6 +301,7 @@ namespace DevExpress.Web.ASPxEditors {
         public string Validation { get; set; }
     }
     public class TextBoxProperties {
+        public string DisplayFormatString { get; set; }
         public bool EncodeHtml { get; set; }
     }
     public class ValidationPattern {
@@ -309,5 +319,14 @@ namespace DevExpress.Web.ASPxEditors {
         public bool SetFocusOnError { get; set; }
         public bool ValidateOnLeave { get; set; }
         public string ValidationGroup { get; set; }
+    }
+    // Reads a type from its name in the markup (ValueType="System.String").
+    public class TypeNameConverter : System.ComponentModel.TypeConverter {
+        public override bool CanConvertFrom(System.ComponentModel.ITypeDescriptorContext context, System.Type sourceType) => sourceType == typeof(string);
+        public override object ConvertFrom(System.ComponentModel.ITypeDescriptorContext context, System.Globalization.CultureInfo culture, object value) => System.Type.GetType((string)value, true);
+        public override bool CanConvertTo(System.ComponentModel.ITypeDescriptorContext context, System.Type destinationType) =>
+            destinationType == typeof(System.ComponentModel.Design.Serialization.InstanceDescriptor);
+        public override object ConvertTo(System.ComponentModel.ITypeDescriptorContext context, System.Globalization.CultureInfo culture, object value, System.Type destinationType) =>
+            new System.ComponentModel.Design.Serialization.InstanceDescriptor(typeof(System.Type).GetMethod("GetType", new[] { typeof(string) }), new object[] { ((System.Type)value).AssemblyQualifiedName });
     }
 }

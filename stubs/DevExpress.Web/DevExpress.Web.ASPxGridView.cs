@@ -4,12 +4,16 @@ using System.Web.UI.WebControls;
 namespace DevExpress.Web.ASPxGridView {
     public class ASPxGridView : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public bool AutoGenerateColumns { get; set; }
+        public event System.EventHandler BeforePerformDataSelect;
         public string Caption { get; set; }
         public string ClientInstanceName { get; set; }
+        public GridViewClientSideEvents ClientSideEvents { get; } = new GridViewClientSideEvents();
         public GridViewColumnCollection Columns { get; } = new GridViewColumnCollection();
         public event ASPxGridViewCustomCallbackEventHandler CustomCallback;
         public string DataSourceID { get; set; }
+        public bool EnableRowsCache { get; set; }
         public event ASPxGridViewTableDataCellEventHandler HtmlDataCellPrepared;
+        public event ASPxGridViewTableRowEventHandler HtmlRowCreated;
         public GridViewImages Images { get; } = new GridViewImages();
         public GridViewEditorImages ImagesEditors { get; } = new GridViewEditorImages();
         public DevExpress.Web.ASPxEditors.FilterControlImages ImagesFilterControl { get; } = new DevExpress.Web.ASPxEditors.FilterControlImages();
@@ -18,12 +22,14 @@ namespace DevExpress.Web.ASPxGridView {
         public WebDataSelection Selection { get; } = new WebDataSelection();
         public ASPxGridViewSettings Settings { get; } = new ASPxGridViewSettings();
         public ASPxGridViewBehaviorSettings SettingsBehavior { get; } = new ASPxGridViewBehaviorSettings();
+        public ASPxGridViewDetailSettings SettingsDetail { get; } = new ASPxGridViewDetailSettings();
         public ASPxGridViewLoadingPanelSettings SettingsLoadingPanel { get; } = new ASPxGridViewLoadingPanelSettings();
         public ASPxGridViewPagerSettings SettingsPager { get; } = new ASPxGridViewPagerSettings();
         public ASPxGridViewPopupControlSettings SettingsPopup { get; } = new ASPxGridViewPopupControlSettings();
         public GridViewStyles Styles { get; } = new GridViewStyles();
         public GridViewEditorStyles StylesEditors { get; } = new GridViewEditorStyles();
         public GridViewPagerStyles StylesPager { get; } = new GridViewPagerStyles();
+        public GridViewTemplates Templates { get; } = new GridViewTemplates();
         private readonly System.Collections.Generic.List<object> rows = new System.Collections.Generic.List<object>();
         // The rows are the records the data source named by DataSourceID selects when the grid binds.
         protected override void OnDataBinding(System.EventArgs e) {
@@ -71,7 +77,13 @@ namespace DevExpress.Web.ASPxGridView {
         public bool AllowDragDrop { get; set; }
         public bool AllowFocusedRow { get; set; }
         public bool AllowGroup { get; set; }
+        public bool AllowMultiSelection { get; set; }
         public bool AllowSort { get; set; }
+    }
+    public class ASPxGridViewDetailSettings {
+        public bool AllowOnlyOneMasterRowExpanded { get; set; }
+        public bool IsDetailGrid { get; set; }
+        public bool ShowDetailRow { get; set; }
     }
     public delegate void ASPxGridViewCustomCallbackEventHandler(object sender, ASPxGridViewCustomCallbackEventArgs e);
     public class ASPxGridViewLoadingPanelSettings : DevExpress.Web.ASPxClasses.SettingsLoadingPanel {
@@ -93,6 +105,7 @@ namespace DevExpress.Web.ASPxGridView {
         public bool ShowGroupButtons { get; set; }
     }
     public delegate void ASPxGridViewTableDataCellEventHandler(object sender, ASPxGridViewTableDataCellEventArgs e);
+    public delegate void ASPxGridViewTableRowEventHandler(object sender, ASPxGridViewTableRowEventArgs e);
     public class ASPxGridViewTableRowEventArgs : System.EventArgs {
         public object KeyValue { get; set; }
         public TableRow Row { get; set; }
@@ -118,6 +131,9 @@ namespace DevExpress.Web.ASPxGridView {
         public bool ReadOnly { get; set; }
         public Unit Width { get; set; }
     }
+    public class GridViewClientSideEvents {
+        public string SelectionChanged { get; set; }
+    }
     public class GridViewColumnCollection : DevExpress.Web.ASPxClasses.Collection<DevExpress.Web.ASPxGridView.GridViewColumn> {
     }
     public class GridViewCommandColumn : GridViewColumn {
@@ -136,9 +152,11 @@ namespace DevExpress.Web.ASPxGridView {
     public class GridViewDataRowStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
     }
     public class GridViewDataTextColumn : GridViewColumn {
+        [TemplateContainer(typeof(GridViewDataItemTemplateContainer))]
         public ITemplate DataItemTemplate { get; set; }
         public GridColumnEditFormSettings EditFormSettings { get; } = new GridColumnEditFormSettings();
         public DevExpress.Web.ASPxEditors.TextBoxProperties PropertiesTextEdit { get; } = new DevExpress.Web.ASPxEditors.TextBoxProperties();
+        public string ToolTip { get; set; }
     }
     public class GridViewEditFormPopupSettings {
         public Unit Width { get; set; }
@@ -162,6 +180,8 @@ namespace DevExpress.Web.ASPxGridView {
         public DevExpress.Utils.DefaultBoolean Wrap { get; set; }
     }
     public class GridViewImages : DevExpress.Web.ASPxClasses.ImagesBase {
+        public DevExpress.Web.ASPxClasses.ImageProperties FilterRowButton { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
+        public string ImageFolder { get; set; }
         public DevExpress.Web.ASPxClasses.ImageProperties HeaderActiveFilter { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
         public DevExpress.Web.ASPxClasses.ImageProperties HeaderFilter { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
         public DevExpress.Web.ASPxClasses.ImageProperties HeaderSortDown { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
@@ -185,6 +205,10 @@ namespace DevExpress.Web.ASPxGridView {
         public GridViewHeaderStyle Header { get; } = new GridViewHeaderStyle();
         public DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanel { get; } = new DevExpress.Web.ASPxClasses.LoadingPanelStyle();
     }
+    public class GridViewTemplates {
+        [TemplateContainer(typeof(GridViewDetailRowTemplateContainer))]
+        public ITemplate DetailRow { get; set; }
+    }
     // The grid's selected rows, by key.
     public class WebDataSelection {
         private readonly System.Collections.Generic.HashSet<object> keys = new System.Collections.Generic.HashSet<object>();
@@ -199,5 +223,14 @@ namespace DevExpress.Web.ASPxGridView {
         public GridViewDetailRowTemplateContainer(int visibleIndex, object keyValue) { VisibleIndex = visibleIndex; KeyValue = keyValue; }
         public int VisibleIndex { get; }
         public object KeyValue { get; }
+    }
+    // Holds the controls of one row's cell that a column's DataItemTemplate fills.
+    public class GridViewDataItemTemplateContainer : Control, INamingContainer, IDataItemContainer {
+        public GridViewDataItemTemplateContainer(int visibleIndex, object keyValue, object dataItem) { VisibleIndex = visibleIndex; KeyValue = keyValue; DataItem = dataItem; }
+        public int VisibleIndex { get; }
+        public object KeyValue { get; }
+        public object DataItem { get; }
+        public int DataItemIndex => VisibleIndex;
+        public int DisplayIndex => VisibleIndex;
     }
 }

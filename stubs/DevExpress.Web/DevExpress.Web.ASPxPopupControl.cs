@@ -82,6 +82,7 @@ namespace DevExpress.Web.ASPxPopupControl {
         public HeaderButtonImageProperties CloseButtonImage { get; } = new HeaderButtonImageProperties();
         public string ContentUrl { get; set; }
         public string HeaderText { get; set; }
+        public Unit Height { get; set; }
         public bool Modal { get; set; }
         public string Name { get; set; }
         public string PopupElementID { get; set; }
