@@ -1,12 +1,15 @@
 // Stand-in written from the project's callers (022 Events.aspx.cs, the MCData classes, the
 // XpoDataSource controls of 022/023): sessions, persistent objects and collections of them.
-// Saving and loading need the mapping onto the site's database, which this stand-in does not
-// have yet: until then a load or a commit with pending work throws NotSupportedException.
+// A persistent class maps to the table of its name, each public read-write property (not marked
+// NonPersistent) to the column of its name, and its ID property to the key the database assigns.
+// The SQL goes through the ADO.NET provider that XpoDefault.ConnectionString names, every value a parameter.
 using System;
 using System.Collections;
 using System.Collections.Generic;
 using System.ComponentModel;
+using System.Data.Common;
 using System.Linq;
+using System.Reflection;
 using System.Web.Compilation;
 using System.Web.UI;
 using System.Web.UI.WebControls;
@@ -14,34 +17,144 @@ using DevExpress.Data.Filtering;
 
 namespace DevExpress.Xpo
 {
+    // The database every session works on: the provider's connection string with an XpoProvider entry
+    // that names the provider (its invariant name, as in DbProviderFactories).
+    public static class XpoDefault
+    {
+        public static string ConnectionString { get; set; }
+
+        internal static DbConnection Connect()
+        {
+            if (ConnectionString == null) throw new InvalidOperationException("XpoDefault.ConnectionString is not set.");
+            var settings = new DbConnectionStringBuilder { ConnectionString = ConnectionString };
+            string provider = (string)settings["XpoProvider"];
+            settings.Remove("XpoProvider");
+            DbConnection connection = DbProviderFactories.GetFactory(provider).CreateConnection();
+            connection.ConnectionString = settings.ConnectionString;
+            connection.Open();
+            return connection;
+        }
+    }
+
+    [AttributeUsage(AttributeTargets.Property)]
+    public sealed class NonPersistentAttribute : Attribute { }
+
     public class Session : IDisposable
     {
-        readonly List<object> toSave = new List<object>();
-        readonly List<object> toDelete = new List<object>();
+        readonly List<XPBaseObject> toSave = new List<XPBaseObject>();
+        readonly List<XPBaseObject> toDelete = new List<XPBaseObject>();
 
         public void Save(object theObject)
         {
-            if (!toSave.Contains(theObject)) toSave.Add(theObject);
+            var persistent = (XPBaseObject)theObject;
+            if (!toSave.Contains(persistent)) toSave.Add(persistent);
         }
 
         public void Delete(object theObject)
         {
-            toSave.Remove(theObject);
-            if (!toDelete.Contains(theObject)) toDelete.Add(theObject);
+            var persistent = (XPBaseObject)theObject;
+            toSave.Remove(persistent);
+            if (!toDelete.Contains(persistent)) toDelete.Add(persistent);
         }
 
+        // Writes the saved and deleted objects in one database transaction.
         public virtual void CommitTransaction()
         {
-            if (toSave.Count + toDelete.Count > 0) throw NoDataLayer();
+            if (toSave.Count + toDelete.Count == 0) return;
+            using (DbConnection connection = XpoDefault.Connect())
+            using (DbTransaction transaction = connection.BeginTransaction())
+            {
+                foreach (XPBaseObject o in toDelete.Where(o => o.IsLoaded))
+                    Execute(connection, transaction, "DELETE FROM [" + o.GetType().Name + "] WHERE [ID] = @p0", new List<object> { Key(o).GetValue(o) });
+                foreach (XPBaseObject o in toSave)
+                {
+                    var values = new List<object>();
+                    var columns = Columns(o.GetType()).Where(p => p.Name != "ID").ToList();
+                    foreach (PropertyInfo column in columns) values.Add(column.GetValue(o));
+                    string table = "[" + o.GetType().Name + "]";
+                    if (o.IsLoaded)
+                    {
+                        values.Add(Key(o).GetValue(o));
+                        Execute(connection, transaction, "UPDATE " + table + " SET " +
+                            string.Join(", ", columns.Select((c, i) => "[" + c.Name + "] = @p" + i)) + " WHERE [ID] = @p" + columns.Count, values);
+                    }
+                    else
+                    {
+                        Execute(connection, transaction, "INSERT INTO " + table + " (" + string.Join(", ", columns.Select(c => "[" + c.Name + "]")) +
+                            ") VALUES (" + string.Join(", ", columns.Select((c, i) => "@p" + i)) + ")", values);
+                        o.IsLoaded = true;
+                    }
+                }
+                transaction.Commit();
+            }
+            toSave.Clear();
+            toDelete.Clear();
         }
 
-        internal IList<object> GetObjects(Type type, CriteriaOperator criteria)
+        static PropertyInfo Key(XPBaseObject o) =>
+            o.GetType().GetProperty("ID") ?? throw new InvalidOperationException(o.GetType().Name + " has no ID key.");
+
+        static void Execute(DbConnection connection, DbTransaction transaction, string sql, List<object> values)
         {
-            throw NoDataLayer();
+            using (DbCommand command = Command(connection, sql, values))
+            {
+                command.Transaction = transaction;
+                command.ExecuteNonQuery();
+            }
         }
 
-        static NotSupportedException NoDataLayer() =>
-            new NotSupportedException("No data layer is mapped onto the site's database yet.");
+        static DbCommand Command(DbConnection connection, string sql, List<object> values)
+        {
+            DbCommand command = connection.CreateCommand();
+            command.CommandText = sql;
+            for (int i = 0; i < values.Count; i++)
+            {
+                DbParameter parameter = command.CreateParameter();
+                parameter.ParameterName = "@p" + i;
+                parameter.Value = values[i] ?? DBNull.Value;
+                command.Parameters.Add(parameter);
+            }
+            return command;
+        }
+
+        // The persistent properties: public, readable and writable, declared below XPBaseObject.
+        internal static IEnumerable<PropertyInfo> Columns(Type type) =>
+            type.GetProperties(BindingFlags.Public | BindingFlags.Instance)
+                .Where(p => p.CanRead && p.CanWrite && p.DeclaringType != typeof(XPBaseObject)
+                            && !p.IsDefined(typeof(NonPersistentAttribute), true));
+
+        // The objects of the type that meet the criteria, in the order the sorting names ("Title", "TranDate DESC").
+        internal IList<object> GetObjects(Type type, CriteriaOperator criteria, string sorting = null)
+        {
+            var columns = Columns(type).ToList();
+            var values = new List<object>();
+            string sql = "SELECT " + string.Join(", ", columns.Select(c => "[" + c.Name + "]")) + " FROM [" + type.Name + "]";
+            if (!ReferenceEquals(criteria, null)) sql += " WHERE " + criteria.ToSql(values);
+            if (!string.IsNullOrWhiteSpace(sorting))
+                sql += " ORDER BY " + string.Join(", ", sorting.Split(',').Select(s => s.Trim().Split(' ')).Select(w =>
+                    "[" + w[0] + "]" + (w.Length > 1 && w[1].Equals("DESC", StringComparison.OrdinalIgnoreCase) ? " DESC" : "")));
+            var result = new List<object>();
+            using (DbConnection connection = XpoDefault.Connect())
+            using (DbCommand command = Command(connection, sql, values))
+            using (DbDataReader reader = command.ExecuteReader())
+                while (reader.Read())
+                {
+                    var o = (XPBaseObject)Activator.CreateInstance(type, this);
+                    for (int i = 0; i < columns.Count; i++)
+                        if (!reader.IsDBNull(i)) columns[i].SetValue(o, Read(reader.GetValue(i), columns[i].PropertyType));
+                    o.IsLoaded = true;
+                    result.Add(o);
+                }
+            return result;
+        }
+
+        static object Read(object value, Type type)
+        {
+            type = Nullable.GetUnderlyingType(type) ?? type;
+            if (type.IsInstanceOfType(value)) return value;
+            if (type == typeof(bool) && value is string) return value.Equals("1") || bool.Parse((string)value);
+            return Convert.ChangeType(value, type, System.Globalization.CultureInfo.InvariantCulture);
+        }
 
         public void Dispose() { }
     }
@@ -58,6 +171,9 @@ namespace DevExpress.Xpo
         }
 
         public Session Session { get; }
+
+        // Whether the object stands in the database (loaded from it or written to it).
+        internal bool IsLoaded { get; set; }
 
         public void Save() => Session.Save(this);
 
@@ -90,6 +206,7 @@ namespace DevExpress.Xpo
             set { criteria = value; loaded = null; }
         }
 
+        // Narrows the loaded objects without loading them again.
         public CriteriaOperator Filter { get; set; }
 
         List<T> Items
@@ -110,6 +227,7 @@ namespace DevExpress.Xpo
         IEnumerator IEnumerable.GetEnumerator() => GetEnumerator();
     }
 
+    // Lists the objects of TypeName that meet Criteria, whose ? take the CriteriaParameters' values in turn.
     [ParseChildren(true), PersistChildren(false)]
     public class XpoDataSource : DataSourceControl
     {
@@ -142,7 +260,8 @@ namespace DevExpress.Xpo
             protected override IEnumerable ExecuteSelect(DataSourceSelectArguments arguments)
             {
                 Type type = BuildManager.GetType(owner.TypeName, true);
-                return (owner.Session ?? new Session()).GetObjects(type, null);
+                object[] values = owner.CriteriaParameters.GetValues(owner.Context, owner).Values.Cast<object>().ToArray();
+                return (owner.Session ?? new Session()).GetObjects(type, CriteriaOperator.Parse(owner.Criteria, values), owner.DefaultSorting);
             }
         }
     }

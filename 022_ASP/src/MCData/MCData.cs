@@ -2,7 +2,7 @@ using System;
 using DevExpress.Xpo;
 
 // The club's persistent classes, with the members that Events.aspx.cs and the grids of
-// Events.aspx and AccountDetails.aspx use.
+// Events.aspx and AccountDetails.aspx use; each maps to the table of its name, keyed by ID.
 namespace MCData
 {
     public class ClubEvents : XPObject
@@ -29,7 +29,14 @@ namespace MCData
 
         public int ID { get; set; }
         public int EventID { get; set; }
-        public ClubEvents Events { get; set; }
+        ClubEvents events;
+        // The event the participant attends: the row its EventID names.
+        [NonPersistent]
+        public ClubEvents Events
+        {
+            get { return events; }
+            set { events = value; EventID = value.EventID; }
+        }
         public string MembNumber { get; set; }
         public string Name { get; set; }
         public string FirstName { get; set; }
@@ -42,6 +49,7 @@ namespace MCData
     {
         public Player(Session session) : base(session) { }
 
+        public int ID { get; set; }
         public string MembNumber { get; set; }
         public string FirstName { get; set; }
         public string LastName { get; set; }
@@ -52,6 +60,7 @@ namespace MCData
     {
         public GuestInfo(Session session) : base(session) { }
 
+        public int ID { get; set; }
         public string MembNumber { get; set; }
         public string FirstName { get; set; }
         public string LastName { get; set; }
@@ -63,6 +72,7 @@ namespace MCData
     {
         public Documents(Session session) : base(session) { }
 
+        public int ID { get; set; }
         public string Type { get; set; }
         public string DocName { get; set; }
         public string DocType { get; set; }

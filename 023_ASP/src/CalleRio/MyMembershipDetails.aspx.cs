@@ -509,6 +509,10 @@ namespace CalleRio
             }
         }
 
+        protected void ReportViewer1_Unload(object sender, EventArgs e)
+        {
+        }
+
         protected void ProcessPayPal()
         {
             if (Session["titleName"] != null)

@@ -25,6 +25,7 @@ namespace CalleRio
 
             public int BookingNumber { get; set; }
             public int ID { get; set; }
+            public string MembNumber { get; set; }
             public bool IsPaid { get; set; }
             public DateTime PlayDay { get; set; }
             public DateTime PlayTime { get; set; }
