@@ -24,7 +24,7 @@ export MONO_IOMAP=all
 mkdir -p "$site/App_Data" "$run/mail" "$run/tmp"
 find "$site" -mindepth 1 -maxdepth 1 ! -name App_Data -exec rm -rf {} +
 cp -r site/. "$site/"
-sed -i "s|@MAILDIR@|$run/mail|" "$site/web.config"
+sed -i "s|@MAILDIR@|$run/mail|; s|@PORT@|$port|" "$site/web.config"
 cp -r 0[12][0-9]_ASP/src/App_Data "$site/" 2>/dev/null || true
 cp 022_ASP/src/CalleRio/AccountDetails.aspx 022_ASP/src/CalleRio/Events.aspx 023_ASP/src/CalleRio/MyMembershipDetails.aspx "$site/"
 mkdir -p "$site/bin"

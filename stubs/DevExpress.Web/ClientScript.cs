@@ -33,6 +33,10 @@ var ASPx = {
             c.RaiseEvent('Click', e);
             if (e.processOnServer) ASPx.postBack(el.form, c.uid, '');
         };
+        if (c.events.DateChanged) el.onchange = function () { c.RaiseEvent('DateChanged', {}); };
+        if (c.events.TabClick) el.onclick = function (ev) {
+            if (ev.target.getAttribute('data-tab') != null) c.RaiseEvent('TabClick', { tab: ASPx.tab(ev.target) });
+        };
         if (c.events.ItemClick) el.onclick = function (ev) {
             var a = ev.target, group = a.getAttribute('data-group');
             if (group == null) return;
@@ -48,6 +52,12 @@ var ASPx = {
         var f = form.elements[name];
         if (!f) { f = document.createElement('input'); f.type = 'hidden'; f.name = name; form.appendChild(f); }
         return f;
+    },
+    tab: function (a) { return a && { element: a, name: a.getAttribute('data-tab'), GetText: function () { return a.textContent; } }; },
+    closeWindow: function (id, index) {
+        var c = ASPx.controls[id], w = c.GetWindow(index);
+        c.RaiseEvent('CloseButtonClick', { window: w });
+        c.HideWindow(w);
     },
     run: function (el) {
         var scripts = el.getElementsByTagName('script');
@@ -72,9 +82,19 @@ function ASPxClientControl(id, uid) { this.id = id; this.uid = uid; this.values 
 ASPxClientControl.prototype = {
     GetMainElement: function () { return document.getElementById(this.id); },
     RaiseEvent: function (name, e) { if (this.events[name]) ASPx.handler(this.events[name])(this, e); },
-    GetText: function () { var el = this.GetMainElement(); return 'value' in el && el.tagName != 'DIV' ? el.value : el.textContent; },
+    GetText: function () {
+        var el = this.GetMainElement();
+        if (el.tagName == 'SELECT') return el.selectedIndex < 0 ? '' : el.options[el.selectedIndex].text;
+        return 'value' in el && el.tagName != 'DIV' ? el.value : el.textContent;
+    },
     SetText: function (text) { var el = this.GetMainElement(); if ('value' in el && el.tagName != 'DIV') el.value = text; else el.textContent = text; },
-    GetValue: function () { return this.GetText(); },
+    GetValue: function () { var el = this.GetMainElement(); return el.tagName == 'SELECT' ? el.value : this.GetText(); },
+    SetValue: function (value) { var el = this.GetMainElement(); if (el.tagName == 'SELECT') el.value = value; else this.SetText(value); },
+    GetActiveTab: function () { return ASPx.tab(this.GetMainElement().querySelector('.dxtcActiveTab')); },
+    SetActiveTab: function (tab) {
+        var tabs = this.GetMainElement().querySelectorAll('[data-tab]');
+        for (var i = 0; i < tabs.length; i++) tabs[i].className = tabs[i] == tab.element ? 'dxtcTab dxtcActiveTab' : 'dxtcTab';
+    },
     GetSelectedItem: function () {
         var el = this.GetMainElement(), o = el.options[el.selectedIndex];
         return o ? { index: el.selectedIndex, value: o.value, text: o.text } : null;
@@ -83,9 +103,16 @@ ASPxClientControl.prototype = {
     Hide: function () { this.GetMainElement().style.display = 'none'; },
     GetWindow: function (index) { return { index: index, name: this.windows[index] }; },
     GetWindowByName: function (name) { return this.GetWindow(this.windows.indexOf(name)); },
-    ShowWindow: function (window) { this.Show(); },
-    HideWindow: function (window) { this.Hide(); },
-    IsWindowVisible: function (window) { return this.GetMainElement().style.display != 'none'; },
+    WindowElement: function (window) { return document.getElementById(this.id + '_W' + window.index); },
+    ShowWindow: function (window) { this.WindowElement(window).style.display = ''; this.Show(); },
+    HideWindow: function (window) {
+        this.WindowElement(window).style.display = 'none';
+        for (var i = 0; i < this.windows.length; i++) if (this.IsWindowVisible(this.GetWindow(i))) return;
+        this.Hide();
+    },
+    IsWindowVisible: function (window) {
+        return this.GetMainElement().style.display != 'none' && this.WindowElement(window).style.display != 'none';
+    },
     SetEnabled: function (enabled) {
         var c = this;
         window.clearInterval(c.timer);

@@ -80,6 +80,15 @@ namespace DevExpress.Web.ASPxEditors {
         public event System.EventHandler SelectedIndexChanged;
         public string Text { get; set; }
         public System.Type ValueType { get; set; }
+        // The selected item's value; setting it selects the item that has it.
+        public object Value {
+            get { return SelectedIndex < 0 || SelectedIndex >= Items.Count ? null : Items[SelectedIndex].ValueString ?? Items[SelectedIndex].Text; }
+            set {
+                SelectedIndex = -1;
+                for (int i = 0; i < Items.Count; i++) if ((Items[i].ValueString ?? Items[i].Text) == System.Convert.ToString(value)) SelectedIndex = i;
+                Text = SelectedIndex < 0 ? null : Items[SelectedIndex].Text;
+            }
+        }
         // A select element whose options are the items; the posted value picks the selected item.
         protected override HtmlTextWriterTag TagKey => HtmlTextWriterTag.Select;
         protected override void AddAttributesToRender(HtmlTextWriter writer) {
@@ -113,11 +122,27 @@ namespace DevExpress.Web.ASPxEditors {
             SelectedIndexChanged?.Invoke(this, System.EventArgs.Empty);
         }
     }
-    public class ASPxDateEdit : ASPxButtonEditBase {
+    public class ASPxDateEdit : ASPxButtonEditBase, IPostBackDataHandler {
         public DateEditCalendarProperties CalendarProperties { get; } = new DateEditCalendarProperties();
         public DateEditClientSideEvents ClientSideEvents { get; } = new DateEditClientSideEvents();
+        public System.DateTime Date { get; set; }
         public EditFormat EditFormat { get; set; }
         public string EditFormatString { get; set; }
+        // A date input holding the date; the posted value sets it.
+        protected override HtmlTextWriterTag TagKey => HtmlTextWriterTag.Input;
+        protected override void AddAttributesToRender(HtmlTextWriter writer) {
+            base.AddAttributesToRender(writer);
+            writer.AddAttribute(HtmlTextWriterAttribute.Type, "date");
+            writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID);
+            if (Date != System.DateTime.MinValue) writer.AddAttribute(HtmlTextWriterAttribute.Value, Date.ToString("yyyy-MM-dd"));
+        }
+        public bool LoadPostData(string postDataKey, System.Collections.Specialized.NameValueCollection postCollection) {
+            System.DateTime date;
+            if (!System.DateTime.TryParse(postCollection[postDataKey], System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, out date)) return false;
+            Date = date;
+            return true;
+        }
+        public void RaisePostDataChangedEvent() { }
     }
     public class ASPxDropDownEdit : ASPxButtonEditBase {
     }
@@ -184,7 +209,7 @@ namespace DevExpress.Web.ASPxEditors {
         public decimal LargeIncrement { get; set; }
         public SpinButtons SpinButtons { get; } = new SpinButtons();
     }
-    public class ASPxTextBox : ASPxEdit {
+    public class ASPxTextBox : ASPxEdit, IPostBackDataHandler {
         public TextBoxClientSideEvents ClientSideEvents { get; } = new TextBoxClientSideEvents();
         public bool Password { get; set; }
         public string Text { get; set; }
@@ -195,6 +220,12 @@ namespace DevExpress.Web.ASPxEditors {
             writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID);
             if (!Password && Text != null) writer.AddAttribute(HtmlTextWriterAttribute.Value, Text);
         }
+        public bool LoadPostData(string postDataKey, System.Collections.Specialized.NameValueCollection postCollection) {
+            if (postCollection[postDataKey] == null) return false;
+            Text = postCollection[postDataKey];
+            return true;
+        }
+        public void RaisePostDataChangedEvent() { }
     }
     public class ASPxTimeEdit : ASPxButtonEditBase {
     }

@@ -2,7 +2,7 @@
 using System.Web.UI;
 using System.Web.UI.WebControls;
 namespace DevExpress.Web.ASPxGridView {
-    public class ASPxGridView : DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxGridView : DevExpress.Web.ASPxClasses.ASPxWebControl, IPostBackEventHandler {
         public bool AutoGenerateColumns { get; set; }
         public string Caption { get; set; }
         public string ClientInstanceName { get; set; }
@@ -34,6 +34,40 @@ namespace DevExpress.Web.ASPxGridView {
                 source.GetView(string.Empty).Select(DataSourceSelectArguments.Empty, data => {
                     if (data != null) foreach (object row in data) rows.Add(row);
                 });
+        }
+        // A grid with a data source binds itself before it renders unless the page bound it.
+        private bool bound;
+        public override void DataBind() { base.DataBind(); bound = true; }
+        protected override void OnPreRender(System.EventArgs e) {
+            base.OnPreRender(e);
+            if (!bound && !string.IsNullOrEmpty(DataSourceID)) DataBind();
+        }
+        // A client PerformCallback posts the form back with the grid as the event target and its argument.
+        public void RaisePostBackEvent(string eventArgument) {
+            CustomCallback?.Invoke(this, new ASPxGridViewCustomCallbackEventArgs(eventArgument));
+        }
+        // A table: a header of the visible columns' captions, then one row per record; the page may mark each cell.
+        protected override void RenderContents(HtmlTextWriter writer) {
+            var columns = new System.Collections.Generic.List<GridViewColumn>();
+            foreach (GridViewColumn column in Columns) if (column.Visible && !string.IsNullOrEmpty(column.FieldName)) columns.Add(column);
+            columns.Sort((a, b) => a.VisibleIndex.CompareTo(b.VisibleIndex));
+            var table = new Table { CssClass = "dxgvTable" };
+            var header = new TableRow();
+            foreach (var column in columns) header.Cells.Add(new TableHeaderCell { Text = System.Web.HttpUtility.HtmlEncode(column.Caption ?? column.FieldName) });
+            table.Rows.Add(header);
+            for (int i = 0; i < rows.Count; i++) {
+                var row = new TableRow { CssClass = "dxgvDataRow" };
+                foreach (var column in columns) {
+                    object value = DataBinder.Eval(rows[i], column.FieldName);
+                    string format = (column as GridViewDataDateColumn)?.PropertiesDateEdit.DisplayFormatString;
+                    var cell = new TableCell { Text = System.Web.HttpUtility.HtmlEncode(string.Format(format == null ? "{0}" : "{0:" + format + "}", value)) };
+                    HtmlDataCellPrepared?.Invoke(this, new ASPxGridViewTableDataCellEventArgs(column, cell, value, string.IsNullOrEmpty(KeyFieldName) ? null : DataBinder.Eval(rows[i], KeyFieldName), i, rows[i]));
+                    row.Cells.Add(cell);
+                }
+                table.Rows.Add(row);
+            }
+            table.RenderControl(writer);
+            base.RenderContents(writer);
         }
         private IDataSource FindDataSource() {
             if (string.IsNullOrEmpty(DataSourceID)) return null;
@@ -107,7 +141,7 @@ namespace DevExpress.Web.ASPxGridView {
         public DevExpress.Utils.DefaultBoolean Wrap { get; set; }
     }
     public class GridViewColumn {
-        public bool Visible { get; set; }
+        public bool Visible { get; set; } = true;
         public int VisibleIndex { get; set; }
         public string FieldName { get; set; }
         public bool ShowInCustomizationForm { get; set; }
@@ -191,8 +225,21 @@ namespace DevExpress.Web.ASPxGridView {
         public void UnselectAll() { keys.Clear(); }
     }
     public class ASPxGridViewCustomCallbackEventArgs : System.EventArgs {
+        public ASPxGridViewCustomCallbackEventArgs(string parameters) { Parameters = parameters; }
+        public string Parameters { get; }
     }
+    // One data cell as it is about to render: its column, its table cell, its value and its row.
     public class ASPxGridViewTableDataCellEventArgs : System.EventArgs {
+        private readonly object row;
+        public ASPxGridViewTableDataCellEventArgs(GridViewColumn column, TableCell cell, object value, object keyValue, int visibleIndex, object row) {
+            DataColumn = column; Cell = cell; CellValue = value; KeyValue = keyValue; VisibleIndex = visibleIndex; this.row = row;
+        }
+        public GridViewColumn DataColumn { get; }
+        public TableCell Cell { get; }
+        public object CellValue { get; }
+        public object KeyValue { get; }
+        public int VisibleIndex { get; }
+        public object GetValue(string fieldName) { return DataBinder.Eval(row, fieldName); }
     }
     // Holds the controls of one master row's detail row.
     public class GridViewDetailRowTemplateContainer : Control, INamingContainer {

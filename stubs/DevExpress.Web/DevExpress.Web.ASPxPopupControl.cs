@@ -34,9 +34,11 @@ namespace DevExpress.Web.ASPxPopupControl {
         public string SpriteCssFilePath { get; set; }
         public int Top { get; set; }
         public PopupWindowCollection Windows { get; } = new PopupWindowCollection();
-        // Hidden until the page shows it (client Show) unless it shows on page load.
+        // Hidden until the page shows it (client Show) unless it or one of its windows shows on page load.
         protected override void AddAttributesToRender(HtmlTextWriter writer) {
-            if (!ShowOnPageLoad) writer.AddStyleAttribute(HtmlTextWriterStyle.Display, "none");
+            bool shown = ShowOnPageLoad;
+            foreach (PopupWindow window in Windows) shown |= window.ShowOnPageLoad;
+            if (!shown) writer.AddStyleAttribute(HtmlTextWriterStyle.Display, "none");
             base.AddAttributesToRender(writer);
         }
     }
@@ -51,9 +53,15 @@ namespace DevExpress.Web.ASPxPopupControl {
         // The popup's content is its child controls.
         public DevExpress.Web.ASPxClasses.ContentControlCollection ContentCollection => (DevExpress.Web.ASPxClasses.ContentControlCollection)Controls;
         protected override ControlCollection CreateControlCollection() { return new DevExpress.Web.ASPxClasses.ContentControlCollection(this); }
-        // The footer template's controls follow the content.
+        // The windows' contents, then the footer template's controls, follow the content.
         protected override void OnInit(System.EventArgs e) {
             base.OnInit(e);
+            var popup = this as ASPxPopupControl;
+            if (popup != null)
+                for (int i = 0; i < popup.Windows.Count; i++) {
+                    popup.Windows[i].Content.Index = i;
+                    Controls.Add(popup.Windows[i].Content);
+                }
             if (ShowFooter && FooterTemplate != null) {
                 var footer = new Control();
                 FooterTemplate.InstantiateIn(footer);
@@ -87,8 +95,31 @@ namespace DevExpress.Web.ASPxPopupControl {
         public string PopupElementID { get; set; }
         public bool ShowOnPageLoad { get; set; }
         public bool ShowPageScrollbarWhenModal { get; set; }
-        // A window's content is held by a content control of its own.
-        public DevExpress.Web.ASPxClasses.ContentControlCollection ContentCollection { get; } = new DevExpress.Web.ASPxClasses.ContentControlCollection(new PopupControlContentControl());
+        // A window's content is held by a control of its own, which the popup control adds to its children.
+        internal readonly PopupWindowContent Content;
+        public PopupWindow() { Content = new PopupWindowContent(this); }
+        public DevExpress.Web.ASPxClasses.ContentControlCollection ContentCollection => (DevExpress.Web.ASPxClasses.ContentControlCollection)Content.Controls;
+    }
+    // One window of a popup control: a div (id <popup>_W<index>) with its header, a close link and its content;
+    // hidden unless the window shows on page load.
+    internal class PopupWindowContent : Control {
+        private readonly PopupWindow window;
+        internal int Index;
+        public PopupWindowContent(PopupWindow window) { this.window = window; }
+        protected override ControlCollection CreateControlCollection() { return new DevExpress.Web.ASPxClasses.ContentControlCollection(this); }
+        protected override void Render(HtmlTextWriter writer) {
+            writer.AddAttribute(HtmlTextWriterAttribute.Id, Parent.ClientID + "_W" + Index);
+            writer.AddAttribute(HtmlTextWriterAttribute.Class, "dxpcWindow");
+            if (!window.ShowOnPageLoad) writer.AddStyleAttribute(HtmlTextWriterStyle.Display, "none");
+            writer.RenderBeginTag(HtmlTextWriterTag.Div);
+            writer.AddAttribute(HtmlTextWriterAttribute.Class, "dxpcHeader");
+            writer.RenderBeginTag(HtmlTextWriterTag.Div);
+            writer.WriteEncodedText(window.HeaderText ?? string.Empty);
+            writer.Write(" <a href=\"javascript:;\" class=\"dxpcCloseButton\" onclick=\"ASPx.closeWindow('{0}', {1})\">&times;</a>", Parent.ClientID, Index);
+            writer.RenderEndTag();
+            RenderChildren(writer);
+            writer.RenderEndTag();
+        }
     }
     public class PopupWindowCollection : DevExpress.Web.ASPxClasses.Collection<DevExpress.Web.ASPxPopupControl.PopupWindow> {
         public PopupWindow FindByName(string name) {

@@ -24,6 +24,26 @@ namespace DevExpress.Web.ASPxTabControl {
         public TabAlign TabAlign { get; set; }
         public TabPosition TabPosition { get; set; }
         public TabStyle TabStyle { get; } = new TabStyle();
+        public int ActiveTabIndex { get; set; }
+        public TabCollection Tabs { get; } = new TabCollection();
+        // One link per tab; the active one carries the class dxtcActiveTab.
+        protected override void RenderContents(System.Web.UI.HtmlTextWriter writer) {
+            for (int i = 0; i < Tabs.Count; i++) {
+                writer.AddAttribute(System.Web.UI.HtmlTextWriterAttribute.Href, "javascript:;");
+                writer.AddAttribute("data-tab", Tabs[i].Name);
+                writer.AddAttribute(System.Web.UI.HtmlTextWriterAttribute.Class, i == ActiveTabIndex ? "dxtcTab dxtcActiveTab" : "dxtcTab");
+                writer.RenderBeginTag(System.Web.UI.HtmlTextWriterTag.A);
+                writer.WriteEncodedText(Tabs[i].Text);
+                writer.RenderEndTag();
+            }
+            base.RenderContents(writer);
+        }
+    }
+    public class Tab {
+        public string Name { get; set; }
+        public string Text { get; set; }
+    }
+    public class TabCollection : DevExpress.Web.ASPxClasses.Collection<Tab> {
     }
     public class ASPxTabControlBase : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public string SpriteCssFilePath { get; set; }

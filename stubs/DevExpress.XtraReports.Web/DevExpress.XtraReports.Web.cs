@@ -70,5 +70,14 @@ namespace DevExpress.XtraReports.Web {
         public string LoadingPanelText { get; set; }
         public string ReportName { get; set; }
         public string SpriteCssFilePath { get; set; }
+        public DevExpress.XtraReports.UI.XtraReport Report { get; set; }
+        // The report's fields, one row each: caption and value.
+        protected override void RenderContents(System.Web.UI.HtmlTextWriter writer) {
+            if (Report == null) return;
+            writer.Write("<table class=\"dxrvReport\">");
+            foreach (DevExpress.XtraReports.Parameters.Parameter field in Report.Parameters)
+                writer.Write("<tr><th>{0}</th><td>{1}</td></tr>", System.Web.HttpUtility.HtmlEncode(field.Description ?? field.Name), System.Web.HttpUtility.HtmlEncode(System.Convert.ToString(field.Value)));
+            writer.Write("</table>");
+        }
     }
 }

@@ -1,4 +1,6 @@
 using System;
+using System.IO;
+using System.Xml;
 
 namespace CalleRio
 {
@@ -8,6 +10,16 @@ namespace CalleRio
         protected global::DevExpress.Web.ASPxEditors.ASPxButton ASPxButtonCloseWindow;
         protected global::DevExpress.Web.ASPxRoundPanel.ASPxRoundPanel ASPxRoundPanel1;
         protected global::System.Web.UI.HtmlControls.HtmlForm form1;
+
+        // PayPal sends the member back here: the order in the session, paid or not.
+        protected void Page_Load(object sender, EventArgs e)
+        {
+            basket order = Session["currentOrder"] == null ? null
+                : basket.XmlRestoreFrom<basket>(new XmlTextReader(new StringReader(Session["currentOrder"].ToString())));
+            ASPxLabel1.Text = order != null && order.IsPaid()
+                ? "Thank you, your payment has been received."
+                : "Your payment has not been completed.";
+        }
 
         protected void ASPxButtonCloseWindow_Click(object sender, EventArgs e)
         {

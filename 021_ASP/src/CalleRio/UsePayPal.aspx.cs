@@ -1,4 +1,7 @@
 using System;
+using System.IO;
+using System.Web;
+using System.Xml;
 
 namespace CalleRio
 {
@@ -8,8 +11,24 @@ namespace CalleRio
         protected global::DevExpress.Web.ASPxEditors.ASPxButton btnCloseWindow;
         protected global::System.Web.UI.HtmlControls.HtmlForm form1;
 
+        // Sends the member to PayPal's checkout page for the order in the session (basket.ProcessPayPal made it).
+        protected void Page_Load(object sender, EventArgs e)
+        {
+            if (Session["currentOrder"] == null) return;
+            basket order = basket.XmlRestoreFrom<basket>(new XmlTextReader(new StringReader(Session["currentOrder"].ToString())));
+            if (order.CheckoutUrl != null) Response.Redirect(order.CheckoutUrl);
+        }
+
         protected void btnCloseWindow_Click(object sender, EventArgs e)
         {
+            ClientScript.RegisterStartupScript(GetType(), "close", "CloseWindow();", true);
+        }
+
+        // The page's script calls it when the window closes.
+        [System.Web.Services.WebMethod(EnableSession = true)]
+        public static void AbandonSession()
+        {
+            HttpContext.Current.Session.Abandon();
         }
 
         // The compiled page reads its string resource but writes nothing from it; TemplateControl's reader fails on Mono.
