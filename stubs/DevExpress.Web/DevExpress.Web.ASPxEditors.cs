@@ -51,8 +51,9 @@ namespace DevExpress.Web.ASPxEditors {
         public DevExpress.Web.ASPxEditors.Captcha.CaptchaTextBoxProperties TextBox { get; } = new DevExpress.Web.ASPxEditors.Captcha.CaptchaTextBoxProperties();
         public DevExpress.Web.ASPxEditors.Captcha.CaptchaTextBoxStyle TextBoxStyle { get; } = new DevExpress.Web.ASPxEditors.Captcha.CaptchaTextBoxStyle();
     }
-    public class ASPxCheckBox : ASPxEdit {
+    public class ASPxCheckBox : ASPxEdit, IPostBackDataHandler {
         public bool AllowGrayed { get; set; }
+        public bool Checked { get; set; }
         public EditorDecorationStyle CheckBoxFocusedStyle { get; } = new EditorDecorationStyle();
         public EditorDecorationStyle CheckBoxStyle { get; } = new EditorDecorationStyle();
         public event System.EventHandler CheckedChanged;
@@ -61,7 +62,33 @@ namespace DevExpress.Web.ASPxEditors {
         public TextAlign TextAlign { get; set; }
         public Unit TextSpacing { get; set; }
         public DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties UncheckedImage { get; } = new DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
-        protected override string DisplayText => Text;
+        // A check box input and its text; with AutoPostBack a click posts the form, and a change raises CheckedChanged.
+        protected override void RenderContents(HtmlTextWriter writer) {
+            writer.AddAttribute(HtmlTextWriterAttribute.Type, "checkbox");
+            writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID);
+            writer.AddAttribute(HtmlTextWriterAttribute.Id, ClientID + "_I");
+            if (Checked) writer.AddAttribute(HtmlTextWriterAttribute.Checked, "checked");
+            if (AutoPostBack) writer.AddAttribute(HtmlTextWriterAttribute.Onclick, "this.form.submit()");
+            writer.RenderBeginTag(HtmlTextWriterTag.Input);
+            writer.RenderEndTag();
+            writer.AddAttribute(HtmlTextWriterAttribute.For, ClientID + "_I");
+            writer.RenderBeginTag(HtmlTextWriterTag.Label);
+            writer.WriteEncodedText(Text ?? string.Empty);
+            writer.RenderEndTag();
+        }
+        protected override void OnInit(System.EventArgs e) {
+            base.OnInit(e);
+            Page.RegisterRequiresPostBack(this);
+        }
+        public bool LoadPostData(string postDataKey, System.Collections.Specialized.NameValueCollection postCollection) {
+            bool posted = postCollection[postDataKey] != null;
+            if (posted == Checked) return false;
+            Checked = posted;
+            return true;
+        }
+        public void RaisePostDataChangedEvent() {
+            CheckedChanged?.Invoke(this, System.EventArgs.Empty);
+        }
     }
     public class ASPxCheckBoxList : ASPxEdit {
         public EditorDecorationStyle CheckBoxFocusedStyle { get; } = new EditorDecorationStyle();

@@ -35,11 +35,35 @@ namespace DevExpress.Web.ASPxGridView {
         protected override void OnDataBinding(System.EventArgs e) {
             base.OnDataBinding(e);
             rows.Clear();
+            BeforePerformDataSelect?.Invoke(this, System.EventArgs.Empty);
             var source = FindDataSource();
             if (source != null)
                 source.GetView(string.Empty).Select(DataSourceSelectArguments.Empty, data => {
                     if (data != null) foreach (object row in data) rows.Add(row);
                 });
+            CreateTemplates();
+        }
+        // Each row's template cells and detail row hold the controls their templates make, bound to the row.
+        private readonly System.Collections.Generic.Dictionary<string, Control> templates = new System.Collections.Generic.Dictionary<string, Control>();
+        private void CreateTemplates() {
+            Controls.Clear();
+            templates.Clear();
+            for (int i = 0; i < rows.Count; i++) {
+                object key = string.IsNullOrEmpty(KeyFieldName) ? null : DataBinder.Eval(rows[i], KeyFieldName);
+                for (int c = 0; c < Columns.Count; c++) {
+                    var template = (Columns[c] as GridViewDataTextColumn)?.DataItemTemplate;
+                    if (template != null) AddTemplate(i + "_" + c, template, new GridViewDataItemTemplateContainer(i, key, rows[i]));
+                }
+                if (SettingsDetail.ShowDetailRow && Templates.DetailRow != null)
+                    AddTemplate("D" + i, Templates.DetailRow, new GridViewDetailRowTemplateContainer(i, key));
+            }
+        }
+        private void AddTemplate(string id, ITemplate template, Control container) {
+            container.ID = "R" + id;
+            template.InstantiateIn(container);
+            Controls.Add(container);
+            container.DataBind();
+            templates[id] = container;
         }
         // A grid with a data source binds itself before it renders unless the page bound it.
         private bool bound;
@@ -55,7 +79,8 @@ namespace DevExpress.Web.ASPxGridView {
         // A table: a header of the visible columns' captions, then one row per record; the page may mark each cell.
         protected override void RenderContents(HtmlTextWriter writer) {
             var columns = new System.Collections.Generic.List<GridViewColumn>();
-            foreach (GridViewColumn column in Columns) if (column.Visible && !string.IsNullOrEmpty(column.FieldName)) columns.Add(column);
+            foreach (GridViewColumn column in Columns)
+                if (column.Visible && (!string.IsNullOrEmpty(column.FieldName) || (column as GridViewDataTextColumn)?.DataItemTemplate != null)) columns.Add(column);
             columns.Sort((a, b) => a.VisibleIndex.CompareTo(b.VisibleIndex));
             var table = new Table { CssClass = "dxgvTable" };
             var header = new TableRow();
@@ -63,7 +88,16 @@ namespace DevExpress.Web.ASPxGridView {
             table.Rows.Add(header);
             for (int i = 0; i < rows.Count; i++) {
                 var row = new TableRow { CssClass = "dxgvDataRow" };
+                object key = string.IsNullOrEmpty(KeyFieldName) ? null : DataBinder.Eval(rows[i], KeyFieldName);
+                HtmlRowCreated?.Invoke(this, new ASPxGridViewTableRowEventArgs { RowType = GridViewRowType.Data, KeyValue = key, Row = row });
                 foreach (var column in columns) {
+                    Control template;
+                    if (templates.TryGetValue(i + "_" + ((System.Collections.IList)Columns).IndexOf(column), out template)) {
+                        var templateCell = new TableCell();
+                        templateCell.Controls.Add(new TemplateView(template));
+                        row.Cells.Add(templateCell);
+                        continue;
+                    }
                     object value = DataBinder.Eval(rows[i], column.FieldName);
                     string format = (column as GridViewDataDateColumn)?.PropertiesDateEdit.DisplayFormatString;
                     var cell = new TableCell { Text = System.Web.HttpUtility.HtmlEncode(string.Format(format == null ? "{0}" : "{0:" + format + "}", value)) };
@@ -71,9 +105,21 @@ namespace DevExpress.Web.ASPxGridView {
                     row.Cells.Add(cell);
                 }
                 table.Rows.Add(row);
+                Control detail;
+                if (templates.TryGetValue("D" + i, out detail)) {
+                    var detailRow = new TableRow { CssClass = "dxgvDetailRow" };
+                    detailRow.Cells.Add(new TableCell { ColumnSpan = columns.Count });
+                    detailRow.Cells[0].Controls.Add(new TemplateView(detail));
+                    table.Rows.Add(detailRow);
+                }
             }
             table.RenderControl(writer);
-            base.RenderContents(writer);
+        }
+        // Renders a template's container (a child of the grid) where the table puts it.
+        private class TemplateView : Control {
+            private readonly Control container;
+            public TemplateView(Control container) { this.container = container; }
+            protected override void Render(HtmlTextWriter writer) { container.RenderControl(writer); }
         }
         private IDataSource FindDataSource() {
             if (string.IsNullOrEmpty(DataSourceID)) return null;

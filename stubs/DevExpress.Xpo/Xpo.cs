@@ -1,7 +1,8 @@
 // Stand-in written from the project's callers (022 Events.aspx.cs, the MCData classes, the
 // XpoDataSource controls of 022/023): sessions, persistent objects and collections of them.
 // A persistent class maps to the table of its name, each public read-write property (not marked
-// NonPersistent) to the column of its name, and its ID property to the key the database assigns.
+// NonPersistent) to the column of its name, and its key (the property marked Key, else ID) to the key the
+// database assigns.
 // The SQL goes through the ADO.NET provider that XpoDefault.ConnectionString names, every value a parameter.
 using System;
 using System.Collections;
@@ -39,6 +40,9 @@ namespace DevExpress.Xpo
     [AttributeUsage(AttributeTargets.Property)]
     public sealed class NonPersistentAttribute : Attribute { }
 
+    [AttributeUsage(AttributeTargets.Property)]
+    public sealed class KeyAttribute : Attribute { }
+
     public class Session : IDisposable
     {
         readonly List<XPBaseObject> toSave = new List<XPBaseObject>();
@@ -65,18 +69,18 @@ namespace DevExpress.Xpo
             using (DbTransaction transaction = connection.BeginTransaction())
             {
                 foreach (XPBaseObject o in toDelete.Where(o => o.IsLoaded))
-                    Execute(connection, transaction, "DELETE FROM [" + o.GetType().Name + "] WHERE [ID] = @p0", new List<object> { Key(o).GetValue(o) });
+                    Execute(connection, transaction, "DELETE FROM [" + o.GetType().Name + "] WHERE [" + Key(o).Name + "] = @p0", new List<object> { Key(o).GetValue(o) });
                 foreach (XPBaseObject o in toSave)
                 {
                     var values = new List<object>();
-                    var columns = Columns(o.GetType()).Where(p => p.Name != "ID").ToList();
+                    var columns = Columns(o.GetType()).Where(p => p != Key(o)).ToList();
                     foreach (PropertyInfo column in columns) values.Add(column.GetValue(o));
                     string table = "[" + o.GetType().Name + "]";
                     if (o.IsLoaded)
                     {
                         values.Add(Key(o).GetValue(o));
                         Execute(connection, transaction, "UPDATE " + table + " SET " +
-                            string.Join(", ", columns.Select((c, i) => "[" + c.Name + "] = @p" + i)) + " WHERE [ID] = @p" + columns.Count, values);
+                            string.Join(", ", columns.Select((c, i) => "[" + c.Name + "] = @p" + i)) + " WHERE [" + Key(o).Name + "] = @p" + columns.Count, values);
                     }
                     else
                     {
@@ -92,7 +96,8 @@ namespace DevExpress.Xpo
         }
 
         static PropertyInfo Key(XPBaseObject o) =>
-            o.GetType().GetProperty("ID") ?? throw new InvalidOperationException(o.GetType().Name + " has no ID key.");
+            Columns(o.GetType()).FirstOrDefault(p => p.IsDefined(typeof(KeyAttribute), true)) ?? o.GetType().GetProperty("ID")
+            ?? throw new InvalidOperationException(o.GetType().Name + " has no key.");
 
         static void Execute(DbConnection connection, DbTransaction transaction, string sql, List<object> values)
         {

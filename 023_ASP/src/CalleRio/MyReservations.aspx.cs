@@ -1,4 +1,14 @@
 using System;
+using System.Data;
+using System.Globalization;
+using System.IO;
+using System.Linq;
+using System.Web.UI;
+using System.Web.UI.WebControls;
+using System.Xml;
+using DevExpress.Data.Filtering;
+using DevExpress.Web.ASPxEditors;
+using DevExpress.Web.ASPxGridView;
 using DevExpress.Xpo;
 
 namespace CalleRio
@@ -23,9 +33,10 @@ namespace CalleRio
         {
             public UserBookings(Session session) : base(session) { }
 
+            [Key]
             public int BookingNumber { get; set; }
+            // The member's number.
             public int ID { get; set; }
-            public string MembNumber { get; set; }
             public bool IsPaid { get; set; }
             public DateTime PlayDay { get; set; }
             public DateTime PlayTime { get; set; }
@@ -41,20 +52,79 @@ namespace CalleRio
             public string eCode { get; set; }
         }
 
-        protected void btnCancelBooking_Init(object sender, EventArgs e)
+        // The member's reservations: upcoming ones, and expired ones too when the check box asks for them.
+        protected void Page_Load(object sender, EventArgs e)
         {
-        }
-
-        protected void btnPayNow_Init(object sender, EventArgs e)
-        {
+            ShowReservations();
         }
 
         protected void checkBoxShowAll_CheckedChanged(object sender, EventArgs e)
         {
+            ShowReservations();
+        }
+
+        void ShowReservations()
+        {
+            XpoDataSourceMyReservations.CriteriaParameters.Clear();
+            XpoDataSourceMyReservations.CriteriaParameters.Add(new SessionParameter("ID", TypeCode.Int32, "TortaTra"));
+            XpoDataSourceMyReservations.Criteria = "[ID] = ?";
+            if (!checkBoxShowAll.Checked)
+            {
+                XpoDataSourceMyReservations.Criteria += " And [PlayDateTime] >= ?";
+                XpoDataSourceMyReservations.CriteriaParameters.Add(new Parameter("Now", TypeCode.DateTime, DateTime.Now.ToString(CultureInfo.CurrentCulture)));
+            }
+        }
+
+        // Each row's Cancel button asks to confirm the cancellation of its booking (the client's CancelBooking).
+        protected void btnCancelBooking_Init(object sender, EventArgs e)
+        {
+            var button = (ASPxButton)sender;
+            var row = (GridViewDataItemTemplateContainer)button.NamingContainer;
+            button.ClientSideEvents.Click = "function(s, e) { CancelBooking('" + row.KeyValue + "'); }";
+        }
+
+        // An unpaid booking's Pay Now button asks for its PayPal order.
+        protected void btnPayNow_Init(object sender, EventArgs e)
+        {
+            var button = (ASPxButton)sender;
+            var row = (GridViewDataItemTemplateContainer)button.NamingContainer;
+            button.Visible = !(bool)DataBinder.Eval(row.DataItem, "IsPaid");
+            button.ClientSideEvents.Click = "function(s, e) { callbackPanel.PerformCallback('btnPayNowClick|" + row.KeyValue + "'); }";
         }
 
         protected void ASPxCallbackPanel1_Callback(object sender, DevExpress.Web.ASPxClasses.CallbackEventArgsBase e)
         {
+            string[] parameters = e.Parameter.Split('|');
+            var booking = new XPCollection<UserBookings>(new UnitOfWork { },
+                new BinaryOperator("BookingNumber", Convert.ToInt32(parameters[1])) & new BinaryOperator("ID", Convert.ToInt32(Session["TortaTra"])));
+            if (booking.Count == 0)
+                return;
+
+            if (parameters[0] == "btnCancelReservationClick")
+            {
+                booking[0].Delete();
+                booking.Session.CommitTransaction();
+                Popup.Windows.FindByName("Confirmation").ShowOnPageLoad = true;
+            }
+
+            if (parameters[0] == "btnPayNowClick")
+            {
+                // the court's rate by the hour, as the booking page charges it
+                DataRow court = new tortaTraDataSet1TableAdapters.CourtsTableAdapter().GetData().Rows.Cast<DataRow>()
+                    .First(c => Convert.ToInt32(c["ID"]) == booking[0].CourtID);
+                var order = new basket();
+                order.AddItem(booking[0].BookingNumber.ToString(), booking[0].CourtName + ", " + booking[0].PlayDateTime.ToString("f", CultureInfo.InvariantCulture) +
+                    ", " + booking[0].BookingLength + " minutes", 1, Convert.ToDecimal(court["Rate"]) * booking[0].BookingLength / 60);
+                string root = Request.Url.GetLeftPart(UriPartial.Authority) + Request.ApplicationPath.TrimEnd('/');
+                order.ProcessPayPal(root + "/PayPalReturn.aspx", root + "/PayPalReturn.aspx", root + "/MyReservations.aspx", true);
+                var text = new StringWriter();
+                order.XmlPersistTo(new XmlTextWriter(text));
+                Session["currentOrder"] = text.ToString();
+                Session["BookingNumber"] = booking[0].BookingNumber;
+                aspxlblConfirmed.EncodeHtml = false;
+                aspxlblConfirmed.Text = "Your order is ready: <a href=\"UsePayPal.aspx\" target=\"PayByPayPal\">pay it with PayPal</a>.";
+                Popup.Windows.FindByName("Confirmation").ShowOnPageLoad = true;
+            }
         }
     }
 }
