@@ -1,4 +1,17 @@
 using System;
+using System.Collections.Generic;
+using System.Collections.Specialized;
+using System.Configuration;
+using System.Data;
+using System.Drawing;
+using System.Globalization;
+using System.IO;
+using System.Linq;
+using System.Net;
+using System.Text;
+using System.Web;
+using System.Xml;
+using DevExpress.Web.ASPxEditors;
 
 namespace CalleRio
 {
@@ -89,35 +102,307 @@ namespace CalleRio
         protected global::DevExpress.Web.ASPxEditors.ASPxDateEdit ASPxDateEditViewDate;
         protected global::DevExpress.Web.ASPxTabControl.ASPxTabControl groupsTabControl;
 
-        protected void Page_Load(object sender, EventArgs e)
+        // The day is shown in periods of this many minutes (the grid holds up to 96 of them: a whole day).
+        const int PeriodMinutes = 15;
+        static readonly int[] Lengths = { 30, 60, 90, 120 };
+
+        string Facility => HiddenField1.Value;
+        DateTime Day => ASPxDateEditViewDate.Date.Date;
+        string Member => Session["TortaTra"] as string;
+        static TimeSpan Opening => TimeSpan.Parse(ConfigurationManager.AppSettings["OpeningTime"], CultureInfo.InvariantCulture);
+        static TimeSpan Closing => TimeSpan.Parse(ConfigurationManager.AppSettings["ClosingTime"], CultureInfo.InvariantCulture);
+        static bool ReservationsEnabled => ConfigurationManager.AppSettings["ReservationsEnabled"] == "true";
+
+        // The request panel's lists are filled before the posted choices are read: the facility and the day come from
+        // the form (HiddenField1, the date edit), the menu's ?facility= or the first facility, and today.
+        protected void Page_Init(object sender, EventArgs e)
         {
-            // the master page's facilities menu links here as Default.aspx?facility=<name>
-            if (!IsPostBack && Request.QueryString["facility"] != null)
-                ShowFacility(Request.QueryString["facility"]);
+            HiddenField1.Value = Request.Form[HiddenField1.UniqueID] ?? Request.QueryString["facility"] ?? Facilities[0];
+            ASPxDateEditViewDate.Date = DateTime.Today;
+            foreach (string facility in Facilities)
+                groupsTabControl.Tabs.Add(new DevExpress.Web.ASPxTabControl.Tab { Name = facility, Text = facility });
+            for (TimeSpan time = Opening; time < Closing; time += TimeSpan.FromMinutes(PeriodMinutes))
+                ASPxComboBoxStartTime.Items.Add(new ListEditItem { Text = TimeText(time), ValueString = time.ToString(@"hh\:mm") });
+            foreach (int minutes in Lengths)
+                ASPxComboBoxHowLong.Items.Add(new ListEditItem { Text = minutes + " minutes", ValueString = minutes.ToString() });
+            ASPxComboBoxHowLong.SelectedIndex = 0;
+            FillCourts();
         }
 
+        protected void Page_Load(object sender, EventArgs e)
+        {
+            aspxlblBookingsOffline.Visible = !ReservationsEnabled;
+            ASPxPanelBookingRequest.Visible = ReservationsEnabled;
+            if (!IsPostBack) ShowFacility(Facility);
+        }
+
+        // After the callbacks: the grid shows the chosen facility and day.
+        protected void Page_PreRender(object sender, EventArgs e)
+        {
+            ShowAvailability();
+        }
+
+        // The report is dropped once the page has rendered it.
         protected void ReportViewer1_Unload(object sender, EventArgs e)
         {
+            if (ReportViewer1.Report != null) ReportViewer1.Report.Dispose();
+            ReportViewer1.Report = null;
         }
 
         protected void ASPxCallbackPanel1_Callback(object sender, DevExpress.Web.ASPxClasses.CallbackEventArgsBase e)
         {
             string[] parameters = e.Parameter.Split('|');
-            if (parameters[0] == "facilityChanged")
-                ShowFacility(parameters[parameters.Length - 1]);
+            switch (parameters[0])
+            {
+                case "facilityChanged":
+                    ShowFacility(parameters[1]);
+                    ASPxLabelFacilities.Text = parameters[parameters.Length - 1];
+                    break;
+                case "makeBooking":
+                    MakeBooking(parameters[1], parameters[2]);
+                    break;
+                case "payPalSelected":
+                    ASPxTimer1.Enabled = true;
+                    break;
+                case "checkIfPayPalCompleted":
+                    if (Order != null && Order.IsPaid()) Paid("PayPal " + Order.Token);
+                    else ASPxTimer1.Enabled = true;
+                    break;
+                case "getCreditCardPayment":
+                    NameValueCollection answer = Order == null ? new NameValueCollection()
+                        : CardGateway("Charge", "AMOUNT", Order.Items.Sum(i => i.Amount * i.Quantity).ToString("0.00", CultureInfo.InvariantCulture));
+                    if (answer["RESULT"] == "Approved") Paid("Card " + answer["TRANSACTIONID"]);
+                    else
+                    {
+                        ASPxLabelToRequest.Text = "Your card was declined. Please select another payment method.";
+                        ASPxLabelToRequest.ForeColor = Color.Red;
+                        ShowWindow("SelectPaymentMethod");
+                    }
+                    break;
+                case "updateCreditCardDetails":
+                    SaveCardDetails();
+                    ShowWindow("windowGetCreditCardDetails");
+                    break;
+                case "showReceipt":
+                    ShowReceipt();
+                    break;
+            }
         }
 
-        private void ShowFacility(string facility)
-        {
-            ASPxLabelFacilities.Text = facility;
-        }
-
-        protected void ASPxGridView1_HtmlDataCellPrepared(object sender, DevExpress.Web.ASPxGridView.ASPxGridViewTableDataCellEventArgs e)
-        {
-        }
-
+        // The grid's own callbacks show the availability again (as every request does before it renders).
         protected void ASPxGridView1_CustomCallback(object sender, DevExpress.Web.ASPxGridView.ASPxGridViewCustomCallbackEventArgs e)
         {
+        }
+
+        // A free court cell is green and, clicked, puts its court and start time in the request panel; a booked one is red.
+        protected void ASPxGridView1_HtmlDataCellPrepared(object sender, DevExpress.Web.ASPxGridView.ASPxGridViewTableDataCellEventArgs e)
+        {
+            if (!e.DataColumn.FieldName.StartsWith("Court")) return;
+            int court = int.Parse(e.DataColumn.FieldName.Substring(5)) - 1;
+            if (e.CellValue == null || e.CellValue == DBNull.Value || (string)e.CellValue == "")
+            {
+                e.Cell.BackColor = Color.LightGreen;
+                e.Cell.Text = "Available";
+                e.Cell.Attributes["onclick"] = string.Format("cbCourtRequested.SetValue('{0}'); cbStartTime.SetValue('{1}');",
+                    courts[court]["ID"], Convert.ToDateTime(e.GetValue("STime")).ToString("HH:mm"));
+            }
+            else
+                e.Cell.BackColor = Color.LightCoral;
+        }
+
+        static string[] Facilities => ConfigurationManager.AppSettings["Facilities"].Split(',');
+
+        static string TimeText(TimeSpan time)
+        {
+            return DateTime.Today.Add(time).ToString("hh:mm tt", CultureInfo.InvariantCulture);
+        }
+
+        // The facility's courts, in their order, as the court list and the grid's columns show them.
+        DataRow[] courts;
+
+        void FillCourts()
+        {
+            courts = new tortaTraDataSet1TableAdapters.CourtsTableAdapter().GetData().Select(
+                "GroupName = '" + Facility.Replace("'", "''") + "' AND Active = true", "CourtNumber");
+            object chosen = ASPxComboBoxCourt.Value;
+            ASPxComboBoxCourt.Items.Clear();
+            foreach (DataRow court in courts)
+                ASPxComboBoxCourt.Items.Add(new ListEditItem { Text = (string)court["CourtName"], ValueString = court["ID"].ToString() });
+            ASPxComboBoxCourt.Value = chosen;
+        }
+
+        void ShowFacility(string facility)
+        {
+            HiddenField1.Value = facility;
+            ASPxLabelFacilities.Text = facility;
+            groupsTabControl.ActiveTabIndex = Array.IndexOf(Facilities, facility);
+            FillCourts();
+        }
+
+        // WebBookingsOnline holds the shown day: one row per period, in each court's column "Booked" where a booking
+        // takes the court.
+        void ShowAvailability()
+        {
+            ASPxLabelViewDate.Text = Day.ToString("D");
+            ASPxLblHireDate.Text = Day.ToString("D");
+            var bookings = Bookings(Day);
+            using (var connection = SiteDatabase.Open())
+            {
+                SiteDatabase.Command(connection, "DELETE FROM [WebBookingsOnline]").ExecuteNonQuery();
+                int period = 0;
+                for (TimeSpan time = Opening; time < Closing; time += TimeSpan.FromMinutes(PeriodMinutes))
+                {
+                    var values = new List<object> { "@ID", ++period, "@BookingPeriod", period, "@STime", Day.Add(time) };
+                    for (int i = 0; i < 8; i++)
+                        values.AddRange(new object[] { "@Court" + (i + 1), i < courts.Length && bookings.Any(b =>
+                            Convert.ToInt32(b["CourtID"]) == Convert.ToInt32(courts[i]["ID"]) && Overlaps(b, Day.Add(time), PeriodMinutes)) ? "Booked" : "" });
+                    SiteDatabase.Command(connection, "INSERT INTO [WebBookingsOnline] ([ID], [BookingPeriod], [STime], [Court1], [Court2], [Court3], " +
+                        "[Court4], [Court5], [Court6], [Court7], [Court8]) VALUES (@ID, @BookingPeriod, @STime, @Court1, @Court2, @Court3, @Court4, " +
+                        "@Court5, @Court6, @Court7, @Court8)", values.ToArray()).ExecuteNonQuery();
+                }
+            }
+            for (int i = 0; i < 8; i++)
+            {
+                var column = ASPxGridView1.Columns.Cast<DevExpress.Web.ASPxGridView.GridViewColumn>().First(c => c.FieldName == "Court" + (i + 1));
+                column.Visible = i < courts.Length;
+                if (i < courts.Length) column.Caption = (string)courts[i]["CourtName"];
+            }
+            ASPxGridView1.DataBind();
+        }
+
+        static List<DataRow> Bookings(DateTime day)
+        {
+            var table = new DataTable();
+            using (var connection = SiteDatabase.Open())
+                table.Load(SiteDatabase.Command(connection, "SELECT * FROM [UserBookings]").ExecuteReader());
+            return table.Rows.Cast<DataRow>().Where(b => Convert.ToDateTime(b["PlayDateTime"]).Date == day).ToList();
+        }
+
+        static bool Overlaps(DataRow booking, DateTime start, int minutes)
+        {
+            DateTime bookingStart = Convert.ToDateTime(booking["PlayDateTime"]);
+            return bookingStart < start.AddMinutes(minutes) && start < bookingStart.AddMinutes(Convert.ToInt32(booking["BookingLength"]));
+        }
+
+        // The confirmed request: refused when reservations are off, nobody is signed in, a player's membership number is
+        // missing, it runs past closing or it overlaps a booking of the court; else written, and the payment is asked for.
+        void MakeBooking(string courtId, string length)
+        {
+            DataRow court = courts.FirstOrDefault(c => c["ID"].ToString() == courtId);
+            int minutes;
+            string message = null;
+            var players = new[] {
+                new[] { ASPxTB4PlayersFName2.Text, ASPxTB4PlayersLName2.Text, ASPxTB4PlayersNumber2.Text },
+                new[] { ASPxTB4PlayersFName3.Text, ASPxTB4PlayersLName3.Text, ASPxTB4PlayersNumber3.Text },
+                new[] { ASPxTB4PlayersFName4.Text, ASPxTB4PlayersLName4.Text, ASPxTB4PlayersNumber4.Text } };
+            if (!ReservationsEnabled) message = aspxlblBookingsOffline.Text;
+            else if (Member == null) message = "Please log in to request a booking.";
+            else if (court == null || ASPxComboBoxStartTime.Value == null || !int.TryParse(length, out minutes))
+                message = ASPxLabelToRequest.Text;
+            else if (players.Any(p => (!string.IsNullOrWhiteSpace(p[0]) || !string.IsNullOrWhiteSpace(p[1])) && string.IsNullOrWhiteSpace(p[2])))
+                message = ASPxLabel4Players.Text;
+            else
+            {
+                DateTime start = Day.Add(TimeSpan.Parse((string)ASPxComboBoxStartTime.Value, CultureInfo.InvariantCulture));
+                if (start.AddMinutes(minutes) > Day.Add(Closing))
+                    message = "The booking would run past closing time (" + TimeText(Closing) + ").";
+                else if (Bookings(Day).Any(b => Convert.ToInt32(b["CourtID"]) == Convert.ToInt32(court["ID"]) && Overlaps(b, start, minutes)))
+                    message = court["CourtName"] + " is already booked at that time. Please choose another time or court.";
+                else
+                    WriteBooking(court, start, minutes, players);
+            }
+            if (message != null)
+            {
+                ASPxLabelToRequest.Text = message;
+                ASPxLabelToRequest.ForeColor = Color.Red;
+            }
+        }
+
+        void WriteBooking(DataRow court, DateTime start, int minutes, string[][] players)
+        {
+            int number;
+            using (var connection = SiteDatabase.Open())
+            {
+                SiteDatabase.Command(connection, "INSERT INTO [UserBookings] ([ID], [IsPaid], [PlayDay], [PlayTime], [PlayDateTime], [DateMade], " +
+                    "[BookingLength], [CourtID], [CourtName], [Player2Name], [Player3Name], [Player4Name], [Confirmed]) VALUES (@ID, @IsPaid, " +
+                    "@PlayDay, @PlayTime, @PlayDateTime, @DateMade, @BookingLength, @CourtID, @CourtName, @Player2Name, @Player3Name, @Player4Name, @Confirmed)",
+                    "@ID", int.Parse(Member), "@IsPaid", false, "@PlayDay", start.Date, "@PlayTime", start, "@PlayDateTime", start,
+                    "@DateMade", DateTime.Now, "@BookingLength", minutes, "@CourtID", court["ID"], "@CourtName", court["CourtName"],
+                    "@Player2Name", PlayerName(players[0]), "@Player3Name", PlayerName(players[1]), "@Player4Name", PlayerName(players[2]),
+                    "@Confirmed", false).ExecuteNonQuery();
+                number = Convert.ToInt32(SiteDatabase.Command(connection, "SELECT MAX([BookingNumber]) FROM [UserBookings]").ExecuteScalar());
+            }
+            Session["BookingNumber"] = number;
+            // The order that PayPal or the card gateway is asked to pay.
+            var order = new basket();
+            order.AddItem(number.ToString(), court["CourtName"] + ", " + start.ToString("f", CultureInfo.InvariantCulture) + ", " + minutes + " minutes",
+                1, Convert.ToDecimal(court["Rate"]) * minutes / 60);
+            string root = Request.Url.GetLeftPart(UriPartial.Authority) + Request.ApplicationPath.TrimEnd('/');
+            order.ProcessPayPal(root + "/PayPalReturn.aspx", root + "/PayPalReturn.aspx", root + "/Default.aspx", true);
+            Order = order;
+            ASPxLabelToRequest.Text = "Your booking has been made. Please pay for it to confirm it.";
+            ShowWindow("SelectPaymentMethod");
+        }
+
+        static string PlayerName(string[] player)
+        {
+            string name = (player[0] + " " + player[1]).Trim();
+            return name == "" ? null : name + " (" + player[2].Trim() + ")";
+        }
+
+        // The booking's order, kept in the session as XML (as UsePayPal.aspx and PayPalReturn.aspx read it).
+        basket Order
+        {
+            get
+            {
+                return Session["currentOrder"] == null ? null
+                    : basket.XmlRestoreFrom<basket>(new XmlTextReader(new StringReader(Session["currentOrder"].ToString())));
+            }
+            set
+            {
+                var text = new StringWriter();
+                value.XmlPersistTo(new XmlTextWriter(text));
+                Session["currentOrder"] = text.ToString();
+            }
+        }
+
+        void ShowWindow(string name)
+        {
+            ASPxPopupControlPaymentSelector.Windows.FindByName(name).ShowOnPageLoad = true;
+        }
+
+        void Paid(string payment)
+        {
+            using (var connection = SiteDatabase.Open())
+                SiteDatabase.Command(connection, "UPDATE [UserBookings] SET [IsPaid] = @IsPaid, [Confirmed] = @Confirmed, [eCode] = @eCode WHERE [BookingNumber] = @BookingNumber",
+                    "@IsPaid", true, "@Confirmed", true, "@eCode", payment, "@BookingNumber", Session["BookingNumber"]).ExecuteNonQuery();
+            ShowWindow("BookingSuccessWindow");
+        }
+
+        // The card gateway (appSettings CardGatewayUrl) is asked about the card in the form.
+        NameValueCollection CardGateway(string method, params string[] pairs)
+        {
+            var values = new NameValueCollection { { "METHOD", method }, { "CARDNUMBER", tbCardNumber.Text }, { "NAME", tbCardName.Text },
+                { "EXPMONTH", (string)cbCardMonth.Value }, { "EXPYEAR", (string)cbCardYear.Value }, { "CVV", tbCardCVV.Text } };
+            for (int i = 0; i < pairs.Length; i += 2) values[pairs[i]] = pairs[i + 1];
+            using (var client = new WebClient())
+                return HttpUtility.ParseQueryString(Encoding.UTF8.GetString(client.UploadValues(ConfigurationManager.AppSettings["CardGatewayUrl"], values)));
+        }
+
+        void SaveCardDetails()
+        {
+        }
+
+        // The receipt of the last booking: its fields and its payment.
+        void ShowReceipt()
+        {
+            var table = new DataTable();
+            using (var connection = SiteDatabase.Open())
+                table.Load(SiteDatabase.Command(connection, "SELECT * FROM [UserBookings] WHERE [BookingNumber] = @BookingNumber",
+                    "@BookingNumber", Session["BookingNumber"]).ExecuteReader());
+            if (table.Rows.Count == 0) return;
+            ReportViewer1.Report = new OnlineReceipt(table.Rows[0], Order);
+            ShowWindow("Receipt");
         }
     }
 }
