@@ -222,8 +222,9 @@ namespace CalleRio
 
         void FillCourts()
         {
-            courts = new tortaTraDataSet1TableAdapters.CourtsTableAdapter().GetData().Select(
-                "GroupName = '" + Facility.Replace("'", "''") + "' AND Active = true", "CourtNumber");
+            courts = new tortaTraDataSet1TableAdapters.CourtsTableAdapter().GetData().Rows.Cast<DataRow>()
+                .Where(c => Convert.ToInt32(c["GroupID"]) == Array.IndexOf(Facilities, Facility) + 1 && Convert.ToBoolean(c["Active"]))
+                .OrderBy(c => Convert.ToInt32(c["CourtNumber"])).ToArray();
             object chosen = ASPxComboBoxCourt.Value;
             ASPxComboBoxCourt.Items.Clear();
             foreach (DataRow court in courts)
