@@ -10,6 +10,12 @@ namespace ASP
             global::DevExpress.Xpo.XpoDefault.ConnectionString = "XpoProvider=" + database.ProviderName + ";" + database.ConnectionString;
         }
 
+        // Whether the club runs events (appSettings ClubEvents "E"), which Events.aspx asks before it shows them.
+        protected void Session_Start(object sender, System.EventArgs e)
+        {
+            Session["ClubEvents"] = System.Configuration.ConfigurationManager.AppSettings["ClubEvents"];
+        }
+
         // Every page takes the visitor's theme before it initializes.
         protected void Application_PreRequestHandlerExecute(object sender, System.EventArgs e)
         {

@@ -99,8 +99,8 @@ namespace DevExpress.Web.ASPxGridView {
                         continue;
                     }
                     object value = DataBinder.Eval(rows[i], column.FieldName);
-                    string format = (column as GridViewDataDateColumn)?.PropertiesDateEdit.DisplayFormatString;
-                    var cell = new TableCell { Text = System.Web.HttpUtility.HtmlEncode(string.Format(format == null ? "{0}" : "{0:" + format + "}", value)) };
+                    string format = (column as GridViewDataDateColumn)?.PropertiesDateEdit.DisplayFormatString ?? (column as GridViewDataTextColumn)?.PropertiesTextEdit.DisplayFormatString;
+                    var cell = new TableCell { Text = System.Web.HttpUtility.HtmlEncode(string.Format(format == null ? "{0}" : format.Contains("{0") ? format : "{0:" + format + "}", value)) };
                     HtmlDataCellPrepared?.Invoke(this, new ASPxGridViewTableDataCellEventArgs(column, cell, value, string.IsNullOrEmpty(KeyFieldName) ? null : DataBinder.Eval(rows[i], KeyFieldName), i, rows[i]));
                     row.Cells.Add(cell);
                 }

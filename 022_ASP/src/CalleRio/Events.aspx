@@ -75,6 +75,11 @@
         <LoadingPanelStyle BackColor="Yellow" Font-Bold="True" VerticalAlign="Middle" HorizontalAlign="Center">
             <Border BorderStyle="Ridge" />
         </LoadingPanelStyle>
+        <ClientSideEvents EndCallback="function(s, e) {
+                          if (s.cpakeUnSubscribeEvent) showSubscribePopup('UnSubscribeWindow');
+                          if (s.cpakeSubscribeEvent || s.cpakeConfirmSubscribe) showSubscribePopup('confirmSubscribeWindow');
+                          delete s.cpakeUnSubscribeEvent; delete s.cpakeSubscribeEvent; delete s.cpakeConfirmSubscribe;
+}" />
         <PanelCollection>
             <dx:PanelContent ID="PanelContentMain" runat="server" CssClass="dxeBase">
                 <dx:ASPxLabel ID="ASPxLblEventsHeader" runat="server" EncodeHtml="False"

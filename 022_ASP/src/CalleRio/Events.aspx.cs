@@ -190,13 +190,10 @@ namespace CalleRio
 
                 string sMsg;
                 string pass = "SMTP_PASSWORD_PLACEHOLDER";
-                SmtpClient smtpClient = new SmtpClient("smtp.gmail.com", 587);
+                SmtpClient smtpClient = new SmtpClient();
                 smtpClient.UseDefaultCredentials = false;
                 smtpClient.Credentials = new System.Net.NetworkCredential("events.mailer@club.example", pass);
 
-
-                smtpClient.DeliveryMethod = SmtpDeliveryMethod.Network;
-                smtpClient.EnableSsl = true;
 
                 sMsg = attend.Name + " has just subscribed to " + dc[0].Title;
 

@@ -18,6 +18,15 @@ namespace CalleRio
             Add("Payment", "Payment", booking["eCode"]);
         }
 
+        // A payment to the member's account (AccountDetails).
+        public OnlineReceipt(MCData.acctTransactions payment)
+        {
+            Add("TranDate", "Date", payment.TranDate.ToString("f"));
+            Add("ACNumber", "Account", payment.ACNumber);
+            Add("Amount", "Amount Paid", (-payment.Amount).ToString("c"));
+            Add("Description", "Payment", payment.Description);
+        }
+
         void Add(string name, string caption, object value)
         {
             Parameters.Add(new Parameter { Name = name, Description = caption, Value = value });

@@ -509,8 +509,11 @@ namespace CalleRio
             }
         }
 
+        // The report is dropped once the page has rendered it.
         protected void ReportViewer1_Unload(object sender, EventArgs e)
         {
+            if (ReportViewer1.Report != null) ReportViewer1.Report.Dispose();
+            ReportViewer1.Report = null;
         }
 
         protected void ProcessPayPal()
