@@ -194,6 +194,11 @@ namespace CalleRio
                 smtpClient.UseDefaultCredentials = false;
                 smtpClient.Credentials = new System.Net.NetworkCredential("events.mailer@club.example", pass);
 
+                // the delivery web.config's mailSettings name (Mono's SmtpClient doesn't read it itself)
+                var mailSettings = (System.Net.Configuration.SmtpSection)System.Configuration.ConfigurationManager.GetSection("system.net/mailSettings/smtp");
+                smtpClient.DeliveryMethod = mailSettings.DeliveryMethod;
+                smtpClient.PickupDirectoryLocation = mailSettings.SpecifiedPickupDirectory.PickupDirectoryLocation;
+                smtpClient.EnableSsl = true;
 
                 sMsg = attend.Name + " has just subscribed to " + dc[0].Title;
 
@@ -215,7 +220,7 @@ namespace CalleRio
         {
             if (!IsPostBack)
             {
-                if (Session["ClubEvents"] != "E")
+                if ((string)Session["ClubEvents"] != "E")
                 {
                     Response.Redirect("Welcome.aspx");
                 }

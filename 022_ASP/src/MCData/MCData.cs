@@ -38,7 +38,18 @@ namespace MCData
             set { events = value; EventID = value.EventID; }
         }
         public string MembNumber { get; set; }
-        public string Name { get; set; }
+        // The full name a subscription gives (Events.aspx.cs), kept as the first and last names the attendees grid shows.
+        [NonPersistent]
+        public string Name
+        {
+            get { return (FirstName + " " + LastName).Trim(); }
+            set
+            {
+                int space = value.IndexOf(' ');
+                FirstName = space < 0 ? value : value.Substring(0, space);
+                LastName = space < 0 ? null : value.Substring(space + 1);
+            }
+        }
         public string FirstName { get; set; }
         public string LastName { get; set; }
         public string ContactNumber { get; set; }
