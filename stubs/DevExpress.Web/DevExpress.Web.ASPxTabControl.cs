@@ -35,6 +35,7 @@ namespace DevExpress.Web.ASPxTabControl {
                 writer.RenderBeginTag(System.Web.UI.HtmlTextWriterTag.A);
                 writer.WriteEncodedText(Tabs[i].Text);
                 writer.RenderEndTag();
+                writer.Write(" ");
             }
             base.RenderContents(writer);
         }

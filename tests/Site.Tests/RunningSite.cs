@@ -13,6 +13,8 @@ namespace Site.Tests
         readonly string root = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../.."));
         readonly string run;
         public readonly string Address;
+        // The site's database folder (App_Data).
+        public string DataDirectory => Path.Combine(run, "site", "App_Data");
 
         public RunningSite()
         {
@@ -35,9 +37,11 @@ namespace Site.Tests
         }
 
         // Requests a page (following redirects) and answers its status, its text and the TortaTra cookie it sets.
-        public (HttpStatusCode Status, string Text, string Cookie) Request(string path, string cookie = null, string form = null)
+        // With a cookie container, the cookies the site sets (sign-in, session) go with the next requests.
+        public (HttpStatusCode Status, string Text, string Cookie) Request(string path, string cookie = null, string form = null, CookieContainer cookies = null)
         {
             var request = (HttpWebRequest)WebRequest.Create(Address + path);
+            request.CookieContainer = cookies;
             if (cookie != null) request.Headers[HttpRequestHeader.Cookie] = cookie;
             if (form != null)
             {

@@ -204,7 +204,7 @@ namespace CalleRio
                 e.Cell.BackColor = Color.LightGreen;
                 e.Cell.Text = "Available";
                 e.Cell.Attributes["onclick"] = string.Format("cbCourtRequested.SetValue('{0}'); cbStartTime.SetValue('{1}');",
-                    courts[court]["ID"], Convert.ToDateTime(e.GetValue("STime")).ToString("HH:mm"));
+                    courts[court]["CourtID"], Convert.ToDateTime(e.GetValue("STime")).ToString("HH:mm"));
             }
             else
                 e.Cell.BackColor = Color.LightCoral;
@@ -217,18 +217,19 @@ namespace CalleRio
             return DateTime.Today.Add(time).ToString("hh:mm tt", CultureInfo.InvariantCulture);
         }
 
-        // The facility's courts, in their order, as the court list and the grid's columns show them.
+        // The facility's courts (GroupID: the facility's place in the Facilities setting) that members may book online,
+        // in their order, as the court list and the grid's columns show them.
         DataRow[] courts;
 
         void FillCourts()
         {
             courts = new tortaTraDataSet1TableAdapters.CourtsTableAdapter().GetData().Rows.Cast<DataRow>()
-                .Where(c => Convert.ToInt32(c["GroupID"]) == Array.IndexOf(Facilities, Facility) + 1 && Convert.ToBoolean(c["Active"]))
-                .OrderBy(c => Convert.ToInt32(c["CourtNumber"])).ToArray();
+                .Where(c => Convert.ToInt32(c["GroupID"]) == Array.IndexOf(Facilities, Facility) + 1 && Convert.ToBoolean(c["Active"]) && Convert.ToBoolean(c["OnlineBooking"]))
+                .OrderBy(c => Convert.ToInt32(c["DisplayOrder"])).ToArray();
             object chosen = ASPxComboBoxCourt.Value;
             ASPxComboBoxCourt.Items.Clear();
             foreach (DataRow court in courts)
-                ASPxComboBoxCourt.Items.Add(new ListEditItem { Text = (string)court["CourtName"], ValueString = court["ID"].ToString() });
+                ASPxComboBoxCourt.Items.Add(new ListEditItem { Text = (string)court["CourtName"], ValueString = court["CourtID"].ToString() });
             ASPxComboBoxCourt.Value = chosen;
         }
 
@@ -256,7 +257,7 @@ namespace CalleRio
                     var values = new List<object> { "@ID", ++period, "@BookingPeriod", period, "@STime", Day.Add(time) };
                     for (int i = 0; i < 8; i++)
                         values.AddRange(new object[] { "@Court" + (i + 1), i < courts.Length && bookings.Any(b =>
-                            Convert.ToInt32(b["CourtID"]) == Convert.ToInt32(courts[i]["ID"]) && Overlaps(b, Day.Add(time), PeriodMinutes)) ? "Booked" : "" });
+                            Convert.ToInt32(b["CourtID"]) == Convert.ToInt32(courts[i]["CourtID"]) && Overlaps(b, Day.Add(time), PeriodMinutes)) ? "Booked" : "" });
                     SiteDatabase.Command(connection, "INSERT INTO [WebBookingsOnline] ([ID], [BookingPeriod], [STime], [Court1], [Court2], [Court3], " +
                         "[Court4], [Court5], [Court6], [Court7], [Court8]) VALUES (@ID, @BookingPeriod, @STime, @Court1, @Court2, @Court3, @Court4, " +
                         "@Court5, @Court6, @Court7, @Court8)", values.ToArray()).ExecuteNonQuery();
@@ -275,7 +276,7 @@ namespace CalleRio
         {
             var table = new DataTable();
             using (var connection = SiteDatabase.Open())
-                table.Load(SiteDatabase.Command(connection, "SELECT * FROM [UserBookings]").ExecuteReader());
+                table.Load(SiteDatabase.Command(connection, "SELECT * FROM [Bookings]").ExecuteReader());
             return table.Rows.Cast<DataRow>().Where(b => Convert.ToDateTime(b["PlayDateTime"]).Date == day).ToList();
         }
 
@@ -289,7 +290,7 @@ namespace CalleRio
         // missing, it runs past closing or it overlaps a booking of the court; else written, and the payment is asked for.
         void MakeBooking(string courtId, string length)
         {
-            DataRow court = courts.FirstOrDefault(c => c["ID"].ToString() == courtId);
+            DataRow court = courts.FirstOrDefault(c => c["CourtID"].ToString() == courtId);
             int minutes;
             string message = null;
             var players = new[] {
@@ -307,7 +308,7 @@ namespace CalleRio
                 DateTime start = Day.Add(TimeSpan.Parse((string)ASPxComboBoxStartTime.Value, CultureInfo.InvariantCulture));
                 if (start.AddMinutes(minutes) > Day.Add(Closing))
                     message = "The booking would run past closing time (" + TimeText(Closing) + ").";
-                else if (Bookings(Day).Any(b => Convert.ToInt32(b["CourtID"]) == Convert.ToInt32(court["ID"]) && Overlaps(b, start, minutes)))
+                else if (Bookings(Day).Any(b => Convert.ToInt32(b["CourtID"]) == Convert.ToInt32(court["CourtID"]) && Overlaps(b, start, minutes)))
                     message = court["CourtName"] + " is already booked at that time. Please choose another time or court.";
                 else
                     WriteBooking(court, start, minutes, players);
@@ -324,20 +325,23 @@ namespace CalleRio
             int number;
             using (var connection = SiteDatabase.Open())
             {
-                SiteDatabase.Command(connection, "INSERT INTO [UserBookings] ([ID], [IsPaid], [PlayDay], [PlayTime], [PlayDateTime], [DateMade], " +
-                    "[BookingLength], [CourtID], [CourtName], [Player2Name], [Player3Name], [Player4Name], [Confirmed]) VALUES (@ID, @IsPaid, " +
-                    "@PlayDay, @PlayTime, @PlayDateTime, @DateMade, @BookingLength, @CourtID, @CourtName, @Player2Name, @Player3Name, @Player4Name, @Confirmed)",
-                    "@ID", int.Parse(Member), "@IsPaid", false, "@PlayDay", start.Date, "@PlayTime", start, "@PlayDateTime", start,
-                    "@DateMade", DateTime.Now, "@BookingLength", minutes, "@CourtID", court["ID"], "@CourtName", court["CourtName"],
+                number = Convert.ToInt32(SiteDatabase.Command(connection, "SELECT COALESCE(MAX([BookingNumber]), 0) + 1 FROM [Bookings]").ExecuteScalar());
+                SiteDatabase.Command(connection, "INSERT INTO [Bookings] ([ID], [BookingNumber], [MembNumber], [CourtID], [CourtName], [PlayDay], " +
+                    "[PlayTime], [PlayDateTime], [BookingLength], [DateMade], [P2Number], [P3Number], [P4Number], [Player2Name], [Player3Name], " +
+                    "[Player4Name], [IsPaid], [Confirmed]) SELECT COALESCE(MAX([ID]), 0) + 1, @BookingNumber, @MembNumber, @CourtID, @CourtName, " +
+                    "@PlayDay, @PlayTime, @PlayDateTime, @BookingLength, @DateMade, @P2Number, @P3Number, @P4Number, @Player2Name, @Player3Name, " +
+                    "@Player4Name, @IsPaid, @Confirmed FROM [Bookings]",
+                    "@BookingNumber", number, "@MembNumber", Member, "@CourtID", court["CourtID"], "@CourtName", court["CourtName"],
+                    "@PlayDay", start.Date, "@PlayTime", start, "@PlayDateTime", start, "@BookingLength", minutes, "@DateMade", DateTime.Now,
+                    "@P2Number", Number(players[0]), "@P3Number", Number(players[1]), "@P4Number", Number(players[2]),
                     "@Player2Name", PlayerName(players[0]), "@Player3Name", PlayerName(players[1]), "@Player4Name", PlayerName(players[2]),
-                    "@Confirmed", false).ExecuteNonQuery();
-                number = Convert.ToInt32(SiteDatabase.Command(connection, "SELECT MAX([BookingNumber]) FROM [UserBookings]").ExecuteScalar());
+                    "@IsPaid", false, "@Confirmed", false).ExecuteNonQuery();
             }
             Session["BookingNumber"] = number;
             // The order that PayPal or the card gateway is asked to pay.
             var order = new basket();
             order.AddItem(number.ToString(), court["CourtName"] + ", " + start.ToString("f", CultureInfo.InvariantCulture) + ", " + minutes + " minutes",
-                1, Convert.ToDecimal(court["Rate"]) * minutes / 60);
+                1, decimal.Parse(ConfigurationManager.AppSettings["CourtHourlyRate"], CultureInfo.InvariantCulture) * minutes / 60);
             string root = Request.Url.GetLeftPart(UriPartial.Authority) + Request.ApplicationPath.TrimEnd('/');
             order.ProcessPayPal(root + "/PayPalReturn.aspx", root + "/PayPalReturn.aspx", root + "/Default.aspx", true);
             Order = order;
@@ -348,7 +352,12 @@ namespace CalleRio
         static string PlayerName(string[] player)
         {
             string name = (player[0] + " " + player[1]).Trim();
-            return name == "" ? null : name + " (" + player[2].Trim() + ")";
+            return name == "" ? null : name;
+        }
+
+        static string Number(string[] player)
+        {
+            return string.IsNullOrWhiteSpace(player[2]) ? null : player[2].Trim();
         }
 
         // The booking's order, kept in the session as XML (as UsePayPal.aspx and PayPalReturn.aspx read it).
@@ -375,7 +384,7 @@ namespace CalleRio
         void Paid(string payment)
         {
             using (var connection = SiteDatabase.Open())
-                SiteDatabase.Command(connection, "UPDATE [UserBookings] SET [IsPaid] = @IsPaid, [Confirmed] = @Confirmed, [eCode] = @eCode WHERE [BookingNumber] = @BookingNumber",
+                SiteDatabase.Command(connection, "UPDATE [Bookings] SET [IsPaid] = @IsPaid, [Confirmed] = @Confirmed, [eCode] = @eCode WHERE [BookingNumber] = @BookingNumber",
                     "@IsPaid", true, "@Confirmed", true, "@eCode", payment, "@BookingNumber", Session["BookingNumber"]).ExecuteNonQuery();
             ShowWindow("BookingSuccessWindow");
         }
@@ -399,7 +408,7 @@ namespace CalleRio
         {
             var table = new DataTable();
             using (var connection = SiteDatabase.Open())
-                table.Load(SiteDatabase.Command(connection, "SELECT * FROM [UserBookings] WHERE [BookingNumber] = @BookingNumber",
+                table.Load(SiteDatabase.Command(connection, "SELECT * FROM [Bookings] WHERE [BookingNumber] = @BookingNumber",
                     "@BookingNumber", Session["BookingNumber"]).ExecuteReader());
             if (table.Rows.Count == 0) return;
             ReportViewer1.Report = new OnlineReceipt(table.Rows[0], Order);

@@ -1,4 +1,5 @@
 using System.Data;
+using System.Linq;
 using DevExpress.XtraReports.Parameters;
 
 namespace CalleRio
@@ -12,8 +13,9 @@ namespace CalleRio
             Add("CourtName", "Court", booking["CourtName"]);
             Add("PlayDateTime", "Date and Time", System.Convert.ToDateTime(booking["PlayDateTime"]).ToString("f"));
             Add("BookingLength", "Length (minutes)", booking["BookingLength"]);
-            Add("Players", "Other Players", string.Join(", ", new[] { booking["Player2Name"], booking["Player3Name"], booking["Player4Name"] }));
-            Add("Amount", "Amount", order == null ? null : order.Items[0].Amount.ToString("c"));
+            Add("Players", "Other Players", string.Join(", ", new[] { booking["Player2Name"], booking["Player3Name"], booking["Player4Name"] }
+                .Where(p => p != System.DBNull.Value)));
+            Add("Amount", "Amount", order == null ? null : "$" + order.Items[0].Amount.ToString("0.00", System.Globalization.CultureInfo.InvariantCulture));
             Add("IsPaid", "Paid", System.Convert.ToBoolean(booking["IsPaid"]) ? "Yes" : "No");
             Add("Payment", "Payment", booking["eCode"]);
         }

@@ -6,10 +6,9 @@ using System.Data.Common;
 namespace CalleRio.tortaTraDataSet1TableAdapters
 {
     // The courts table, as the Default page's ObjectDataSourceCourts selects, inserts, updates and deletes it:
-    // p1 GroupName's facility number... see the column list below.
+    // p1..p6 are CourtID, CourtName, Active, GroupID (the facility), OnlineBooking and DisplayOrder; p7 and Delete's p1 the row's ID.
     public class CourtsTableAdapter
     {
-        const string Columns = "[GroupID], [CourtName], [Active], [CourtNumber], [OnlineBooking], [Rate]";
 
         public DataTable GetData()
         {
@@ -22,15 +21,16 @@ namespace CalleRio.tortaTraDataSet1TableAdapters
         public int Insert(int p1, string p2, bool p3, int p4, bool p5, int p6)
         {
             using (var connection = SiteDatabase.Open())
-                return SiteDatabase.Command(connection, "INSERT INTO [Courts] (" + Columns + ") VALUES (@p1, @p2, @p3, @p4, @p5, @p6)",
+                return SiteDatabase.Command(connection, "INSERT INTO [Courts] ([ID], [CourtID], [CourtName], [Active], [GroupID], [OnlineBooking], " +
+                    "[DisplayOrder]) SELECT COALESCE(MAX([ID]), 0) + 1, @p1, @p2, @p3, @p4, @p5, @p6 FROM [Courts]",
                     "@p1", p1, "@p2", p2, "@p3", p3, "@p4", p4, "@p5", p5, "@p6", p6).ExecuteNonQuery();
         }
 
         public int Update(int p1, string p2, bool p3, int p4, bool p5, int p6, int p7)
         {
             using (var connection = SiteDatabase.Open())
-                return SiteDatabase.Command(connection, "UPDATE [Courts] SET [GroupID] = @p1, [CourtName] = @p2, [Active] = @p3, [CourtNumber] = @p4, " +
-                    "[OnlineBooking] = @p5, [Rate] = @p6 WHERE [ID] = @p7",
+                return SiteDatabase.Command(connection, "UPDATE [Courts] SET [CourtID] = @p1, [CourtName] = @p2, [Active] = @p3, [GroupID] = @p4, " +
+                    "[OnlineBooking] = @p5, [DisplayOrder] = @p6 WHERE [ID] = @p7",
                     "@p1", p1, "@p2", p2, "@p3", p3, "@p4", p4, "@p5", p5, "@p6", p6, "@p7", p7).ExecuteNonQuery();
         }
 
