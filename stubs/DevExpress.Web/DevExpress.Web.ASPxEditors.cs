@@ -220,10 +220,10 @@ namespace DevExpress.Web.ASPxEditors {
             writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID);
             if (!Password && Text != null) writer.AddAttribute(HtmlTextWriterAttribute.Value, Text);
         }
+        // The posted value is the box's text.
         public bool LoadPostData(string postDataKey, System.Collections.Specialized.NameValueCollection postCollection) {
-            if (postCollection[postDataKey] == null) return false;
             Text = postCollection[postDataKey];
-            return true;
+            return false;
         }
         public void RaisePostDataChangedEvent() { }
     }

@@ -58,6 +58,9 @@ namespace Site.Tests
                 return (response.StatusCode, reader.ReadToEnd(), response.Headers[HttpResponseHeader.SetCookie]);
         }
 
+        // Where the site's mail goes (web.config's pickup directory).
+        public string MailFolder => Path.Combine(run, "mail");
+
         public void Dispose()
         {
             Script("stop", 0);
