@@ -1,7 +1,7 @@
 // Stand-in written from the project's callers (022 Events.aspx.cs, the MCData classes, the
 // XpoDataSource controls of 022/023): sessions, persistent objects and collections of them.
-// A persistent class maps to the table of its name, each public read-write property (not marked
-// NonPersistent) to the column of its name, and its key (the property marked Key, else ID) to the key the
+// A persistent class maps to the table of its name (or the one its Persistent attribute names), each public
+// read-write property (not marked NonPersistent) to the column of its name, and its ID property to the key the
 // database assigns.
 // The SQL goes through the ADO.NET provider that XpoDefault.ConnectionString names, every value a parameter.
 using System;
@@ -40,8 +40,12 @@ namespace DevExpress.Xpo
     [AttributeUsage(AttributeTargets.Property)]
     public sealed class NonPersistentAttribute : Attribute { }
 
-    [AttributeUsage(AttributeTargets.Property)]
-    public sealed class KeyAttribute : Attribute { }
+    [AttributeUsage(AttributeTargets.Class)]
+    public sealed class PersistentAttribute : Attribute
+    {
+        public PersistentAttribute(string mapTo) { MapTo = mapTo; }
+        public string MapTo { get; }
+    }
 
     public class Session : IDisposable
     {
@@ -69,13 +73,13 @@ namespace DevExpress.Xpo
             using (DbTransaction transaction = connection.BeginTransaction())
             {
                 foreach (XPBaseObject o in toDelete.Where(o => o.IsLoaded))
-                    Execute(connection, transaction, "DELETE FROM [" + o.GetType().Name + "] WHERE [" + Key(o).Name + "] = @p0", new List<object> { Key(o).GetValue(o) });
+                    Execute(connection, transaction, "DELETE FROM [" + Table(o.GetType()) + "] WHERE [" + Key(o).Name + "] = @p0", new List<object> { Key(o).GetValue(o) });
                 foreach (XPBaseObject o in toSave)
                 {
                     var values = new List<object>();
                     var columns = Columns(o.GetType()).Where(p => p != Key(o)).ToList();
                     foreach (PropertyInfo column in columns) values.Add(column.GetValue(o));
-                    string table = "[" + o.GetType().Name + "]";
+                    string table = "[" + Table(o.GetType()) + "]";
                     if (o.IsLoaded)
                     {
                         values.Add(Key(o).GetValue(o));
@@ -95,9 +99,10 @@ namespace DevExpress.Xpo
             toDelete.Clear();
         }
 
+        static string Table(Type type) => type.GetCustomAttribute<PersistentAttribute>()?.MapTo ?? type.Name;
+
         static PropertyInfo Key(XPBaseObject o) =>
-            Columns(o.GetType()).FirstOrDefault(p => p.IsDefined(typeof(KeyAttribute), true)) ?? o.GetType().GetProperty("ID")
-            ?? throw new InvalidOperationException(o.GetType().Name + " has no key.");
+            o.GetType().GetProperty("ID") ?? throw new InvalidOperationException(o.GetType().Name + " has no ID key.");
 
         static void Execute(DbConnection connection, DbTransaction transaction, string sql, List<object> values)
         {
@@ -133,7 +138,7 @@ namespace DevExpress.Xpo
         {
             var columns = Columns(type).ToList();
             var values = new List<object>();
-            string sql = "SELECT " + string.Join(", ", columns.Select(c => "[" + c.Name + "]")) + " FROM [" + type.Name + "]";
+            string sql = "SELECT " + string.Join(", ", columns.Select(c => "[" + c.Name + "]")) + " FROM [" + Table(type) + "]";
             if (!ReferenceEquals(criteria, null)) sql += " WHERE " + criteria.ToSql(values);
             if (!string.IsNullOrWhiteSpace(sorting))
                 sql += " ORDER BY " + string.Join(", ", sorting.Split(',').Select(s => s.Trim().Split(' ')).Select(w =>

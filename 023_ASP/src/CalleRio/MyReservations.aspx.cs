@@ -1,5 +1,5 @@
 using System;
-using System.Data;
+using System.Configuration;
 using System.Globalization;
 using System.IO;
 using System.Linq;
@@ -29,14 +29,14 @@ namespace CalleRio
         protected global::DevExpress.Web.ASPxCallbackPanel.ASPxCallbackPanel ASPxCallbackPanel1;
 
         // The member's bookings, as the grid's XpoDataSource (TypeName CalleRio.MyReservations+UserBookings) lists them.
+        [Persistent("Bookings")]
         public class UserBookings : XPObject
         {
             public UserBookings(Session session) : base(session) { }
 
-            [Key]
             public int BookingNumber { get; set; }
-            // The member's number.
             public int ID { get; set; }
+            public string MembNumber { get; set; }
             public bool IsPaid { get; set; }
             public DateTime PlayDay { get; set; }
             public DateTime PlayTime { get; set; }
@@ -66,8 +66,8 @@ namespace CalleRio
         void ShowReservations()
         {
             XpoDataSourceMyReservations.CriteriaParameters.Clear();
-            XpoDataSourceMyReservations.CriteriaParameters.Add(new SessionParameter("ID", TypeCode.Int32, "TortaTra"));
-            XpoDataSourceMyReservations.Criteria = "[ID] = ?";
+            XpoDataSourceMyReservations.CriteriaParameters.Add(new SessionParameter("MembNumber", "TortaTra"));
+            XpoDataSourceMyReservations.Criteria = "[MembNumber] = ?";
             if (!checkBoxShowAll.Checked)
             {
                 XpoDataSourceMyReservations.Criteria += " And [PlayDateTime] >= ?";
@@ -96,7 +96,7 @@ namespace CalleRio
         {
             string[] parameters = e.Parameter.Split('|');
             var booking = new XPCollection<UserBookings>(new UnitOfWork { },
-                new BinaryOperator("BookingNumber", Convert.ToInt32(parameters[1])) & new BinaryOperator("ID", Convert.ToInt32(Session["TortaTra"])));
+                new BinaryOperator("BookingNumber", Convert.ToInt32(parameters[1])) & new BinaryOperator("MembNumber", Session["TortaTra"]));
             if (booking.Count == 0)
                 return;
 
@@ -109,12 +109,9 @@ namespace CalleRio
 
             if (parameters[0] == "btnPayNowClick")
             {
-                // the court's rate by the hour, as the booking page charges it
-                DataRow court = new tortaTraDataSet1TableAdapters.CourtsTableAdapter().GetData().Rows.Cast<DataRow>()
-                    .First(c => Convert.ToInt32(c["ID"]) == booking[0].CourtID);
                 var order = new basket();
                 order.AddItem(booking[0].BookingNumber.ToString(), booking[0].CourtName + ", " + booking[0].PlayDateTime.ToString("f", CultureInfo.InvariantCulture) +
-                    ", " + booking[0].BookingLength + " minutes", 1, Convert.ToDecimal(court["Rate"]) * booking[0].BookingLength / 60);
+                    ", " + booking[0].BookingLength + " minutes", 1, decimal.Parse(ConfigurationManager.AppSettings["CourtHourlyRate"], CultureInfo.InvariantCulture) * booking[0].BookingLength / 60);
                 string root = Request.Url.GetLeftPart(UriPartial.Authority) + Request.ApplicationPath.TrimEnd('/');
                 order.ProcessPayPal(root + "/PayPalReturn.aspx", root + "/PayPalReturn.aspx", root + "/MyReservations.aspx", true);
                 var text = new StringWriter();
