@@ -125,6 +125,12 @@ CREATE TABLE Bookings (ID INT, BookingNumber INT, MembNumber NVARCHAR(20), Court
   IsPaid BIT NOT NULL DEFAULT 0, Confirmed BIT NOT NULL DEFAULT 0, eCode NVARCHAR(50));
 CREATE UNIQUE INDEX PK_Bookings ON Bookings (ID);
 
+-- The card details a member saves on Default.aspx for the next payment.
+CREATE TABLE CardDetails (MembNumber NVARCHAR(20), CardName NVARCHAR(100), CardNumber NVARCHAR(20), ExpMonth NVARCHAR(2), ExpYear NVARCHAR(4),
+  StreetAddress NVARCHAR(100), City NVARCHAR(50), State NVARCHAR(50), PostCode NVARCHAR(20), Country NVARCHAR(50), EmailAddress NVARCHAR(256),
+  ContactNumber NVARCHAR(30));
+CREATE UNIQUE INDEX PK_CardDetails ON CardDetails (MembNumber);
+
 CREATE TABLE BTable (ID INT, Court INT, BookingDate DATETIME);
 CREATE UNIQUE INDEX PK_BTable ON BTable (ID);
 

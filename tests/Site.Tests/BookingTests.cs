@@ -94,6 +94,9 @@ namespace Site.Tests
         long Bookings(int court, DateTime day) =>
             (long)Scalar("SELECT COUNT(*) FROM Bookings WHERE CourtID = @c AND PlayDateTime LIKE @d", "@c", court, "@d", day.ToString("yyyy-MM-dd") + "%");
 
+        bool Paid(DateTime day) =>
+            Convert.ToBoolean(Scalar("SELECT IsPaid FROM Bookings WHERE CourtID = @c AND PlayDateTime LIKE @d", "@c", courtA, "@d", day.ToString("yyyy-MM-dd") + "%"));
+
         [Fact]
         public void AvailabilityShowsTheCourtsBookingsForTheFacilityAndDay()
         {
@@ -154,6 +157,19 @@ namespace Site.Tests
         }
 
         [Fact]
+        public void SavedCardDetailsFillTheCardFormNextTime()
+        {
+            var member = Member();
+
+            Callback(member, "updateCreditCardDetails", new DateTime(2030, 1, 12), "tbCardName", "C Rio", "tbCity", "Rio Vista", "cbCardYear", "2023");
+
+            string page = site.Request("Default.aspx", cookies: member).Text;
+            Assert.Matches("name=\"ctl00\\$mainContent\\$tbCardName\" value=\"C Rio\"", page);
+            Assert.Matches("name=\"ctl00\\$mainContent\\$tbCity\" value=\"Rio Vista\"", page);
+            Assert.Contains("<option value=\"2023\" selected=\"selected\">", page);
+        }
+
+        [Fact]
         public void PaymentIsUnpaidUntilTheTestSetsItPaidAndTheReceiptShowsTheBooking()
         {
             var day = new DateTime(2030, 1, 11);
@@ -165,11 +181,11 @@ namespace Site.Tests
 
             Assert.False(WindowShown(Callback(member, "checkIfPayPalCompleted", day), 1));
             Assert.Contains("Your card was declined.", Callback(member, "getCreditCardPayment", day, "tbCardNumber", "4111111111111111"));
-            Assert.Equal(0L, Scalar("SELECT IsPaid FROM Bookings WHERE CourtID = @c AND PlayDateTime LIKE '2030-01-11%'", "@c", courtA));
+            Assert.False(Paid(day));
 
             site.Request("Billing/PayPal.axd", form: Form("METHOD", "SetPaid", "TOKEN", token));
             Assert.True(WindowShown(Callback(member, "checkIfPayPalCompleted", day), 1));
-            Assert.Equal(1L, Scalar("SELECT IsPaid FROM Bookings WHERE CourtID = @c AND PlayDateTime LIKE '2030-01-11%'", "@c", courtA));
+            Assert.True(Paid(day));
 
             string receipt = Callback(member, "showReceipt", day);
             Assert.Contains("<tr><th>Court</th><td>Court A</td></tr>", receipt);

@@ -133,7 +133,11 @@ namespace CalleRio
         {
             aspxlblBookingsOffline.Visible = !ReservationsEnabled;
             ASPxPanelBookingRequest.Visible = ReservationsEnabled;
-            if (!IsPostBack) ShowFacility(Facility);
+            if (!IsPostBack)
+            {
+                ShowFacility(Facility);
+                LoadCardDetails();
+            }
         }
 
         // After the callbacks: the grid shows the chosen facility and day.
@@ -326,11 +330,10 @@ namespace CalleRio
             using (var connection = SiteDatabase.Open())
             {
                 number = Convert.ToInt32(SiteDatabase.Command(connection, "SELECT COALESCE(MAX([BookingNumber]), 0) + 1 FROM [Bookings]").ExecuteScalar());
-                SiteDatabase.Command(connection, "INSERT INTO [Bookings] ([ID], [BookingNumber], [MembNumber], [CourtID], [CourtName], [PlayDay], " +
+                SiteDatabase.Command(connection, "INSERT INTO [Bookings] ([BookingNumber], [MembNumber], [CourtID], [CourtName], [PlayDay], " +
                     "[PlayTime], [PlayDateTime], [BookingLength], [DateMade], [P2Number], [P3Number], [P4Number], [Player2Name], [Player3Name], " +
-                    "[Player4Name], [IsPaid], [Confirmed]) SELECT COALESCE(MAX([ID]), 0) + 1, @BookingNumber, @MembNumber, @CourtID, @CourtName, " +
-                    "@PlayDay, @PlayTime, @PlayDateTime, @BookingLength, @DateMade, @P2Number, @P3Number, @P4Number, @Player2Name, @Player3Name, " +
-                    "@Player4Name, @IsPaid, @Confirmed FROM [Bookings]",
+                    "[Player4Name], [IsPaid], [Confirmed]) VALUES (@BookingNumber, @MembNumber, @CourtID, @CourtName, @PlayDay, @PlayTime, " +
+                    "@PlayDateTime, @BookingLength, @DateMade, @P2Number, @P3Number, @P4Number, @Player2Name, @Player3Name, @Player4Name, @IsPaid, @Confirmed)",
                     "@BookingNumber", number, "@MembNumber", Member, "@CourtID", court["CourtID"], "@CourtName", court["CourtName"],
                     "@PlayDay", start.Date, "@PlayTime", start, "@PlayDateTime", start, "@BookingLength", minutes, "@DateMade", DateTime.Now,
                     "@P2Number", Number(players[0]), "@P3Number", Number(players[1]), "@P4Number", Number(players[2]),
@@ -399,8 +402,34 @@ namespace CalleRio
                 return HttpUtility.ParseQueryString(Encoding.UTF8.GetString(client.UploadValues(ConfigurationManager.AppSettings["CardGatewayUrl"], values)));
         }
 
+        // The member's card form, kept for the next payment (CardDetails).
+        ASPxTextBox[] CardFields => new[] { tbCardName, tbCardNumber, tbStreetAddress, tbCity, tbState, tbPostCode, tbCountry, tbEmailAddress, tbContactNumber };
+        const string CardColumns = "[CardName], [CardNumber], [StreetAddress], [City], [State], [PostCode], [Country], [EmailAddress], [ContactNumber]";
+
         void SaveCardDetails()
         {
+            if (Member == null) return;
+            var values = new List<object> { "@MembNumber", Member, "@ExpMonth", cbCardMonth.Value, "@ExpYear", cbCardYear.Value };
+            for (int i = 0; i < CardFields.Length; i++) values.AddRange(new object[] { "@p" + i, CardFields[i].Text });
+            using (var connection = SiteDatabase.Open())
+            {
+                SiteDatabase.Command(connection, "DELETE FROM [CardDetails] WHERE [MembNumber] = @MembNumber", "@MembNumber", Member).ExecuteNonQuery();
+                SiteDatabase.Command(connection, "INSERT INTO [CardDetails] ([MembNumber], [ExpMonth], [ExpYear], " + CardColumns + ") VALUES " +
+                    "(@MembNumber, @ExpMonth, @ExpYear, @p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8)", values.ToArray()).ExecuteNonQuery();
+            }
+        }
+
+        void LoadCardDetails()
+        {
+            if (Member == null) return;
+            var table = new DataTable();
+            using (var connection = SiteDatabase.Open())
+                table.Load(SiteDatabase.Command(connection, "SELECT * FROM [CardDetails] WHERE [MembNumber] = @MembNumber", "@MembNumber", Member).ExecuteReader());
+            if (table.Rows.Count == 0) return;
+            string[] columns = CardColumns.Split(',').Select(c => c.Trim(' ', '[', ']')).ToArray();
+            for (int i = 0; i < CardFields.Length; i++) CardFields[i].Text = table.Rows[0][columns[i]] as string;
+            cbCardMonth.Value = table.Rows[0]["ExpMonth"];
+            cbCardYear.Value = table.Rows[0]["ExpYear"];
         }
 
         // The receipt of the last booking: its fields and its payment.

@@ -21,8 +21,8 @@ namespace CalleRio.tortaTraDataSet1TableAdapters
         public int Insert(int p1, string p2, bool p3, int p4, bool p5, int p6)
         {
             using (var connection = SiteDatabase.Open())
-                return SiteDatabase.Command(connection, "INSERT INTO [Courts] ([ID], [CourtID], [CourtName], [Active], [GroupID], [OnlineBooking], " +
-                    "[DisplayOrder]) SELECT COALESCE(MAX([ID]), 0) + 1, @p1, @p2, @p3, @p4, @p5, @p6 FROM [Courts]",
+                return SiteDatabase.Command(connection, "INSERT INTO [Courts] ([CourtID], [CourtName], [Active], [GroupID], [OnlineBooking], [DisplayOrder]) " +
+                    "VALUES (@p1, @p2, @p3, @p4, @p5, @p6)",
                     "@p1", p1, "@p2", p2, "@p3", p3, "@p4", p4, "@p5", p5, "@p6", p6).ExecuteNonQuery();
         }
 
