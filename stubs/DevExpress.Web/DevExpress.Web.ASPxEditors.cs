@@ -305,7 +305,7 @@ namespace DevExpress.Web.ASPxEditors {
         public bool AllowNull { get; set; }
         public bool AllowUserInput { get; set; }
         public string DisplayFormatString { get; set; }
-        public bool EncodeHtml { get; set; }
+        public bool EncodeHtml { get; set; } = true;
         public Unit Width { get; set; }
     }
     public class DropDownWindowStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {

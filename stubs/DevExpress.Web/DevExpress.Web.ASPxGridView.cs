@@ -100,7 +100,8 @@ namespace DevExpress.Web.ASPxGridView {
                     }
                     object value = DataBinder.Eval(rows[i], column.FieldName);
                     string format = (column as GridViewDataDateColumn)?.PropertiesDateEdit.DisplayFormatString ?? (column as GridViewDataTextColumn)?.PropertiesTextEdit.DisplayFormatString;
-                    var cell = new TableCell { Text = System.Web.HttpUtility.HtmlEncode(string.Format(format == null ? "{0}" : format.Contains("{0") ? format : "{0:" + format + "}", value)) };
+                    string text = string.Format(format == null ? "{0}" : format.Contains("{0") ? format : "{0:" + format + "}", value);
+                    var cell = new TableCell { Text = (column as GridViewDataDateColumn)?.PropertiesDateEdit.EncodeHtml == false ? text : System.Web.HttpUtility.HtmlEncode(text) };
                     HtmlDataCellPrepared?.Invoke(this, new ASPxGridViewTableDataCellEventArgs(column, cell, value, string.IsNullOrEmpty(KeyFieldName) ? null : DataBinder.Eval(rows[i], KeyFieldName), i, rows[i]));
                     row.Cells.Add(cell);
                 }
