@@ -92,6 +92,19 @@ namespace Site.Tests
             Assert.NotNull(Scalar("SELECT ID FROM Bookings WHERE BookingNumber = @n", "@n", others));
         }
 
+        [Fact]
+        public void PayNowHandsTheReservationsOrderToPayPal()
+        {
+            var (cookies, number) = Member();
+            int booking = Booking(number, "Court To Pay", DateTime.Now.AddDays(5));
+
+            Assert.True(WindowShown(Callback(cookies, "MyReservations.aspx", "btnPayNowClick|" + booking), "Popup", 1));
+            string checkout = site.Request("UsePayPal.aspx", cookies: cookies).Text;
+
+            Assert.Contains("Court To Pay", checkout);
+            Assert.Contains("$20.00: not paid", checkout);
+        }
+
         string PayByCard(CookieContainer cookies, string amount, string card) =>
             Callback(cookies, "AccountDetails.aspx", "getCreditCardPayment", "tbAmount", amount, "tbCardName", "Calle Rio", "tbCardNumber", card,
                 "cbCardMonth", "06", "cbCardYear", "2014", "tbCardCVV", "123");
@@ -157,6 +170,19 @@ namespace Site.Tests
             page = Callback(cookies, "Events.aspx", "btnUnSubscribeClickEvent");
             Assert.DoesNotContain("<td>Calle</td><td>Rio</td>", page);
             Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM EventsParticipants WHERE EventID = @e", "@e", eventId));
+        }
+
+        [Fact]
+        public void AMemberWhoIsNoPlayerIsToldTheyAreNotSubscribed()
+        {
+            var (cookies, _) = Member();
+            int eventId = Convert.ToInt32(Scalar("SELECT COALESCE(MAX(EventID), 0) + 1 FROM ClubEvents"));
+            Scalar("INSERT INTO ClubEvents (EventID, Title, Active, PublishEvent, Organiser, Fee) VALUES (@e, 'Open Day', 1, 1, 'Bob', 0)", "@e", eventId);
+
+            string page = Callback(cookies, "Events.aspx", "btnSubscribeClickEvent|" + eventId);
+
+            Assert.Contains("\"cpakeConfirmSubscribe\":\"a\"", page);
+            Assert.Contains("You are not subscribed to this event.", page);
         }
     }
 }
