@@ -132,12 +132,10 @@ namespace CalleRio
         protected void Page_Load(object sender, EventArgs e)
         {
             aspxlblBookingsOffline.Visible = !ReservationsEnabled;
+            ASPxLabelToRequest.ForeColor = Color.Empty;
             ASPxPanelBookingRequest.Visible = ReservationsEnabled;
-            if (!IsPostBack)
-            {
-                ShowFacility(Facility);
-                LoadCardDetails();
-            }
+            ShowFacility(Facility);
+            if (!IsPostBack) LoadCardDetails();
         }
 
         // After the callbacks: the grid shows the chosen facility and day.
