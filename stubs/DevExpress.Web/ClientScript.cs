@@ -85,7 +85,7 @@ ASPxClientControl.prototype = {
     GetText: function () {
         var el = this.GetMainElement();
         if (el.tagName == 'SELECT') return el.selectedIndex < 0 ? '' : el.options[el.selectedIndex].text;
-        return 'value' in el && el.tagName != 'DIV' ? el.value : el.textContent;
+        return 'value' in el && el.tagName != 'DIV' ? el.value : ASPxClientUtils.Trim(el.textContent);
     },
     SetText: function (text) { var el = this.GetMainElement(); if ('value' in el && el.tagName != 'DIV') el.value = text; else el.textContent = text; },
     GetValue: function () { var el = this.GetMainElement(); return el.tagName == 'SELECT' ? el.value : this.GetText(); },
