@@ -51,8 +51,9 @@ namespace DevExpress.Web.ASPxEditors {
         public DevExpress.Web.ASPxEditors.Captcha.CaptchaTextBoxProperties TextBox { get; } = new DevExpress.Web.ASPxEditors.Captcha.CaptchaTextBoxProperties();
         public DevExpress.Web.ASPxEditors.Captcha.CaptchaTextBoxStyle TextBoxStyle { get; } = new DevExpress.Web.ASPxEditors.Captcha.CaptchaTextBoxStyle();
     }
-    public class ASPxCheckBox : ASPxEdit {
+    public class ASPxCheckBox : ASPxEdit, IPostBackDataHandler {
         public bool AllowGrayed { get; set; }
+        public bool Checked { get; set; }
         public EditorDecorationStyle CheckBoxFocusedStyle { get; } = new EditorDecorationStyle();
         public EditorDecorationStyle CheckBoxStyle { get; } = new EditorDecorationStyle();
         public event System.EventHandler CheckedChanged;
@@ -61,7 +62,33 @@ namespace DevExpress.Web.ASPxEditors {
         public TextAlign TextAlign { get; set; }
         public Unit TextSpacing { get; set; }
         public DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties UncheckedImage { get; } = new DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
-        protected override string DisplayText => Text;
+        // A check box input and its text; with AutoPostBack a click posts the form, and a change raises CheckedChanged.
+        protected override void RenderContents(HtmlTextWriter writer) {
+            writer.AddAttribute(HtmlTextWriterAttribute.Type, "checkbox");
+            writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID);
+            writer.AddAttribute(HtmlTextWriterAttribute.Id, ClientID + "_I");
+            if (Checked) writer.AddAttribute(HtmlTextWriterAttribute.Checked, "checked");
+            if (AutoPostBack) writer.AddAttribute(HtmlTextWriterAttribute.Onclick, "this.form.submit()");
+            writer.RenderBeginTag(HtmlTextWriterTag.Input);
+            writer.RenderEndTag();
+            writer.AddAttribute(HtmlTextWriterAttribute.For, ClientID + "_I");
+            writer.RenderBeginTag(HtmlTextWriterTag.Label);
+            writer.WriteEncodedText(Text ?? string.Empty);
+            writer.RenderEndTag();
+        }
+        protected override void OnInit(System.EventArgs e) {
+            base.OnInit(e);
+            Page.RegisterRequiresPostBack(this);
+        }
+        public bool LoadPostData(string postDataKey, System.Collections.Specialized.NameValueCollection postCollection) {
+            bool posted = postCollection[postDataKey] != null;
+            if (posted == Checked) return false;
+            Checked = posted;
+            return true;
+        }
+        public void RaisePostDataChangedEvent() {
+            CheckedChanged?.Invoke(this, System.EventArgs.Empty);
+        }
     }
     public class ASPxCheckBoxList : ASPxEdit {
         public EditorDecorationStyle CheckBoxFocusedStyle { get; } = new EditorDecorationStyle();
@@ -79,7 +106,17 @@ namespace DevExpress.Web.ASPxEditors {
         public int SelectedIndex { get; set; } = -1;
         public event System.EventHandler SelectedIndexChanged;
         public string Text { get; set; }
+        [System.ComponentModel.TypeConverter(typeof(TypeNameConverter))]
         public System.Type ValueType { get; set; }
+        // The selected item's value; setting it selects the item that has it.
+        public object Value {
+            get { return SelectedIndex < 0 || SelectedIndex >= Items.Count ? null : Items[SelectedIndex].ValueString ?? Items[SelectedIndex].Text; }
+            set {
+                SelectedIndex = -1;
+                for (int i = 0; i < Items.Count; i++) if ((Items[i].ValueString ?? Items[i].Text) == System.Convert.ToString(value)) SelectedIndex = i;
+                Text = SelectedIndex < 0 ? null : Items[SelectedIndex].Text;
+            }
+        }
         // A select element whose options are the items; the posted value picks the selected item.
         protected override HtmlTextWriterTag TagKey => HtmlTextWriterTag.Select;
         protected override void AddAttributesToRender(HtmlTextWriter writer) {
@@ -113,11 +150,27 @@ namespace DevExpress.Web.ASPxEditors {
             SelectedIndexChanged?.Invoke(this, System.EventArgs.Empty);
         }
     }
-    public class ASPxDateEdit : ASPxButtonEditBase {
+    public class ASPxDateEdit : ASPxButtonEditBase, IPostBackDataHandler {
         public DateEditCalendarProperties CalendarProperties { get; } = new DateEditCalendarProperties();
         public DateEditClientSideEvents ClientSideEvents { get; } = new DateEditClientSideEvents();
+        public System.DateTime Date { get; set; }
         public EditFormat EditFormat { get; set; }
         public string EditFormatString { get; set; }
+        // A date input holding the date; the posted value sets it.
+        protected override HtmlTextWriterTag TagKey => HtmlTextWriterTag.Input;
+        protected override void AddAttributesToRender(HtmlTextWriter writer) {
+            base.AddAttributesToRender(writer);
+            writer.AddAttribute(HtmlTextWriterAttribute.Type, "date");
+            writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID);
+            if (Date != System.DateTime.MinValue) writer.AddAttribute(HtmlTextWriterAttribute.Value, Date.ToString("yyyy-MM-dd"));
+        }
+        public bool LoadPostData(string postDataKey, System.Collections.Specialized.NameValueCollection postCollection) {
+            System.DateTime date;
+            if (!System.DateTime.TryParse(postCollection[postDataKey], System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.None, out date)) return false;
+            Date = date;
+            return true;
+        }
+        public void RaisePostDataChangedEvent() { }
     }
     public class ASPxDropDownEdit : ASPxButtonEditBase {
     }
@@ -144,6 +197,7 @@ namespace DevExpress.Web.ASPxEditors {
         public string ClientInstanceName { get; set; }
         public bool EncodeHtml { get; set; } = true;
         public string Text { get; set; }
+        public DevExpress.Utils.DefaultBoolean Wrap { get; set; }
         protected override HtmlTextWriterTag TagKey => HtmlTextWriterTag.Span;
         protected override string DisplayText => EncodeHtml ? Text : null;
         protected override void RenderContents(HtmlTextWriter writer) {
@@ -173,6 +227,11 @@ namespace DevExpress.Web.ASPxEditors {
     }
     public class ASPxRadioButtonList : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties CheckedImage { get; } = new DevExpress.Web.ASPxClasses.InternalCheckBoxImageProperties();
+        public string ClientInstanceName { get; set; }
+        public ListEditItemCollection Items { get; } = new ListEditItemCollection();
+        public Unit ItemSpacing { get; set; }
+        public int RepeatColumns { get; set; }
+        public RepeatDirection RepeatDirection { get; set; }
         public int SelectedIndex { get; set; }
         public string SpriteCssFilePath { get; set; }
         public TextAlign TextAlign { get; set; }
@@ -246,7 +305,7 @@ namespace DevExpress.Web.ASPxEditors {
         public bool AllowNull { get; set; }
         public bool AllowUserInput { get; set; }
         public string DisplayFormatString { get; set; }
-        public bool EncodeHtml { get; set; }
+        public bool EncodeHtml { get; set; } = true;
         public Unit Width { get; set; }
     }
     public class DropDownWindowStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
@@ -267,7 +326,7 @@ namespace DevExpress.Web.ASPxEditors {
     public class EditStyleBase {
         public DevExpress.Web.ASPxClasses.BorderWrapper Border { get; } = new DevExpress.Web.ASPxClasses.BorderWrapper();
     }
-    public enum ErrorDisplayMode { ImageWithText, ImageWithTooltip }
+    public enum ErrorDisplayMode { ImageWithText, ImageWithTooltip, Text }
     public class ErrorFrameStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
         public DevExpress.Web.ASPxClasses.Paddings ErrorTextPaddings { get; } = new DevExpress.Web.ASPxClasses.Paddings();
     }
@@ -278,6 +337,8 @@ namespace DevExpress.Web.ASPxEditors {
     public class ListEditItem {
         public string Text { get; set; }
         public string ValueString { get; set; }
+        public bool Selected { get; set; }
+        public object Value { get { return ValueString; } set { ValueString = value?.ToString(); } }
     }
     public class ListEditItemCollection : DevExpress.Web.ASPxClasses.Collection<DevExpress.Web.ASPxEditors.ListEditItem> {
     }
@@ -298,6 +359,7 @@ namespace DevExpress.Web.ASPxEditors {
         public string Validation { get; set; }
     }
     public class TextBoxProperties {
+        public string DisplayFormatString { get; set; }
         public bool EncodeHtml { get; set; }
     }
     public class ValidationPattern {
@@ -315,5 +377,14 @@ namespace DevExpress.Web.ASPxEditors {
         public bool SetFocusOnError { get; set; }
         public bool ValidateOnLeave { get; set; }
         public string ValidationGroup { get; set; }
+    }
+    // Reads a type from its name in the markup (ValueType="System.String").
+    public class TypeNameConverter : System.ComponentModel.TypeConverter {
+        public override bool CanConvertFrom(System.ComponentModel.ITypeDescriptorContext context, System.Type sourceType) => sourceType == typeof(string);
+        public override object ConvertFrom(System.ComponentModel.ITypeDescriptorContext context, System.Globalization.CultureInfo culture, object value) => System.Type.GetType((string)value, true);
+        public override bool CanConvertTo(System.ComponentModel.ITypeDescriptorContext context, System.Type destinationType) =>
+            destinationType == typeof(System.ComponentModel.Design.Serialization.InstanceDescriptor);
+        public override object ConvertTo(System.ComponentModel.ITypeDescriptorContext context, System.Globalization.CultureInfo culture, object value, System.Type destinationType) =>
+            new System.ComponentModel.Design.Serialization.InstanceDescriptor(typeof(System.Type).GetMethod("GetType", new[] { typeof(string) }), new object[] { ((System.Type)value).AssemblyQualifiedName });
     }
 }

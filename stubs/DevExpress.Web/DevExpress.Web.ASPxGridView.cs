@@ -2,14 +2,18 @@
 using System.Web.UI;
 using System.Web.UI.WebControls;
 namespace DevExpress.Web.ASPxGridView {
-    public class ASPxGridView : DevExpress.Web.ASPxClasses.ASPxWebControl {
+    public class ASPxGridView : DevExpress.Web.ASPxClasses.ASPxWebControl, IPostBackEventHandler {
         public bool AutoGenerateColumns { get; set; }
+        public event System.EventHandler BeforePerformDataSelect;
         public string Caption { get; set; }
         public string ClientInstanceName { get; set; }
+        public GridViewClientSideEvents ClientSideEvents { get; } = new GridViewClientSideEvents();
         public GridViewColumnCollection Columns { get; } = new GridViewColumnCollection();
         public event ASPxGridViewCustomCallbackEventHandler CustomCallback;
         public string DataSourceID { get; set; }
+        public bool EnableRowsCache { get; set; }
         public event ASPxGridViewTableDataCellEventHandler HtmlDataCellPrepared;
+        public event ASPxGridViewTableRowEventHandler HtmlRowCreated;
         public GridViewImages Images { get; } = new GridViewImages();
         public GridViewEditorImages ImagesEditors { get; } = new GridViewEditorImages();
         public DevExpress.Web.ASPxEditors.FilterControlImages ImagesFilterControl { get; } = new DevExpress.Web.ASPxEditors.FilterControlImages();
@@ -18,22 +22,105 @@ namespace DevExpress.Web.ASPxGridView {
         public WebDataSelection Selection { get; } = new WebDataSelection();
         public ASPxGridViewSettings Settings { get; } = new ASPxGridViewSettings();
         public ASPxGridViewBehaviorSettings SettingsBehavior { get; } = new ASPxGridViewBehaviorSettings();
+        public ASPxGridViewDetailSettings SettingsDetail { get; } = new ASPxGridViewDetailSettings();
         public ASPxGridViewLoadingPanelSettings SettingsLoadingPanel { get; } = new ASPxGridViewLoadingPanelSettings();
         public ASPxGridViewPagerSettings SettingsPager { get; } = new ASPxGridViewPagerSettings();
         public ASPxGridViewPopupControlSettings SettingsPopup { get; } = new ASPxGridViewPopupControlSettings();
         public GridViewStyles Styles { get; } = new GridViewStyles();
         public GridViewEditorStyles StylesEditors { get; } = new GridViewEditorStyles();
         public GridViewPagerStyles StylesPager { get; } = new GridViewPagerStyles();
+        public GridViewTemplates Templates { get; } = new GridViewTemplates();
         private readonly System.Collections.Generic.List<object> rows = new System.Collections.Generic.List<object>();
         // The rows are the records the data source named by DataSourceID selects when the grid binds.
         protected override void OnDataBinding(System.EventArgs e) {
             base.OnDataBinding(e);
             rows.Clear();
+            BeforePerformDataSelect?.Invoke(this, System.EventArgs.Empty);
             var source = FindDataSource();
             if (source != null)
                 source.GetView(string.Empty).Select(DataSourceSelectArguments.Empty, data => {
                     if (data != null) foreach (object row in data) rows.Add(row);
                 });
+            CreateTemplates();
+        }
+        // Each row's template cells and detail row hold the controls their templates make, bound to the row.
+        private readonly System.Collections.Generic.Dictionary<string, Control> templates = new System.Collections.Generic.Dictionary<string, Control>();
+        private void CreateTemplates() {
+            Controls.Clear();
+            templates.Clear();
+            for (int i = 0; i < rows.Count; i++) {
+                object key = string.IsNullOrEmpty(KeyFieldName) ? null : DataBinder.Eval(rows[i], KeyFieldName);
+                for (int c = 0; c < Columns.Count; c++) {
+                    var template = (Columns[c] as GridViewDataTextColumn)?.DataItemTemplate;
+                    if (template != null) AddTemplate(i + "_" + c, template, new GridViewDataItemTemplateContainer(i, key, rows[i]));
+                }
+                if (SettingsDetail.ShowDetailRow && Templates.DetailRow != null)
+                    AddTemplate("D" + i, Templates.DetailRow, new GridViewDetailRowTemplateContainer(i, key));
+            }
+        }
+        private void AddTemplate(string id, ITemplate template, Control container) {
+            container.ID = "R" + id;
+            template.InstantiateIn(container);
+            Controls.Add(container);
+            container.DataBind();
+            templates[id] = container;
+        }
+        // A grid with a data source binds itself before it renders unless the page bound it.
+        private bool bound;
+        public override void DataBind() { base.DataBind(); bound = true; }
+        protected override void OnPreRender(System.EventArgs e) {
+            base.OnPreRender(e);
+            if (!bound && !string.IsNullOrEmpty(DataSourceID)) DataBind();
+        }
+        // A client PerformCallback posts the form back with the grid as the event target and its argument.
+        public void RaisePostBackEvent(string eventArgument) {
+            CustomCallback?.Invoke(this, new ASPxGridViewCustomCallbackEventArgs(eventArgument));
+        }
+        // A table: a header of the visible columns' captions, then one row per record; the page may mark each cell.
+        protected override void RenderContents(HtmlTextWriter writer) {
+            var columns = new System.Collections.Generic.List<GridViewColumn>();
+            foreach (GridViewColumn column in Columns)
+                if (column.Visible && (!string.IsNullOrEmpty(column.FieldName) || (column as GridViewDataTextColumn)?.DataItemTemplate != null)) columns.Add(column);
+            columns.Sort((a, b) => a.VisibleIndex.CompareTo(b.VisibleIndex));
+            var table = new Table { CssClass = "dxgvTable" };
+            var header = new TableRow();
+            foreach (var column in columns) header.Cells.Add(new TableHeaderCell { Text = System.Web.HttpUtility.HtmlEncode(column.Caption ?? column.FieldName) });
+            table.Rows.Add(header);
+            for (int i = 0; i < rows.Count; i++) {
+                var row = new TableRow { CssClass = "dxgvDataRow" };
+                object key = string.IsNullOrEmpty(KeyFieldName) ? null : DataBinder.Eval(rows[i], KeyFieldName);
+                HtmlRowCreated?.Invoke(this, new ASPxGridViewTableRowEventArgs { RowType = GridViewRowType.Data, KeyValue = key, Row = row });
+                foreach (var column in columns) {
+                    Control template;
+                    if (templates.TryGetValue(i + "_" + ((System.Collections.IList)Columns).IndexOf(column), out template)) {
+                        var templateCell = new TableCell();
+                        templateCell.Controls.Add(new TemplateView(template));
+                        row.Cells.Add(templateCell);
+                        continue;
+                    }
+                    object value = DataBinder.Eval(rows[i], column.FieldName);
+                    string format = (column as GridViewDataDateColumn)?.PropertiesDateEdit.DisplayFormatString ?? (column as GridViewDataTextColumn)?.PropertiesTextEdit.DisplayFormatString;
+                    string text = string.Format(format == null ? "{0}" : format.Contains("{0") ? format : "{0:" + format + "}", value);
+                    var cell = new TableCell { Text = (column as GridViewDataDateColumn)?.PropertiesDateEdit.EncodeHtml == false ? text : System.Web.HttpUtility.HtmlEncode(text) };
+                    HtmlDataCellPrepared?.Invoke(this, new ASPxGridViewTableDataCellEventArgs(column, cell, value, string.IsNullOrEmpty(KeyFieldName) ? null : DataBinder.Eval(rows[i], KeyFieldName), i, rows[i]));
+                    row.Cells.Add(cell);
+                }
+                table.Rows.Add(row);
+                Control detail;
+                if (templates.TryGetValue("D" + i, out detail)) {
+                    var detailRow = new TableRow { CssClass = "dxgvDetailRow" };
+                    detailRow.Cells.Add(new TableCell { ColumnSpan = columns.Count });
+                    detailRow.Cells[0].Controls.Add(new TemplateView(detail));
+                    table.Rows.Add(detailRow);
+                }
+            }
+            table.RenderControl(writer);
+        }
+        // Renders a template's container (a child of the grid) where the table puts it.
+        private class TemplateView : Control {
+            private readonly Control container;
+            public TemplateView(Control container) { this.container = container; }
+            protected override void Render(HtmlTextWriter writer) { container.RenderControl(writer); }
         }
         private IDataSource FindDataSource() {
             if (string.IsNullOrEmpty(DataSourceID)) return null;
@@ -71,7 +158,13 @@ namespace DevExpress.Web.ASPxGridView {
         public bool AllowDragDrop { get; set; }
         public bool AllowFocusedRow { get; set; }
         public bool AllowGroup { get; set; }
+        public bool AllowMultiSelection { get; set; }
         public bool AllowSort { get; set; }
+    }
+    public class ASPxGridViewDetailSettings {
+        public bool AllowOnlyOneMasterRowExpanded { get; set; }
+        public bool IsDetailGrid { get; set; }
+        public bool ShowDetailRow { get; set; }
     }
     public delegate void ASPxGridViewCustomCallbackEventHandler(object sender, ASPxGridViewCustomCallbackEventArgs e);
     public class ASPxGridViewLoadingPanelSettings : DevExpress.Web.ASPxClasses.SettingsLoadingPanel {
@@ -93,6 +186,7 @@ namespace DevExpress.Web.ASPxGridView {
         public bool ShowGroupButtons { get; set; }
     }
     public delegate void ASPxGridViewTableDataCellEventHandler(object sender, ASPxGridViewTableDataCellEventArgs e);
+    public delegate void ASPxGridViewTableRowEventHandler(object sender, ASPxGridViewTableRowEventArgs e);
     public class ASPxGridViewTableRowEventArgs : System.EventArgs {
         public object KeyValue { get; set; }
         public TableRow Row { get; set; }
@@ -107,7 +201,7 @@ namespace DevExpress.Web.ASPxGridView {
         public DevExpress.Utils.DefaultBoolean Wrap { get; set; }
     }
     public class GridViewColumn {
-        public bool Visible { get; set; }
+        public bool Visible { get; set; } = true;
         public int VisibleIndex { get; set; }
         public string FieldName { get; set; }
         public bool ShowInCustomizationForm { get; set; }
@@ -117,6 +211,9 @@ namespace DevExpress.Web.ASPxGridView {
         public string Name { get; set; }
         public bool ReadOnly { get; set; }
         public Unit Width { get; set; }
+    }
+    public class GridViewClientSideEvents {
+        public string SelectionChanged { get; set; }
     }
     public class GridViewColumnCollection : DevExpress.Web.ASPxClasses.Collection<DevExpress.Web.ASPxGridView.GridViewColumn> {
     }
@@ -136,9 +233,11 @@ namespace DevExpress.Web.ASPxGridView {
     public class GridViewDataRowStyle : DevExpress.Web.ASPxClasses.AppearanceStyle {
     }
     public class GridViewDataTextColumn : GridViewColumn {
+        [TemplateContainer(typeof(GridViewDataItemTemplateContainer))]
         public ITemplate DataItemTemplate { get; set; }
         public GridColumnEditFormSettings EditFormSettings { get; } = new GridColumnEditFormSettings();
         public DevExpress.Web.ASPxEditors.TextBoxProperties PropertiesTextEdit { get; } = new DevExpress.Web.ASPxEditors.TextBoxProperties();
+        public string ToolTip { get; set; }
     }
     public class GridViewEditFormPopupSettings {
         public Unit Width { get; set; }
@@ -162,6 +261,8 @@ namespace DevExpress.Web.ASPxGridView {
         public DevExpress.Utils.DefaultBoolean Wrap { get; set; }
     }
     public class GridViewImages : DevExpress.Web.ASPxClasses.ImagesBase {
+        public DevExpress.Web.ASPxClasses.ImageProperties FilterRowButton { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
+        public string ImageFolder { get; set; }
         public DevExpress.Web.ASPxClasses.ImageProperties HeaderActiveFilter { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
         public DevExpress.Web.ASPxClasses.ImageProperties HeaderFilter { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
         public DevExpress.Web.ASPxClasses.ImageProperties HeaderSortDown { get; } = new DevExpress.Web.ASPxClasses.ImageProperties();
@@ -185,19 +286,45 @@ namespace DevExpress.Web.ASPxGridView {
         public GridViewHeaderStyle Header { get; } = new GridViewHeaderStyle();
         public DevExpress.Web.ASPxClasses.LoadingPanelStyle LoadingPanel { get; } = new DevExpress.Web.ASPxClasses.LoadingPanelStyle();
     }
+    public class GridViewTemplates {
+        [TemplateContainer(typeof(GridViewDetailRowTemplateContainer))]
+        public ITemplate DetailRow { get; set; }
+    }
     // The grid's selected rows, by key.
     public class WebDataSelection {
         private readonly System.Collections.Generic.HashSet<object> keys = new System.Collections.Generic.HashSet<object>();
         public void UnselectAll() { keys.Clear(); }
     }
     public class ASPxGridViewCustomCallbackEventArgs : System.EventArgs {
+        public ASPxGridViewCustomCallbackEventArgs(string parameters) { Parameters = parameters; }
+        public string Parameters { get; }
     }
+    // One data cell as it is about to render: its column, its table cell, its value and its row.
     public class ASPxGridViewTableDataCellEventArgs : System.EventArgs {
+        private readonly object row;
+        public ASPxGridViewTableDataCellEventArgs(GridViewColumn column, TableCell cell, object value, object keyValue, int visibleIndex, object row) {
+            DataColumn = column; Cell = cell; CellValue = value; KeyValue = keyValue; VisibleIndex = visibleIndex; this.row = row;
+        }
+        public GridViewColumn DataColumn { get; }
+        public TableCell Cell { get; }
+        public object CellValue { get; }
+        public object KeyValue { get; }
+        public int VisibleIndex { get; }
+        public object GetValue(string fieldName) { return DataBinder.Eval(row, fieldName); }
     }
     // Holds the controls of one master row's detail row.
     public class GridViewDetailRowTemplateContainer : Control, INamingContainer {
         public GridViewDetailRowTemplateContainer(int visibleIndex, object keyValue) { VisibleIndex = visibleIndex; KeyValue = keyValue; }
         public int VisibleIndex { get; }
         public object KeyValue { get; }
+    }
+    // Holds the controls of one row's cell that a column's DataItemTemplate fills.
+    public class GridViewDataItemTemplateContainer : Control, INamingContainer, IDataItemContainer {
+        public GridViewDataItemTemplateContainer(int visibleIndex, object keyValue, object dataItem) { VisibleIndex = visibleIndex; KeyValue = keyValue; DataItem = dataItem; }
+        public int VisibleIndex { get; }
+        public object KeyValue { get; }
+        public object DataItem { get; }
+        public int DataItemIndex => VisibleIndex;
+        public int DisplayIndex => VisibleIndex;
     }
 }

@@ -13,6 +13,8 @@ namespace Site.Tests
         readonly string root = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../.."));
         readonly string run;
         public readonly string Address;
+        // The site's database folder (App_Data).
+        public string DataDirectory => Path.Combine(run, "site", "App_Data");
 
         public RunningSite()
         {
