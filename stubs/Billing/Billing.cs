@@ -1,13 +1,15 @@
 // Stand-in for the billing services the site calls: PayPal (express checkout) and the credit-card gateway.
 // They answer name=value pairs at the addresses web.config's appSettings PayPalUrl and CardGatewayUrl name,
 // which point at this machine (the site serves these handlers). Nothing is ever paid here: an order stays
-// unpaid and a card is declined unless a test's own call sets the order paid (METHOD=SetPaid&TOKEN=...)
-// or approves the card (METHOD=Approve&CARDNUMBER=...).
+// unpaid and a card is declined unless a test itself writes a file named after the order's token or the card
+// number into the site's private App_Data/Billing folder (no web request can set it).
 using System;
 using System.Collections.Concurrent;
 using System.Collections.Specialized;
 using System.Linq;
+using System.IO;
 using System.Web;
+using System.Web.Hosting;
 
 namespace Billing
 {
@@ -34,6 +36,12 @@ namespace Billing
 
         // What a browser sent here is shown.
         protected virtual string Page(NameValueCollection query) { return null; }
+
+        // Set only by a test's own call: a file App_Data/Billing/<token or card number>.
+        protected static bool SetByTest(string name)
+        {
+            return name.Length > 0 && File.Exists(Path.Combine(HostingEnvironment.MapPath("~/App_Data/Billing"), Path.GetFileName(name)));
+        }
     }
 
     // PayPal: SetExpressCheckout (AMT, DESC, RETURNURL, CANCELURL) gives a TOKEN for the order;
@@ -56,9 +64,8 @@ namespace Billing
                     answer["TOKEN"] = token;
                     break;
                 case "GetExpressCheckoutDetails":
-                case "SetPaid":
                     if (!orders.TryGetValue(request["TOKEN"] ?? "", out order)) { answer["ACK"] = "Failure"; break; }
-                    if (request["METHOD"] == "SetPaid") order.Paid = true;
+                    if (SetByTest(request["TOKEN"])) order.Paid = true;
                     answer["ACK"] = "Success";
                     answer["TOKEN"] = request["TOKEN"];
                     answer["AMT"] = order.Amount;
@@ -76,6 +83,7 @@ namespace Billing
         {
             Order order;
             if (!orders.TryGetValue(query["token"] ?? "", out order)) return "<html><body><p>PayPal stand-in: no such order.</p></body></html>";
+            if (SetByTest(query["token"])) order.Paid = true;
             return string.Format("<html><body><p>PayPal stand-in: {0}, ${1}: {2}.</p><p><a href=\"{3}\">Return to the site</a></p></body></html>",
                 HttpUtility.HtmlEncode(order.Description), HttpUtility.HtmlEncode(order.Amount),
                 order.Paid ? "paid" : "not paid (this stand-in takes no payment)",
@@ -86,14 +94,11 @@ namespace Billing
     // The card gateway: Charge (CARDNUMBER, AMOUNT) answers RESULT=Declined unless the card was approved.
     public class CardGateway : Service
     {
-        static readonly ConcurrentDictionary<string, bool> approved = new ConcurrentDictionary<string, bool>();
-
         protected override NameValueCollection Answer(NameValueCollection request)
         {
             var answer = new NameValueCollection();
             string card = request["CARDNUMBER"] ?? "";
-            if (request["METHOD"] == "Approve") approved[card] = true;
-            bool ok = approved.ContainsKey(card);
+            bool ok = SetByTest(card);
             answer["RESULT"] = ok ? "Approved" : "Declined";
             if (ok && request["METHOD"] == "Charge") answer["TRANSACTIONID"] = Guid.NewGuid().ToString("N");
             return answer;

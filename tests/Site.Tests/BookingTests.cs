@@ -183,7 +183,7 @@ namespace Site.Tests
             Assert.Contains("Your card was declined.", Callback(member, "getCreditCardPayment", day, "tbCardNumber", "4111111111111111"));
             Assert.False(Paid(day));
 
-            site.Request("Billing/PayPal.axd", form: Form("METHOD", "SetPaid", "TOKEN", token));
+            site.SetPaid(token);
             Assert.True(WindowShown(Callback(member, "checkIfPayPalCompleted", day), 1));
             Assert.True(Paid(day));
 

@@ -134,8 +134,7 @@ namespace Site.Tests
         {
             var (cookies, number) = Member();
             string card = "4111" + DateTime.Now.Ticks.ToString().Substring(6);
-            using (var client = new WebClient())
-                client.UploadValues(site.Address + "Billing/Gateway.axd", new System.Collections.Specialized.NameValueCollection { { "METHOD", "Approve" }, { "CARDNUMBER", card } });
+            site.SetPaid(card);
 
             Assert.True(WindowShown(PayByCard(cookies, "0.50", card), "PaymentSelector", 0));
             string page = PayByCard(cookies, "$20.00", card);

@@ -16,6 +16,13 @@ namespace Site.Tests
         // The site's database folder (App_Data).
         public string DataDirectory => Path.Combine(run, "site", "App_Data");
 
+        // The billing stand-in's switch: an order (its token) paid, or a card approved.
+        public void SetPaid(string tokenOrCard)
+        {
+            Directory.CreateDirectory(Path.Combine(DataDirectory, "Billing"));
+            File.WriteAllText(Path.Combine(DataDirectory, "Billing", tokenOrCard), "");
+        }
+
         public RunningSite()
         {
             var listener = new TcpListener(IPAddress.Loopback, 0);
