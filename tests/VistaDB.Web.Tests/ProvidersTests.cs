@@ -205,6 +205,13 @@ namespace VistaDB.Web.Tests
 
             var read = profiles.GetPropertyValues(context, new SettingsPropertyCollection { phone });
             Assert.Equal("555 0101", read["Phone"].PropertyValue);
+
+            // Another member's value stays his own when the first one's changes.
+            var other = new SettingsContext { ["UserName"] = "hal", ["IsAuthenticated"] = true };
+            profiles.SetPropertyValues(other, new SettingsPropertyValueCollection { new SettingsPropertyValue(phone) { PropertyValue = "555 0202" } });
+            profiles.SetPropertyValues(context, new SettingsPropertyValueCollection { new SettingsPropertyValue(phone) { PropertyValue = "555 0303" } });
+            Assert.Equal("555 0202", profiles.GetPropertyValues(other, new SettingsPropertyCollection { phone })["Phone"].PropertyValue);
+            Assert.Equal("555 0303", profiles.GetPropertyValues(context, new SettingsPropertyCollection { phone })["Phone"].PropertyValue);
         }
     }
 }

@@ -115,6 +115,12 @@ namespace VistaDB.Web.AspNetTables
         public static bool FilterById(long userId, IVistaDBTable table)
         {
             table.ActiveIndex = FKEY_USERS;
+            table.GetScope(out IVistaDBRow top, out IVistaDBRow bottom);
+            top.InitTop();
+            bottom.InitBottom();
+            top[USER_ID].Value = userId;
+            bottom[USER_ID].Value = userId;
+            table.SetScope(top, bottom);
             IVistaDBRow entry = table.CurrentKey;
             entry.InitTop();
             entry[USER_ID].Value = userId;
