@@ -3,7 +3,6 @@ using System.IO;
 using System.Linq;
 using System.Net;
 using System.Text.RegularExpressions;
-using Mono.Data.Sqlite;
 using Xunit;
 
 namespace Site.Tests
@@ -12,7 +11,6 @@ namespace Site.Tests
     // Each test works on a day of its own; the courts and the bookings it starts from are put in the database directly.
     public class BookingTests : IClassFixture<RunningSite>
     {
-        const string Password = "secret#1";
         readonly RunningSite site;
         readonly int courtA, courtB;
 
@@ -23,22 +21,7 @@ namespace Site.Tests
             courtB = Court("Court B", 2);
         }
 
-        SqliteConnection Database()
-        {
-            var connection = new SqliteConnection("Data Source=" + Path.Combine(site.DataDirectory, "TortaTra.vdb4"));
-            connection.Open();
-            return connection;
-        }
-
-        object Scalar(string sql, params object[] parameters)
-        {
-            using (var connection = Database())
-            using (var command = new SqliteCommand(sql, connection))
-            {
-                for (int i = 0; i < parameters.Length; i += 2) command.Parameters.AddWithValue((string)parameters[i], parameters[i + 1]);
-                return command.ExecuteScalar();
-            }
-        }
+        object Scalar(string sql, params object[] parameters) => site.Scalar(sql, parameters);
 
         // A tennis court (the first facility), put in once.
         int Court(string name, int number)
@@ -49,26 +32,10 @@ namespace Site.Tests
             return 100 + number;
         }
 
-        static string Form(params string[] pairs) =>
-            string.Join("&", Enumerable.Range(0, pairs.Length / 2).Select(i => Uri.EscapeDataString(pairs[2 * i]) + "=" + Uri.EscapeDataString(pairs[2 * i + 1])));
-
-        static string Hidden(string text, string name) => Regex.Match(text, "name=\"" + name + "\" id=\"" + name + "\" value=\"([^\"]*)\"").Groups[1].Value;
+        static string Form(params string[] pairs) => RunningSite.Form(pairs);
 
         // A new member, signed in: the cookies of the visit.
-        CookieContainer Member()
-        {
-            string userName = "b" + Guid.NewGuid().ToString("N").Substring(0, 12);
-            var cookies = new CookieContainer();
-            site.Request("CreateUser.aspx", cookies: cookies, form: Form("__EVENTTARGET", "cbPanel", "__EVENTARGUMENT", "0",
-                "ASPxTextBoxLastName", "Rio", "ASPxTextBoxFirstName", "Calle", "ASPxTextBoxUserName", userName,
-                "ASPxTextBoxContactNumber", "555 0100", "ASPxTextBoxEmailAddress", userName + "@example.com",
-                "ASPxTextBoxPassword1", Password, "ASPxTextBoxPassword2", Password));
-            string page = site.Request("UserLogin.aspx", cookies: cookies).Text;
-            site.Request("UserLogin.aspx", cookies: cookies, form: Form("__VIEWSTATE", Hidden(page, "__VIEWSTATE"),
-                "__EVENTVALIDATION", Hidden(page, "__EVENTVALIDATION"), "ctl00$mainContent$Login1$UserName", userName,
-                "ctl00$mainContent$Login1$Password", Password, "ctl00$mainContent$Login1$LoginButton", "Log In"));
-            return cookies;
-        }
+        CookieContainer Member() => site.NewMember().Cookies;
 
         // Default.aspx's callback panel for the tennis courts on a day, with the request panel's fields.
         string Callback(CookieContainer cookies, string argument, DateTime day, params string[] fields)

@@ -3,7 +3,6 @@ using System.IO;
 using System.Linq;
 using System.Net;
 using System.Text.RegularExpressions;
-using Mono.Data.Sqlite;
 using Xunit;
 
 namespace Site.Tests
@@ -12,42 +11,16 @@ namespace Site.Tests
     // signed-in member; the rows they start from are put in the database directly.
     public class PersistentPagesTests : IClassFixture<RunningSite>
     {
-        const string Password = "secret#1";
         readonly RunningSite site;
 
         public PersistentPagesTests(RunningSite site) { this.site = site; }
 
-        object Scalar(string sql, params object[] parameters)
-        {
-            using (var connection = new SqliteConnection("Data Source=" + Path.Combine(site.DataDirectory, "TortaTra.vdb4")))
-            using (var command = new SqliteCommand(sql, connection))
-            {
-                connection.Open();
-                for (int i = 0; i < parameters.Length; i += 2) command.Parameters.AddWithValue((string)parameters[i], parameters[i + 1]);
-                return command.ExecuteScalar();
-            }
-        }
+        object Scalar(string sql, params object[] parameters) => site.Scalar(sql, parameters);
 
-        static string Form(params string[] pairs) =>
-            string.Join("&", Enumerable.Range(0, pairs.Length / 2).Select(i => Uri.EscapeDataString(pairs[2 * i]) + "=" + Uri.EscapeDataString(pairs[2 * i + 1])));
-
-        static string Hidden(string text, string name) => Regex.Match(text, "name=\"" + name + "\" id=\"" + name + "\" value=\"([^\"]*)\"").Groups[1].Value;
+        static string Form(params string[] pairs) => RunningSite.Form(pairs);
 
         // A new member, signed in: the cookies of the visit and the membership number.
-        (CookieContainer Cookies, string Number) Member()
-        {
-            string userName = "p" + Guid.NewGuid().ToString("N").Substring(0, 12);
-            var cookies = new CookieContainer();
-            site.Request("CreateUser.aspx", cookies: cookies, form: Form("__EVENTTARGET", "cbPanel", "__EVENTARGUMENT", "0",
-                "ASPxTextBoxLastName", "Rio", "ASPxTextBoxFirstName", "Calle", "ASPxTextBoxUserName", userName,
-                "ASPxTextBoxContactNumber", "555 0100", "ASPxTextBoxEmailAddress", userName + "@example.com",
-                "ASPxTextBoxPassword1", Password, "ASPxTextBoxPassword2", Password));
-            string page = site.Request("UserLogin.aspx", cookies: cookies).Text;
-            site.Request("UserLogin.aspx", cookies: cookies, form: Form("__VIEWSTATE", Hidden(page, "__VIEWSTATE"),
-                "__EVENTVALIDATION", Hidden(page, "__EVENTVALIDATION"), "ctl00$mainContent$Login1$UserName", userName,
-                "ctl00$mainContent$Login1$Password", Password, "ctl00$mainContent$Login1$LoginButton", "Log In"));
-            return (cookies, (string)Scalar("SELECT MembNumber FROM Members WHERE UserName = @u", "@u", userName));
-        }
+        (CookieContainer Cookies, string Number) Member() => site.NewMember();
 
         // A page's callback panel, with the page's fields (names without the content prefix).
         string Callback(CookieContainer cookies, string page, string argument, params string[] fields) =>

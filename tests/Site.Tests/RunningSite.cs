@@ -1,9 +1,12 @@
 using System;
 using System.Diagnostics;
 using System.IO;
+using System.Linq;
 using System.Net;
 using System.Net.Sockets;
 using System.Text;
+using System.Text.RegularExpressions;
+using Mono.Data.Sqlite;
 
 namespace Site.Tests
 {
@@ -21,6 +24,51 @@ namespace Site.Tests
         {
             Directory.CreateDirectory(Path.Combine(DataDirectory, "Billing"));
             File.WriteAllText(Path.Combine(DataDirectory, "Billing", tokenOrCard), "");
+        }
+
+        public const string Password = "secret#1";
+
+        public static string Form(params string[] pairs) =>
+            string.Join("&", Enumerable.Range(0, pairs.Length / 2).Select(i => Uri.EscapeDataString(pairs[2 * i]) + "=" + Uri.EscapeDataString(pairs[2 * i + 1])));
+
+        public static string Hidden(string text, string name) => Regex.Match(text, "name=\"" + name + "\" id=\"" + name + "\" value=\"([^\"]*)\"").Groups[1].Value;
+
+        // A query on the site's database, with its parameters as name, value pairs.
+        public object Scalar(string sql, params object[] parameters)
+        {
+            using (var connection = new SqliteConnection("Data Source=" + Path.Combine(DataDirectory, "TortaTra.vdb4")))
+            using (var command = new SqliteCommand(sql, connection))
+            {
+                connection.Open();
+                for (int i = 0; i < parameters.Length; i += 2) command.Parameters.AddWithValue((string)parameters[i], parameters[i + 1]);
+                return command.ExecuteScalar();
+            }
+        }
+
+        // CreateUser.aspx's callback: answers the page.
+        public string CreateAccount(CookieContainer cookies, string userName, string password = Password, string again = Password) =>
+            Request("CreateUser.aspx", cookies: cookies, form: Form("__EVENTTARGET", "cbPanel", "__EVENTARGUMENT", "0",
+                "ASPxTextBoxLastName", "Rio", "ASPxTextBoxFirstName", "Calle", "ASPxTextBoxUserName", userName,
+                "ASPxTextBoxContactNumber", "555 0100", "ASPxTextBoxEmailAddress", userName + "@example.com",
+                "ASPxTextBoxPassword1", password, "ASPxTextBoxPassword2", again)).Text;
+
+        // Signs in through UserLogin.aspx's Login control; answers the page it lands on.
+        public string SignIn(CookieContainer cookies, string userName, string password)
+        {
+            string page = Request("UserLogin.aspx", cookies: cookies).Text;
+            return Request("UserLogin.aspx", cookies: cookies, form: Form("__VIEWSTATE", Hidden(page, "__VIEWSTATE"),
+                "__EVENTVALIDATION", Hidden(page, "__EVENTVALIDATION"), "ctl00$mainContent$Login1$UserName", userName,
+                "ctl00$mainContent$Login1$Password", password, "ctl00$mainContent$Login1$LoginButton", "Log In")).Text;
+        }
+
+        // A new member, signed in: the cookies of the visit and the membership number.
+        public (CookieContainer Cookies, string Number) NewMember()
+        {
+            string userName = "m" + Guid.NewGuid().ToString("N").Substring(0, 12);
+            var cookies = new CookieContainer();
+            CreateAccount(cookies, userName);
+            SignIn(cookies, userName, Password);
+            return (cookies, (string)Scalar("SELECT MembNumber FROM Members WHERE UserName = @u", "@u", userName));
         }
 
         public RunningSite()

@@ -10,29 +10,22 @@ namespace Site.Tests
     // The account pages through the running site: create an account, sign in, change the password, lost details.
     public class SignInTests : IClassFixture<RunningSite>
     {
-        const string Password = "secret#1";
+        const string Password = RunningSite.Password;
         readonly RunningSite site;
 
         public SignInTests(RunningSite site) { this.site = site; }
 
         static string NewUserName() => "u" + Guid.NewGuid().ToString("N").Substring(0, 12);
 
-        static string Form(params string[] pairs) =>
-            string.Join("&", Enumerable.Range(0, pairs.Length / 2).Select(i => Uri.EscapeDataString(pairs[2 * i]) + "=" + Uri.EscapeDataString(pairs[2 * i + 1])));
+        static string Form(params string[] pairs) => RunningSite.Form(pairs);
 
         static string Element(string text, string id) => Regex.Match(text, "id=\"" + id + "\"[^>]*>([^<]*)<").Groups[1].Value.Trim();
-
-        static string Hidden(string text, string name) => Regex.Match(text, "name=\"" + name + "\" id=\"" + name + "\" value=\"([^\"]*)\"").Groups[1].Value;
 
         // CreateUser.aspx's callback; answers the text of testLabel and the cookies (session) of the visit.
         (string Label, CookieContainer Cookies) CreateAccount(string userName, string password = Password, string again = Password)
         {
             var cookies = new CookieContainer();
-            var (_, text, _) = site.Request("CreateUser.aspx", cookies: cookies, form: Form("__EVENTTARGET", "cbPanel", "__EVENTARGUMENT", "0",
-                "ASPxTextBoxLastName", "Rio", "ASPxTextBoxFirstName", "Calle", "ASPxTextBoxUserName", userName,
-                "ASPxTextBoxContactNumber", "555 0100", "ASPxTextBoxEmailAddress", userName + "@example.com",
-                "ASPxTextBoxPassword1", password, "ASPxTextBoxPassword2", again));
-            return (Element(text, "testLabel"), cookies);
+            return (Element(site.CreateAccount(cookies, userName, password, again), "testLabel"), cookies);
         }
 
         // Creates an account and answers the membership number the completion page shows.
@@ -43,14 +36,7 @@ namespace Site.Tests
             return Regex.Match(site.Request("NewUserAppCompleted.aspx", cookies: cookies).Text, @"membership number is <b>(\w+)</b>").Groups[1].Value;
         }
 
-        // Signs in through UserLogin.aspx's Login control; answers the page it lands on.
-        string SignIn(CookieContainer cookies, string userName, string password)
-        {
-            string page = site.Request("UserLogin.aspx", cookies: cookies).Text;
-            return site.Request("UserLogin.aspx", cookies: cookies, form: Form("__VIEWSTATE", Hidden(page, "__VIEWSTATE"),
-                "__EVENTVALIDATION", Hidden(page, "__EVENTVALIDATION"), "ctl00$mainContent$Login1$UserName", userName,
-                "ctl00$mainContent$Login1$Password", password, "ctl00$mainContent$Login1$LoginButton", "Log In")).Text;
-        }
+        string SignIn(CookieContainer cookies, string userName, string password) => site.SignIn(cookies, userName, password);
 
         // MyPassword.aspx's callback; answers the page.
         string ChangePassword(CookieContainer cookies, string current, string password, string again)
