@@ -1,7 +1,5 @@
 using System;
-using System.Configuration;
 using System.Web.Security;
-using VistaDB.Provider;
 
 namespace CalleRio
 {
@@ -59,19 +57,14 @@ namespace CalleRio
                     testLabel.Text = "The account could not be created (" + status + ").";
                     return;
             }
-            using (var connection = new VistaDBConnection(ConfigurationManager.ConnectionStrings["VDBConnectionString2"].ConnectionString))
-            using (var command = new VistaDBCommand("INSERT INTO Members (MemberID, MembNumber, FirstName, LastName, UserName, ContactNumber, EmailAddress) " +
-                "SELECT COALESCE(MAX(MemberID), 0) + 1, CAST(COALESCE(MAX(MemberID), 0) + 1 AS NVARCHAR(20)), @FirstName, @LastName, @UserName, @ContactNumber, @EmailAddress FROM Members", connection))
+            using (var connection = SiteDatabase.Open())
             {
-                command.Parameters.AddWithValue("@FirstName", ASPxTextBoxFirstName.Text);
-                command.Parameters.AddWithValue("@LastName", ASPxTextBoxLastName.Text);
-                command.Parameters.AddWithValue("@UserName", ASPxTextBoxUserName.Text);
-                command.Parameters.AddWithValue("@ContactNumber", ASPxTextBoxContactNumber.Text);
-                command.Parameters.AddWithValue("@EmailAddress", ASPxTextBoxEmailAddress.Text);
-                connection.Open();
-                command.ExecuteNonQuery();
-                command.CommandText = "SELECT MembNumber FROM Members WHERE UserName = @UserName";
-                Session["NewMembNumber"] = Convert.ToString(command.ExecuteScalar());
+                SiteDatabase.Command(connection, "INSERT INTO Members (MemberID, MembNumber, FirstName, LastName, UserName, ContactNumber, EmailAddress) " +
+                    "SELECT COALESCE(MAX(MemberID), 0) + 1, CAST(COALESCE(MAX(MemberID), 0) + 1 AS NVARCHAR(20)), @FirstName, @LastName, @UserName, @ContactNumber, @EmailAddress FROM Members",
+                    "@FirstName", ASPxTextBoxFirstName.Text, "@LastName", ASPxTextBoxLastName.Text, "@UserName", ASPxTextBoxUserName.Text,
+                    "@ContactNumber", ASPxTextBoxContactNumber.Text, "@EmailAddress", ASPxTextBoxEmailAddress.Text).ExecuteNonQuery();
+                Session["NewMembNumber"] = Convert.ToString(SiteDatabase.Command(connection, "SELECT MembNumber FROM Members WHERE UserName = @UserName",
+                    "@UserName", ASPxTextBoxUserName.Text).ExecuteScalar());
             }
         }
 

@@ -1,8 +1,6 @@
 using System;
-using System.Configuration;
 using System.Net.Mail;
 using System.Web.Security;
-using VistaDB.Provider;
 
 namespace CalleRio
 {
@@ -23,13 +21,9 @@ namespace CalleRio
         protected void cbPanel_Callback(object sender, DevExpress.Web.ASPxClasses.CallbackEventArgsBase e)
         {
             string userName;
-            using (var connection = new VistaDBConnection(ConfigurationManager.ConnectionStrings["VDBConnectionString2"].ConnectionString))
-            using (var command = new VistaDBCommand("SELECT UserName FROM Members WHERE MembNumber = @MembNumber", connection))
-            {
-                command.Parameters.AddWithValue("@MembNumber", tbMembNumber.Text.Trim());
-                connection.Open();
-                userName = command.ExecuteScalar() as string;
-            }
+            using (var connection = SiteDatabase.Open())
+                userName = SiteDatabase.Command(connection, "SELECT UserName FROM Members WHERE MembNumber = @MembNumber",
+                    "@MembNumber", tbMembNumber.Text.Trim()).ExecuteScalar() as string;
             MembershipUser user = string.IsNullOrEmpty(userName) ? null : Membership.GetUser(userName);
             if (user == null)
             {
@@ -40,9 +34,7 @@ namespace CalleRio
             message.To.Add(user.Email);
             message.Subject = "Your login details";
             message.Body = "Username: " + user.UserName + "\r\nPassword: " + user.GetPassword();
-            // Mono's SmtpClient takes the sender from web.config's mailSettings but not the delivery method.
-            var settings = (System.Net.Configuration.SmtpSection)ConfigurationManager.GetSection("system.net/mailSettings/smtp");
-            new SmtpClient { DeliveryMethod = settings.DeliveryMethod, PickupDirectoryLocation = settings.SpecifiedPickupDirectory.PickupDirectoryLocation }.Send(message);
+            SiteMail.Client().Send(message);
             ASPxLabel1.Text = "Your username and password have been emailed to you.";
             btnSubmit.Text = "Continue";
         }

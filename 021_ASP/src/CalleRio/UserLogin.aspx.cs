@@ -1,6 +1,5 @@
 using System;
 using System.Configuration;
-using VistaDB.Provider;
 
 namespace CalleRio
 {
@@ -13,13 +12,9 @@ namespace CalleRio
         protected void Login1_LoggedIn(object sender, EventArgs e)
         {
             Session["ClubEvents"] = ConfigurationManager.AppSettings["ClubEvents"];
-            using (var connection = new VistaDBConnection(ConfigurationManager.ConnectionStrings["VDBConnectionString2"].ConnectionString))
-            using (var command = new VistaDBCommand("SELECT MembNumber FROM Members WHERE UserName = @UserName", connection))
-            {
-                command.Parameters.AddWithValue("@UserName", Login1.UserName);
-                connection.Open();
-                Session["TortaTra"] = Convert.ToString(command.ExecuteScalar());
-            }
+            using (var connection = SiteDatabase.Open())
+                Session["TortaTra"] = Convert.ToString(SiteDatabase.Command(connection, "SELECT MembNumber FROM Members WHERE UserName = @UserName",
+                    "@UserName", Login1.UserName).ExecuteScalar());
         }
     }
 }

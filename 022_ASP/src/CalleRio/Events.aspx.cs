@@ -190,14 +190,11 @@ namespace CalleRio
 
                 string sMsg;
                 string pass = "SMTP_PASSWORD_PLACEHOLDER";
-                SmtpClient smtpClient = new SmtpClient();
+                SmtpClient smtpClient = SiteMail.Client();
                 smtpClient.UseDefaultCredentials = false;
                 smtpClient.Credentials = new System.Net.NetworkCredential("events.mailer@club.example", pass);
 
-                // the delivery web.config's mailSettings name (Mono's SmtpClient doesn't read it itself)
-                var mailSettings = (System.Net.Configuration.SmtpSection)System.Configuration.ConfigurationManager.GetSection("system.net/mailSettings/smtp");
-                smtpClient.DeliveryMethod = mailSettings.DeliveryMethod;
-                smtpClient.PickupDirectoryLocation = mailSettings.SpecifiedPickupDirectory.PickupDirectoryLocation;
+
                 smtpClient.EnableSsl = true;
 
                 sMsg = attend.Name + " has just subscribed to " + dc[0].Title;

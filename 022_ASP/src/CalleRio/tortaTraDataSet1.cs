@@ -2,6 +2,8 @@ using System;
 using System.Configuration;
 using System.Data;
 using System.Data.Common;
+using System.Net.Configuration;
+using System.Net.Mail;
 
 namespace CalleRio.tortaTraDataSet1TableAdapters
 {
@@ -69,6 +71,17 @@ namespace CalleRio
                 command.Parameters.Add(parameter);
             }
             return command;
+        }
+    }
+
+    // The site's mail, delivered as web.config's mailSettings say (Mono's SmtpClient takes the sender from them but
+    // not the delivery method).
+    static class SiteMail
+    {
+        public static SmtpClient Client()
+        {
+            var settings = (SmtpSection)ConfigurationManager.GetSection("system.net/mailSettings/smtp");
+            return new SmtpClient { DeliveryMethod = settings.DeliveryMethod, PickupDirectoryLocation = settings.SpecifiedPickupDirectory.PickupDirectoryLocation };
         }
     }
 }
