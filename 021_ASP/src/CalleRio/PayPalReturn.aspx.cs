@@ -1,6 +1,4 @@
 using System;
-using System.IO;
-using System.Xml;
 
 namespace CalleRio
 {
@@ -14,8 +12,7 @@ namespace CalleRio
         // PayPal sends the member back here: the order in the session, paid or not.
         protected void Page_Load(object sender, EventArgs e)
         {
-            basket order = Session["currentOrder"] == null ? null
-                : basket.XmlRestoreFrom<basket>(new XmlTextReader(new StringReader(Session["currentOrder"].ToString())));
+            basket order = basket.Current;
             ASPxLabel1.Text = order != null && order.IsPaid()
                 ? "Thank you, your payment has been received."
                 : "Your payment has not been completed.";

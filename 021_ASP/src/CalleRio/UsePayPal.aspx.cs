@@ -1,7 +1,5 @@
 using System;
-using System.IO;
 using System.Web;
-using System.Xml;
 
 namespace CalleRio
 {
@@ -14,9 +12,8 @@ namespace CalleRio
         // Sends the member to PayPal's checkout page for the order in the session (basket.ProcessPayPal made it).
         protected void Page_Load(object sender, EventArgs e)
         {
-            if (Session["currentOrder"] == null) return;
-            basket order = basket.XmlRestoreFrom<basket>(new XmlTextReader(new StringReader(Session["currentOrder"].ToString())));
-            if (order.CheckoutUrl != null) Response.Redirect(order.CheckoutUrl);
+            basket order = basket.Current;
+            if (order != null && order.CheckoutUrl != null) Response.Redirect(order.CheckoutUrl);
         }
 
         protected void btnCloseWindow_Click(object sender, EventArgs e)

@@ -1,15 +1,9 @@
 using System;
 using System.Collections.Specialized;
-using System.Configuration;
 using System.Globalization;
-using System.IO;
 using System.Linq;
-using System.Net;
-using System.Text;
 using System.Text.RegularExpressions;
-using System.Web;
 using System.Web.UI.WebControls;
-using System.Xml;
 using DevExpress.Data.Filtering;
 using DevExpress.Xpo;
 
@@ -47,11 +41,7 @@ namespace CalleRio
                 }
                 var order = new basket();
                 order.AddItem((string)Session["TortaTra"], "Payment to account", 1, amount);
-                string root = Request.Url.GetLeftPart(UriPartial.Authority) + Request.ApplicationPath.TrimEnd('/');
-                order.ProcessPayPal(root + "/PayPalReturn.aspx", root + "/PayPalReturn.aspx", root + "/AccountDetails.aspx", true);
-                var text = new StringWriter();
-                order.XmlPersistTo(new XmlTextWriter(text));
-                Session["currentOrder"] = text.ToString();
+                order.CheckOut("AccountDetails.aspx");
                 ASPxLabelwindowPayWithPayPal1.EncodeHtml = false;
                 ASPxLabelwindowPayWithPayPal1.Text = "Your payment of " + amount.ToString("c") +
                     " waits for you at <a href=\"UsePayPal.aspx\" target=\"PayByPayPal\">PayPal</a>.";
@@ -67,7 +57,7 @@ namespace CalleRio
                     ShowWindow("SelectPaymentMethod");
                     return;
                 }
-                NameValueCollection answer = CardGateway(amount);
+                NameValueCollection answer = basket.ChargeCard(amount, tbCardNumber.Text, tbCardName.Text, (string)cbCardMonth.Value, (string)cbCardYear.Value, tbCardCVV.Text);
                 if (answer["RESULT"] != "Approved")
                 {
                     ShowWindow("CCDeclined");
@@ -99,16 +89,6 @@ namespace CalleRio
         void ShowWindow(string name)
         {
             PaymentSelector.Windows.FindByName(name).ShowOnPageLoad = true;
-        }
-
-        // The card gateway (appSettings CardGatewayUrl) is asked to charge the card in the form.
-        NameValueCollection CardGateway(decimal amount)
-        {
-            var values = new NameValueCollection { { "METHOD", "Charge" }, { "CARDNUMBER", tbCardNumber.Text }, { "NAME", tbCardName.Text },
-                { "EXPMONTH", (string)cbCardMonth.Value }, { "EXPYEAR", (string)cbCardYear.Value }, { "CVV", tbCardCVV.Text },
-                { "AMOUNT", amount.ToString("0.00", CultureInfo.InvariantCulture) } };
-            using (var client = new WebClient())
-                return HttpUtility.ParseQueryString(Encoding.UTF8.GetString(client.UploadValues(ConfigurationManager.AppSettings["CardGatewayUrl"], values)));
         }
 
         // The report is dropped once the page has rendered it.

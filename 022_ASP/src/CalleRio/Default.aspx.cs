@@ -5,12 +5,8 @@ using System.Configuration;
 using System.Data;
 using System.Drawing;
 using System.Globalization;
-using System.IO;
 using System.Linq;
-using System.Net;
-using System.Text;
 using System.Web;
-using System.Xml;
 using DevExpress.Web.ASPxEditors;
 
 namespace CalleRio
@@ -167,12 +163,14 @@ namespace CalleRio
                     ASPxTimer1.Enabled = true;
                     break;
                 case "checkIfPayPalCompleted":
-                    if (Order != null && Order.IsPaid()) Paid("PayPal " + Order.Token);
+                    basket order = basket.Current;
+                    if (order != null && order.IsPaid()) Paid("PayPal " + order.Token);
                     else ASPxTimer1.Enabled = true;
                     break;
                 case "getCreditCardPayment":
-                    NameValueCollection answer = Order == null ? new NameValueCollection()
-                        : CardGateway("Charge", "AMOUNT", Order.Items.Sum(i => i.Amount * i.Quantity).ToString("0.00", CultureInfo.InvariantCulture));
+                    basket toPay = basket.Current;
+                    NameValueCollection answer = toPay == null ? new NameValueCollection()
+                        : basket.ChargeCard(toPay.Total(), tbCardNumber.Text, tbCardName.Text, (string)cbCardMonth.Value, (string)cbCardYear.Value, tbCardCVV.Text);
                     if (answer["RESULT"] == "Approved") Paid("Card " + answer["TRANSACTIONID"]);
                     else
                     {
@@ -341,11 +339,8 @@ namespace CalleRio
             Session["BookingNumber"] = number;
             // The order that PayPal or the card gateway is asked to pay.
             var order = new basket();
-            order.AddItem(number.ToString(), court["CourtName"] + ", " + start.ToString("f", CultureInfo.InvariantCulture) + ", " + minutes + " minutes",
-                1, decimal.Parse(ConfigurationManager.AppSettings["CourtHourlyRate"], CultureInfo.InvariantCulture) * minutes / 60);
-            string root = Request.Url.GetLeftPart(UriPartial.Authority) + Request.ApplicationPath.TrimEnd('/');
-            order.ProcessPayPal(root + "/PayPalReturn.aspx", root + "/PayPalReturn.aspx", root + "/Default.aspx", true);
-            Order = order;
+            order.AddBooking(number, (string)court["CourtName"], start, minutes);
+            order.CheckOut("Default.aspx");
             ASPxLabelToRequest.Text = "Your booking has been made. Please pay for it to confirm it.";
             ShowWindow("SelectPaymentMethod");
         }
@@ -361,22 +356,6 @@ namespace CalleRio
             return string.IsNullOrWhiteSpace(player[2]) ? null : player[2].Trim();
         }
 
-        // The booking's order, kept in the session as XML (as UsePayPal.aspx and PayPalReturn.aspx read it).
-        basket Order
-        {
-            get
-            {
-                return Session["currentOrder"] == null ? null
-                    : basket.XmlRestoreFrom<basket>(new XmlTextReader(new StringReader(Session["currentOrder"].ToString())));
-            }
-            set
-            {
-                var text = new StringWriter();
-                value.XmlPersistTo(new XmlTextWriter(text));
-                Session["currentOrder"] = text.ToString();
-            }
-        }
-
         void ShowWindow(string name)
         {
             ASPxPopupControlPaymentSelector.Windows.FindByName(name).ShowOnPageLoad = true;
@@ -388,16 +367,6 @@ namespace CalleRio
                 SiteDatabase.Command(connection, "UPDATE [Bookings] SET [IsPaid] = @IsPaid, [Confirmed] = @Confirmed, [eCode] = @eCode WHERE [BookingNumber] = @BookingNumber",
                     "@IsPaid", true, "@Confirmed", true, "@eCode", payment, "@BookingNumber", Session["BookingNumber"]).ExecuteNonQuery();
             ShowWindow("BookingSuccessWindow");
-        }
-
-        // The card gateway (appSettings CardGatewayUrl) is asked about the card in the form.
-        NameValueCollection CardGateway(string method, params string[] pairs)
-        {
-            var values = new NameValueCollection { { "METHOD", method }, { "CARDNUMBER", tbCardNumber.Text }, { "NAME", tbCardName.Text },
-                { "EXPMONTH", (string)cbCardMonth.Value }, { "EXPYEAR", (string)cbCardYear.Value }, { "CVV", tbCardCVV.Text } };
-            for (int i = 0; i < pairs.Length; i += 2) values[pairs[i]] = pairs[i + 1];
-            using (var client = new WebClient())
-                return HttpUtility.ParseQueryString(Encoding.UTF8.GetString(client.UploadValues(ConfigurationManager.AppSettings["CardGatewayUrl"], values)));
         }
 
         // The member's card form, kept for the next payment (CardDetails).
@@ -438,7 +407,7 @@ namespace CalleRio
                 table.Load(SiteDatabase.Command(connection, "SELECT * FROM [Bookings] WHERE [BookingNumber] = @BookingNumber",
                     "@BookingNumber", Session["BookingNumber"]).ExecuteReader());
             if (table.Rows.Count == 0) return;
-            ReportViewer1.Report = new OnlineReceipt(table.Rows[0], Order);
+            ReportViewer1.Report = new OnlineReceipt(table.Rows[0], basket.Current);
             ShowWindow("Receipt");
         }
     }

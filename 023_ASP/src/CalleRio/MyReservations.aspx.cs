@@ -1,11 +1,8 @@
 using System;
-using System.Configuration;
 using System.Globalization;
-using System.IO;
 using System.Linq;
 using System.Web.UI;
 using System.Web.UI.WebControls;
-using System.Xml;
 using DevExpress.Data.Filtering;
 using DevExpress.Web.ASPxEditors;
 using DevExpress.Web.ASPxGridView;
@@ -110,13 +107,8 @@ namespace CalleRio
             if (parameters[0] == "btnPayNowClick")
             {
                 var order = new basket();
-                order.AddItem(booking[0].BookingNumber.ToString(), booking[0].CourtName + ", " + booking[0].PlayDateTime.ToString("f", CultureInfo.InvariantCulture) +
-                    ", " + booking[0].BookingLength + " minutes", 1, decimal.Parse(ConfigurationManager.AppSettings["CourtHourlyRate"], CultureInfo.InvariantCulture) * booking[0].BookingLength / 60);
-                string root = Request.Url.GetLeftPart(UriPartial.Authority) + Request.ApplicationPath.TrimEnd('/');
-                order.ProcessPayPal(root + "/PayPalReturn.aspx", root + "/PayPalReturn.aspx", root + "/MyReservations.aspx", true);
-                var text = new StringWriter();
-                order.XmlPersistTo(new XmlTextWriter(text));
-                Session["currentOrder"] = text.ToString();
+                order.AddBooking(booking[0].BookingNumber, booking[0].CourtName, booking[0].PlayDateTime, booking[0].BookingLength);
+                order.CheckOut("MyReservations.aspx");
                 Session["BookingNumber"] = booking[0].BookingNumber;
                 aspxlblConfirmed.EncodeHtml = false;
                 aspxlblConfirmed.Text = "Your order is ready: <a href=\"UsePayPal.aspx\" target=\"PayByPayPal\">pay it with PayPal</a>.";
