@@ -11,7 +11,12 @@ mkdir -p tests/results
 passed=0; failed=0
 for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
   name=$(basename "$dll" .dll)
-  xvfb-run -a mono "$runner" "$dll" -noshadow -xml "tests/results/$name.xml" || true
+  rm -f "tests/results/$name.xml"
+  # Mono now and then hangs while unloading a test domain after its tests finished; such a run is cut off and run once more.
+  for try in 1 2; do
+    xvfb-run -a timeout -k 30 900 mono "$runner" "$dll" -noshadow -xml "tests/results/$name.xml" || true
+    [ -f "tests/results/$name.xml" ] && break
+  done
   if [ -f "tests/results/$name.xml" ]; then
     p=$(grep -o 'passed="[0-9]*"' "tests/results/$name.xml" | head -1 | tr -dc 0-9)
     f=$(grep -o 'failed="[0-9]*"' "tests/results/$name.xml" | head -1 | tr -dc 0-9)
