@@ -168,10 +168,7 @@ window.addEventListener('load', function () {
         // After the control's element: the script that makes its client object.
         public static void RenderInit(ASPxWebControl control, HtmlTextWriter writer) {
             string name = Get(control, "ClientInstanceName") as string;
-            object events = Get(control, "ClientSideEvents");
-            var handlers = events == null ? new string[0] : events.GetType().GetProperties()
-                .Where(p => p.PropertyType == typeof(string) && p.GetValue(events) != null)
-                .Select(p => Js(p.Name) + ":" + Js((string)p.GetValue(events))).ToArray();
+            var handlers = Handlers(control);
             if (name == null && handlers.Length == 0) return;
             var props = new StringBuilder("{");
             Add(props, "autoPostBack", Get(control, "AutoPostBack"));
@@ -191,6 +188,18 @@ window.addEventListener('load', function () {
             props.Append("}");
             writer.Write("<script type=\"text/javascript\">ASPx.init({0}, {1}, {2}, {{{3}}}, {4});</script>",
                 Js(name), Js(control.ClientID), Js(control.UniqueID), string.Join(",", handlers), props);
+        }
+
+        // A control gets a client object, and so its element needs its ClientID, when it has a ClientInstanceName or client-side events.
+        public static bool HasClientObject(ASPxWebControl control) {
+            return Get(control, "ClientInstanceName") != null || Handlers(control).Length > 0;
+        }
+
+        static string[] Handlers(ASPxWebControl control) {
+            object events = Get(control, "ClientSideEvents");
+            return events == null ? new string[0] : events.GetType().GetProperties()
+                .Where(p => p.PropertyType == typeof(string) && p.GetValue(events) != null)
+                .Select(p => Js(p.Name) + ":" + Js((string)p.GetValue(events))).ToArray();
         }
 
         static object Get(object owner, string property) {

@@ -37,7 +37,7 @@ namespace DevExpress.Web.ASPxClasses {
         }
         protected virtual string DisplayText => null;
         protected override void AddAttributesToRender(HtmlTextWriter writer) {
-            if (ID != null) writer.AddAttribute(HtmlTextWriterAttribute.Id, ClientID);
+            if (ID != null || ClientScript.HasClientObject(this)) writer.AddAttribute(HtmlTextWriterAttribute.Id, ClientID);
             writer.AddAttribute(HtmlTextWriterAttribute.Class, (CssClass + " " + SkinCssClass).Trim());
             var style = new Style();
             style.CopyFrom(ControlStyle);

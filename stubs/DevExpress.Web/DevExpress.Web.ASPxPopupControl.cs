@@ -41,6 +41,11 @@ namespace DevExpress.Web.ASPxPopupControl {
             if (!shown) writer.AddStyleAttribute(HtmlTextWriterStyle.Display, "none");
             base.AddAttributesToRender(writer);
         }
+        // A ContentUrl is shown in a frame before the content.
+        protected override void RenderContents(HtmlTextWriter writer) {
+            PopupWindowContent.RenderFrame(writer, this, ContentUrl, ContentUrlIFrameTitle);
+            base.RenderContents(writer);
+        }
     }
     public class ASPxPopupControlBase : DevExpress.Web.ASPxClasses.ASPxWebControl {
         public bool AllowDragging { get; set; }
@@ -118,7 +123,17 @@ namespace DevExpress.Web.ASPxPopupControl {
             writer.WriteEncodedText(window.HeaderText ?? string.Empty);
             writer.Write(" <a href=\"javascript:;\" class=\"dxpcCloseButton\" onclick=\"ASPx.closeWindow('{0}', {1})\">&times;</a>", Parent.ClientID, Index);
             writer.RenderEndTag();
+            RenderFrame(writer, this, window.ContentUrl, window.HeaderText);
             RenderChildren(writer);
+            writer.RenderEndTag();
+        }
+        // The page a ContentUrl names, in a frame.
+        internal static void RenderFrame(HtmlTextWriter writer, Control owner, string url, string title) {
+            if (string.IsNullOrEmpty(url)) return;
+            writer.AddAttribute(HtmlTextWriterAttribute.Src, owner.ResolveClientUrl(url));
+            if (title != null) writer.AddAttribute(HtmlTextWriterAttribute.Title, title);
+            writer.AddAttribute(HtmlTextWriterAttribute.Class, "dxpcIFrame");
+            writer.RenderBeginTag(HtmlTextWriterTag.Iframe);
             writer.RenderEndTag();
         }
     }

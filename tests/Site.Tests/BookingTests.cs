@@ -82,6 +82,16 @@ namespace Site.Tests
         }
 
         [Fact]
+        public void EveryControlThePageScriptInitialisesHasItsElement()
+        {
+            string page = site.Request("Default.aspx").Text;
+
+            var ids = Regex.Matches(page, @"ASPx\.init\((?:null|""\w+""), ""(\w+)""").Cast<Match>().Select(m => m.Groups[1].Value).ToList();
+            Assert.Contains(ids, id => page.Contains("ASPx.init(\"btnPayByCC\", \"" + id + "\""));
+            Assert.All(ids, id => Assert.Contains("id=\"" + id + "\"", page));
+        }
+
+        [Fact]
         public void ABookingOnAFreeSlotIsWrittenAndShowsAsBooked()
         {
             var day = new DateTime(2030, 1, 8);

@@ -64,6 +64,17 @@ namespace Site.Tests
         }
 
         [Fact]
+        public void TheHelpWindowFramesTheNewUserHelpPage()
+        {
+            string page = site.Request("CreateUser.aspx").Text;
+
+            Assert.Matches(@"id=""ASPxPopupControl1_W0""[^>]*>\s*<div class=""dxpcHeader"">\s*New User Help <a [^>]*>[^<]*</a>\s*</div><iframe src=""newUserHelp.html""", page);
+            var help = site.Request("newUserHelp.html");
+            Assert.Equal(HttpStatusCode.OK, help.Status);
+            Assert.Contains("membership number", help.Text);
+        }
+
+        [Fact]
         public void CreatingAnAccountRefusesDifferingPasswordsATooShortOneAndATakenUserName()
         {
             string userName = NewUserName();
