@@ -95,7 +95,7 @@ namespace Site.Tests
             Assert.Contains("<td>Feb 01, 2030</td><td>", page);
             Assert.Contains("Court hire", page);
             Assert.DoesNotContain("Not theirs", page);
-            Assert.Matches("outstanding balance is [^<\\d]*(&#\\d+;)?45\\.50", page);
+            Assert.Contains("outstanding balance is $45.50", page);
 
             page = PayByCard(cookies, "$20.00", "4000000000000002");
             Assert.True(WindowShown(page, "PaymentSelector", 3));

@@ -76,6 +76,15 @@ namespace Site.Tests
         }
 
         [Fact]
+        public void AnAddressTheCodeNamesForTheStartPageAnswersIt()
+        {
+            var (status, text, _) = site.Request("Availability.aspx");
+
+            Assert.Equal(HttpStatusCode.OK, status);
+            Assert.Contains("id=\"ctl00_mainContent_ASPxGridView1\"", text);
+        }
+
+        [Fact]
         public void AnUnknownPageAnswersWithThe404Page()
         {
             var (_, text, _) = site.Request("NoSuchPage.aspx");
