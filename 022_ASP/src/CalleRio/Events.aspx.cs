@@ -115,7 +115,7 @@ namespace CalleRio
                                                             new BinaryOperator("PublishEvent", true));
                 if (dc.Count == 0)
                     return;
-                MCData.EventsParticipants attend = new MCData.EventsParticipants(new UnitOfWork { });
+                MCData.EventsParticipants attend = new MCData.EventsParticipants(dc.Session);
                 attend.Events = dc[0];
                 attend.MembNumber = (string)Session["TortaTra"];
 
@@ -128,7 +128,8 @@ namespace CalleRio
                     attend.ContactNumber = matchID[0].MobilePhone;
 
                     var dcd = new XPCollection<MCData.Documents>(new UnitOfWork { },
-                                                                  new BinaryOperator("Type", "Doc"));
+                                                                  new BinaryOperator("Type", "Doc")
+                                                       & new BinaryOperator("Guest", Session["TortaTra"]));
 
 
 
