@@ -83,7 +83,7 @@ namespace SYSALIN.Controls.Grid.Buttons
             int nextAngle = 0;
             if (State == SwitchState.State1)
             {
-                nextAngle = this.StartAngle + this.Angle + 10;
+                nextAngle = this.Angle + 10;
                 if (nextAngle >= this.StartAngle + this.AngleRange)
                 {
                     nextAngle = this.StartAngle + this.AngleRange;
@@ -95,7 +95,7 @@ namespace SYSALIN.Controls.Grid.Buttons
             }
             else
             {
-                nextAngle = this.StartAngle + this.Angle - 10;
+                nextAngle = this.Angle - 10;
                 if (nextAngle <= this.StartAngle)
                 {
                     nextAngle = this.StartAngle;
@@ -278,6 +278,7 @@ namespace SYSALIN.Controls.Grid.Buttons
                 if (this.image != value)
                 {
                     this.image = value;
+                    this.rotatedImage = null;
                     this.Invalidate();
                 }
             }
@@ -345,6 +346,7 @@ namespace SYSALIN.Controls.Grid.Buttons
             var image = GraphicUtil.RotateImage(this.RotatedImage, this.Angle);
             g.DrawImage(this.FixedImage, 0, 0, this.FixedImage.Width, this.FixedImage.Height);
             g.DrawImage(image, 0, 0, this.RotatedImage.Width, this.RotatedImage.Height);
+            image.Dispose();
         }
         #endregion
     }
