@@ -549,6 +549,10 @@ namespace VistaDB.Web.AspNetTables
             {
                 answerAttempts = (int)member[FAILED_ANS_COUNT].Value + 1;
             }
+            else
+            {
+                windowStart = DateTime.UtcNow;
+            }
             member[FAILED_ANS_START].Value = windowStart;
             member[FAILED_ANS_COUNT].Value = answerAttempts;
 
@@ -572,6 +576,10 @@ namespace VistaDB.Web.AspNetTables
             if (windowStart.CompareTo(DateTime.UtcNow.AddMinutes(-windowMinutes)) >= 0)
             {
                 passwordAttempts = (int)member[FAILED_PWD_COUNT].Value + 1;
+            }
+            else
+            {
+                windowStart = DateTime.UtcNow;
             }
             member[FAILED_PWD_START].Value = windowStart;
             member[FAILED_PWD_COUNT].Value = passwordAttempts;
