@@ -10,20 +10,20 @@ namespace ManagedFusion.WrappedFusion
     interface IHistoryReader
     {
         [PreserveSig]
-        Int32 GetFilePath([Out] [MarshalAs(UnmanagedType.LPWStr)] out StringBuilder wzFilePath, ref UInt32 pdwSize);
+        Int32 GetFilePath([Out] [MarshalAs(UnmanagedType.LPWStr)] StringBuilder wzFilePath, ref UInt32 pdwSize);
 
         [PreserveSig]
-        Int32 GetApplicationName([Out] [MarshalAs(UnmanagedType.LPWStr)] out StringBuilder wzAppName, ref UInt32 pdwSize);
+        Int32 GetApplicationName([Out] [MarshalAs(UnmanagedType.LPWStr)] StringBuilder wzAppName, ref UInt32 pdwSize);
 
         [PreserveSig]
-        Int32 GetEXEModulePath([Out] [MarshalAs(UnmanagedType.LPWStr)] out StringBuilder wzExePath, ref UInt32 pdwSize);
+        Int32 GetEXEModulePath([Out] [MarshalAs(UnmanagedType.LPWStr)] StringBuilder wzExePath, ref UInt32 pdwSize);
 
         void GetNumActivations(out UInt32 pdwNumActivations);
 
         void GetActivationDate(UInt32 dwIdx, out System.Runtime.InteropServices.ComTypes.FILETIME pftDate);
 
         [PreserveSig]
-        Int32 GetRunTimeVersion(ref System.Runtime.InteropServices.ComTypes.FILETIME pftActivationDate, [Out] [MarshalAs(UnmanagedType.LPWStr)] out StringBuilder wzRunTimeVersion, ref UInt32 pdwSize);
+        Int32 GetRunTimeVersion(ref System.Runtime.InteropServices.ComTypes.FILETIME pftActivationDate, [Out] [MarshalAs(UnmanagedType.LPWStr)] StringBuilder wzRunTimeVersion, ref UInt32 pdwSize);
 
         void GetNumAssemblies(ref System.Runtime.InteropServices.ComTypes.FILETIME pftActivationDate, out UInt32 pdwNumAsms);
 
