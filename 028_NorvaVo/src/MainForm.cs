@@ -39,6 +39,7 @@ namespace NorvaVo
 
         private bool localMaintenanceFinished;
         private bool sharedMaintenanceFinished;
+        private bool closeRequested;
 
         private Timer progressTimer;
         private Timer closeWindowTimer;
@@ -240,6 +241,15 @@ namespace NorvaVo
         /// <param name="e"></param>
         private void MainForm_FormClosing(object sender, FormClosingEventArgs e)
         {
+            // Wait for the background thread to stop before releasing the database
+            if (backgroundWorker1 != null && backgroundWorker1.IsBusy)
+            {
+                backgroundWorker1.CancelAsync();
+                closeRequested = true;
+                e.Cancel = true;
+                return;
+            }
+
             startStopServices(StartStopServices.Start);
 
             string doneClosingHTM = Path.Combine(Program.RegAppDirectory, @"webserver\htdocs\app_offline.htm");
@@ -542,6 +552,12 @@ namespace NorvaVo
 
             // ## 30.03.2012     clear pool connections from current proccess
             VistaDBConnection.ClearAllPools();
+
+            // Close the window if closing was requested while the maintenance was running
+            if (closeRequested)
+            {
+                Close();
+            }
         }
 #endregion Background worker run worker completed
 
@@ -937,6 +953,8 @@ namespace NorvaVo
                     {
                         myDBInQuery.Parameters["@Dupe"].Value = commentDuplicates[i];
                         myDBInQuery.CommandText = "DELETE SalesSummary WHERE ID = @Dupe";
+
+                        myDBInQuery.ExecuteNonQuery();
                     }
                 }
                 else
@@ -1327,7 +1345,7 @@ namespace NorvaVo
 
             #endregion Old files
 
-            maintSuccess = result;
+            maintSuccess = maintSuccess && result;
             return result;
         }
 
@@ -1369,7 +1387,7 @@ namespace NorvaVo
                 siLogger.LogException(String.Format("Unable to unZip/Restore backup file [{0}].", backupDBPath), ex);
             }
 
-            maintSuccess = result;
+            maintSuccess = maintSuccess && result;
             if (result)
             {
                 siLogger.LogMessage("Backed up to {0}", backupDBPath);
@@ -2091,6 +2109,7 @@ namespace NorvaVo
                 #region Check identity
                 dbInvoicePackDB = vddaPackDatabase.OpenDatabase(sDBLocationFile, VistaDBDatabaseOpenMode.ExclusiveReadWrite, null);
                 tBTable = dbInvoicePackDB.OpenTable(table, true, false);
+                tsBTable = dbInvoicePackDB.TableSchema(table);
                 IVistaDBIdentityCollection indeX = tsBTable.Identities;
                 if (indeX.Count < 1)
                 {
