@@ -1,4 +1,5 @@
 using System;
+using System.Collections.Concurrent;
 using System.ComponentModel;
 using System.IO;
 using System.Linq;
@@ -54,33 +55,65 @@ namespace NorvaVo.Tests
             return (T)typeof(MainForm).GetField(name, BindingFlags.NonPublic | BindingFlags.Instance).GetValue(form);
         }
 
+        // Mono hands a worker's end to the thread that first ran a window, so every window here runs on that one thread.
+        private static readonly BlockingCollection<ThreadStart> windowThread = StartWindowThread();
+
+        private static BlockingCollection<ThreadStart> StartWindowThread()
+        {
+            var windows = new BlockingCollection<ThreadStart>();
+            var thread = new Thread(() =>
+            {
+                foreach (ThreadStart window in windows.GetConsumingEnumerable())
+                {
+                    window();
+                }
+            });
+            thread.IsBackground = true;
+            thread.SetApartmentState(ApartmentState.STA);
+            thread.Start();
+            return windows;
+        }
+
         /// <summary>
-        /// Runs the form until its worker is done, calls atEnd on the form's thread, then presses the Cancel button.
+        /// Runs the form, set up by setUp, on the window thread until it closes.
         /// </summary>
-        private void Run(Action<MainForm> atEnd)
+        private static void Run(Action<MainForm> setUp)
         {
             Exception error = null;
-            var thread = new Thread(() =>
+            var closed = new ManualResetEventSlim();
+            windowThread.Add(() =>
             {
                 try
                 {
                     var form = new MainForm();
-                    Field<BackgroundWorker>(form, "backgroundWorker1").RunWorkerCompleted += (s, e) =>
-                    {
-                        try { atEnd(form); }
-                        catch (Exception ex) { error = ex; }
-                        Field<SimpleButton>(form, "btnCancel").PerformClick();
-                    };
+                    setUp(form);
                     Application.Run(form);
                 }
                 catch (Exception ex)
                 {
-                    error = error ?? ex;
+                    error = ex;
                 }
+                closed.Set();
             });
-            thread.SetApartmentState(ApartmentState.STA);
-            thread.Start();
-            Assert.True(thread.Join(TimeSpan.FromSeconds(60)), "the maintenance window did not finish");
+            Assert.True(closed.Wait(TimeSpan.FromSeconds(60)), "the maintenance window did not finish");
+            if (error != null)
+            {
+                throw new Exception("The run failed", error);
+            }
+        }
+
+        /// <summary>
+        /// Runs the form until its worker is done, calls atEnd on the form's thread, then presses the Cancel button.
+        /// </summary>
+        private static void RunToEnd(Action<MainForm> atEnd)
+        {
+            Exception error = null;
+            Run(form => Field<BackgroundWorker>(form, "backgroundWorker1").RunWorkerCompleted += (s, e) =>
+            {
+                try { atEnd(form); }
+                catch (Exception ex) { error = ex; }
+                Field<SimpleButton>(form, "btnCancel").PerformClick();
+            });
             if (error != null)
             {
                 throw new Exception("The run failed", error);
@@ -103,7 +136,7 @@ namespace NorvaVo.Tests
             object[] steps = null;
             bool countdown = true;
 
-            Run(form =>
+            RunToEnd(form =>
             {
                 offlineWhileRunning = File.Exists(offline);
                 alerted = File.Exists(alert);
@@ -135,6 +168,21 @@ namespace NorvaVo.Tests
             Assert.Contains("Unable to unZip/Restore backup file", log);
             Assert.DoesNotContain("Backed up to", log);
             Assert.DoesNotContain("duplicate", log);
+        }
+
+        [Fact]
+        public void ClosingWhileTheMaintenanceRunsWaitsForItsEnd()
+        {
+            bool? busyAtClose = null;
+
+            // Cancel is pressed before the window has heard that its worker is done.
+            Run(form =>
+            {
+                form.Load += (s, e) => Field<SimpleButton>(form, "btnCancel").PerformClick();
+                form.FormClosed += (s, e) => busyAtClose = Field<BackgroundWorker>(form, "backgroundWorker1").IsBusy;
+            });
+
+            Assert.False(busyAtClose);
         }
     }
 }
