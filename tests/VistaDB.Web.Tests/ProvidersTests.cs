@@ -117,6 +117,20 @@ namespace VistaDB.Web.Tests
             Assert.False(provider.ValidateUser("ben", "secret12"));
             Assert.True(provider.UnlockUser("ben"));
             Assert.True(provider.ValidateUser("ben", "secret12"));
+
+            // Failures after the attempt window has passed count again from one, in a new window.
+            using (var conn = new SqliteConnection("Data Source=" + file))
+            {
+                conn.Open();
+                using (var cmd = new SqliteCommand("UPDATE aspnet_Membership SET FailedPasswordAttemptWindowStart = @t", conn))
+                {
+                    cmd.Parameters.Add(new SqliteParameter("@t", DateTime.UtcNow.AddHours(-1)));
+                    cmd.ExecuteNonQuery();
+                }
+            }
+            for (int i = 0; i < 4; i++)
+                Assert.False(provider.ValidateUser("ben", "wrong"));
+            Assert.True(provider.GetUser("ben", false).IsLockedOut);
         }
 
         [Fact]
