@@ -126,6 +126,11 @@ namespace Site.Tests
             int eventId = Convert.ToInt32(Scalar("SELECT COALESCE(MAX(EventID), 0) + 1 FROM ClubEvents"));
             Scalar("INSERT INTO ClubEvents (EventID, Title, Active, PublishEvent, Organiser, Fee) VALUES (@e, 'Summer Doubles', 1, 1, 'Bob', 15)", "@e", eventId);
             Scalar("INSERT INTO ClubEvents (EventID, Title, Active, PublishEvent, Organiser, Fee) VALUES (@e, 'Unpublished Draft', 1, 0, 'Bob', 0)", "@e", eventId + 1);
+            // A document of somebody else's, which the subscription leaves alone.
+            Scalar("INSERT INTO Documents (Type, DocName, DocType, Guest) VALUES ('Doc', 'terms', 'txt', 'G0001')");
+            string document = Path.Combine(site.DataDirectory, "..", "Documents", "terms.txt");
+            Directory.CreateDirectory(Path.GetDirectoryName(document));
+            File.WriteAllText(document, "terms");
 
             var (status, page, _) = site.Request("Events.aspx", cookies: cookies);
             Assert.Equal(HttpStatusCode.OK, status);
@@ -137,6 +142,7 @@ namespace Site.Tests
             Assert.Contains("<td>Calle</td><td>Rio</td>", page);
             Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM EventsParticipants WHERE EventID = @e AND MembNumber = @m", "@e", eventId, "@m", number));
             Assert.Contains(Directory.GetFiles(site.MailFolder).Select(File.ReadAllText), m => m.Contains("Calle Rio has just subscribed to Summer Doubles"));
+            Assert.True(File.Exists(document));
 
             Assert.Contains("\"cpakeUnSubscribeEvent\":\"a\"", Callback(cookies, "Events.aspx", "btnSubscribeClickEvent|" + eventId));
             page = Callback(cookies, "Events.aspx", "btnUnSubscribeClickEvent");
