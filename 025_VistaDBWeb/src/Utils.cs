@@ -100,20 +100,20 @@ namespace VistaDB.Web
         {
             try
             {
-                string str = HostingEnvironment.ApplicationVirtualPath;
-                if (string.IsNullOrEmpty(str))
+                string appName = HostingEnvironment.ApplicationVirtualPath;
+                if (string.IsNullOrEmpty(appName))
                 {
-                    str = Process.GetCurrentProcess().MainModule.ModuleName;
+                    appName = Process.GetCurrentProcess().MainModule.ModuleName;
 
-                    int num1 = str.IndexOf('.');
-                    if (num1 != -1)
-                        str = str.Remove(num1);
+                    int dotIndex = appName.IndexOf('.');
+                    if (dotIndex != -1)
+                        appName = appName.Remove(dotIndex);
                 }
 
-                if (string.IsNullOrEmpty(str))
+                if (string.IsNullOrEmpty(appName))
                     return "/";
 
-                return str;
+                return appName;
             }
             catch
             {
