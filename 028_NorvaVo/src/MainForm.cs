@@ -2110,8 +2110,8 @@ namespace NorvaVo
                 dbInvoicePackDB = vddaPackDatabase.OpenDatabase(sDBLocationFile, VistaDBDatabaseOpenMode.ExclusiveReadWrite, null);
                 tBTable = dbInvoicePackDB.OpenTable(table, true, false);
                 tsBTable = dbInvoicePackDB.TableSchema(table);
-                IVistaDBIdentityCollection indeX = tsBTable.Identities;
-                if (indeX.Count < 1)
+                IVistaDBIdentityCollection identities = tsBTable.Identities;
+                if (identities.Count < 1)
                 {
                     lastID++;
                     tBTable.CreateIdentity(column, lastID.ToString(), "1");
