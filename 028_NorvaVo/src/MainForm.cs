@@ -266,14 +266,6 @@ namespace NorvaVo
                 File.Delete(doneClosingHTM);
             }
 
-            // If the background thread is still active then cancel it
-            if (backgroundWorker1 != null)
-            {
-                if (backgroundWorker1.IsBusy)
-                {
-                    backgroundWorker1.CancelAsync();
-                }
-            }
             if (progressTimer.Enabled)
             {
                 progressTimer.Stop();
