@@ -127,7 +127,7 @@ Partial Public Class Aqua
     ''' </summary>
     Protected Overrides ReadOnly Property AppRelativeTemplateSourceDirectory() As String
         Get
-            Return "/App_Themes/Aqua/"
+            Return "~/App_Themes/Aqua/"
         End Get
     End Property
     ''' <summary>
