@@ -98,7 +98,7 @@ Partial Public Class DevEx
         Get
             ' This must name the same folder as the "~/App_Themes/DevEx/" prefix used in every
             ' path below. Renaming the theme folder means changing both.
-            Return "/App_Themes/DevEx/"
+            Return "~/App_Themes/DevEx/"
         End Get
     End Property
     
