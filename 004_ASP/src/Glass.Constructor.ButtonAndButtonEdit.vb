@@ -149,7 +149,7 @@ Partial Public Class Glass
     ''' </summary>
     Protected Overrides ReadOnly Property AppRelativeTemplateSourceDirectory() As String
         Get
-            Return "/App_Themes/Glass/"
+            Return "~/App_Themes/Glass/"
         End Get
     End Property
 
