@@ -153,7 +153,7 @@ Partial Public Class iOS
     ''' </summary>
     Protected Overrides ReadOnly Property AppRelativeTemplateSourceDirectory() As String
         Get
-            Return "/App_Themes/iOS/"
+            Return "~/App_Themes/iOS/"
         End Get
     End Property
 
