@@ -191,7 +191,7 @@ Public Class Metropolis
     ''' </summary>
     Protected Overrides ReadOnly Property AppRelativeTemplateSourceDirectory() As String
         Get
-            Return "/App_Themes/Metropolis/"
+            Return "~/App_Themes/Metropolis/"
         End Get
     End Property
 
