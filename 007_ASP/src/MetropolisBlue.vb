@@ -127,7 +127,7 @@ Namespace ASP
         ''' </summary>
         Protected Overrides ReadOnly Property AppRelativeTemplateSourceDirectory() As String
             Get
-                Return "/App_Themes/MetropolisBlue/"
+                Return "~/App_Themes/MetropolisBlue/"
             End Get
         End Property
 
