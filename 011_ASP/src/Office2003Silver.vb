@@ -207,10 +207,10 @@ Public Class [Office2003Silver]
 
 	Protected Overrides ReadOnly Property AppRelativeTemplateSourceDirectory() As String
 		Get
-			' Same folder name as in every asset path below, but written without the leading "~"
+			' Same folder name as in every asset path below, written with the same leading "~"
 			' that those paths use. A change to the theme folder has to be made here and in all
 			' the path literals at once.
-			Return "/App_Themes/Office2003Silver/"
+			Return "~/App_Themes/Office2003Silver/"
 		End Get
 	End Property
 
