@@ -131,7 +131,7 @@ Namespace ASP
         ''' </summary>
         Protected Overrides ReadOnly Property AppRelativeTemplateSourceDirectory() As String
             Get
-                Return "/App_Themes/Office2010Blue/"
+                Return "~/App_Themes/Office2010Blue/"
             End Get
         End Property
 
