@@ -110,7 +110,7 @@ Partial Public Class Office2010Silver
 
     Protected Overrides ReadOnly Property AppRelativeTemplateSourceDirectory() As String
         Get
-            Return "/App_Themes/Office2010Silver/"
+            Return "~/App_Themes/Office2010Silver/"
         End Get
     End Property
 
