@@ -11,7 +11,7 @@ Partial Public Class PlasticBlue
 	''' </summary>
 	Protected Overrides ReadOnly Property AppRelativeTemplateSourceDirectory() As String
 		Get
-			Return "/App_Themes/PlasticBlue/"
+			Return "~/App_Themes/PlasticBlue/"
 		End Get
 	End Property
 	''' <summary>
