@@ -103,7 +103,7 @@ Namespace ASP
             Get
                 ' The theme's folder. ASP.NET uses it as the base when it resolves relative paths
                 ' that appear in this theme's skins.
-                Return "/App_Themes/RedWine/"
+                Return "~/App_Themes/RedWine/"
             End Get
         End Property
 
