@@ -130,7 +130,7 @@ Namespace ASP
 		''' </summary>
 		Protected Overrides ReadOnly Property AppRelativeTemplateSourceDirectory() As String
 			Get
-				Return "/App_Themes/SoftOrange/"
+				Return "~/App_Themes/SoftOrange/"
 			End Get
 		End Property
 		''' <summary>
