@@ -137,7 +137,7 @@ Namespace ASP
         ''' </summary>
         Protected Overrides ReadOnly Property AppRelativeTemplateSourceDirectory() As String
             Get
-                Return "/App_Themes/Youthful/"
+                Return "~/App_Themes/Youthful/"
             End Get
         End Property
 
