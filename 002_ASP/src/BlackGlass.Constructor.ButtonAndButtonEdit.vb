@@ -83,7 +83,7 @@ Partial Public Class BlackGlass
 
     Protected Overrides ReadOnly Property AppRelativeTemplateSourceDirectory() As String
         Get
-            Return "/App_Themes/BlackGlass/"
+            Return "~/App_Themes/BlackGlass/"
         End Get
     End Property
 

@@ -108,7 +108,7 @@ Partial Public Class Moderno
 
     Protected Overrides ReadOnly Property AppRelativeTemplateSourceDirectory() As String
         Get
-            Return "/App_Themes/Moderno/"
+            Return "~/App_Themes/Moderno/"
         End Get
     End Property
 

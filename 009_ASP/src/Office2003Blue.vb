@@ -253,7 +253,7 @@ Public Class Office2003Blue
     Protected Overrides ReadOnly Property AppRelativeTemplateSourceDirectory() As String
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Get
-            Return "/App_Themes/Office2003Blue/"
+            Return "~/App_Themes/Office2003Blue/"
         End Get
     End Property
     

@@ -311,7 +311,7 @@ Namespace ASP
             Get
                 ' Every path set in this class starts with "~/", which resolves from the
                 ' application root. So none of those paths depends on this directory.
-                Return "/App_Themes/Office2003Olive/"
+                Return "~/App_Themes/Office2003Olive/"
             End Get
         End Property
         

@@ -108,7 +108,7 @@ Partial Public Class Office2010Black
     
     Protected Overrides ReadOnly Property AppRelativeTemplateSourceDirectory() As String
         Get
-            Return "/App_Themes/Office2010Black/"
+            Return "~/App_Themes/Office2010Black/"
         End Get
     End Property
     
