@@ -31,7 +31,7 @@ Public Class ThemeTests
     Public Sub SkinsApplyToTheirControls(themeType As Type, name As String)
         Dim theme = CType(Activator.CreateInstance(themeType), PageTheme)
 
-        Assert.Equal("/App_Themes/" & name & "/", CStr(Member(theme, "AppRelativeTemplateSourceDirectory")))
+        Assert.Equal("~/App_Themes/" & name & "/", CStr(Member(theme, "AppRelativeTemplateSourceDirectory")))
         Dim sheets = CType(Member(theme, "LinkedStyleSheets"), String())
         If sheets IsNot Nothing Then
             Assert.All(sheets, Sub(s) Assert.StartsWith("~/App_Themes/" & name & "/", s))
