@@ -463,7 +463,7 @@ namespace VistaDB.Web
                         {
                             if (RequiresQuestionAndAnswer)
                             {
-                                string encodedAnswer = AspNetMembership.EncodePassword(answer, 
+                                string encodedAnswer = AspNetMembership.EncodePassword(answer?.ToLower(database.Culture), 
                                     new AspNetMembership.PasswordEncoder(EncodePassword), member);
                                 
                                 Utils.CheckParameter(ref encodedAnswer, 
@@ -519,7 +519,7 @@ namespace VistaDB.Web
                     {
                         if (RequiresQuestionAndAnswer)
                         {
-                            string encodedAnswer = AspNetMembership.EncodePassword(passwordAnswer, 
+                            string encodedAnswer = AspNetMembership.EncodePassword(passwordAnswer?.ToLower(database.Culture), 
                                 new AspNetMembership.PasswordEncoder(EncodePassword), member);
 
                             Utils.CheckParameter(ref encodedAnswer, 
@@ -711,7 +711,7 @@ namespace VistaDB.Web
                                 return null;
                             }
 
-                            string lowerEmail = email.ToLower(database.Culture);
+                            string lowerEmail = email?.ToLower(database.Culture);
                             if (RequiresUniqueEmail)
                             {
                                 member = AspNetMembership.FetchByEmail(lowerEmail, 

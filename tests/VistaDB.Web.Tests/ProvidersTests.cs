@@ -79,12 +79,15 @@ namespace VistaDB.Web.Tests
 
             string[] result = hosted.RoundTrip(format, folder);
 
-            // Mono encrypts with a random IV, so an encrypted password never equals its new encoding: the provider's
-            // check can only pass for the clear and hashed formats here.
+            // Mono encrypts with a random IV, so an encrypted password or answer never equals its new encoding: the
+            // provider's checks can only pass for the clear and hashed formats here.
             if (format != "Encrypted")
+            {
                 Assert.Equal("True", result[0]);
+                Assert.Equal("True", result[4]);
+            }
             Assert.Equal(new[] { "False", format == "Clear" ? "stored plain" : "stored encoded",
-                format == "Hashed" ? "NotSupportedException" : "secret12" }, result.Skip(1));
+                format == "Hashed" ? "NotSupportedException" : "secret12" }, result.Skip(1).Take(3));
         }
 
         public class HostedApplication : MarshalByRefObject
@@ -98,9 +101,15 @@ namespace VistaDB.Web.Tests
                 string retrieved;
                 try { retrieved = provider.GetPassword("ann", null); }
                 catch (Exception e) { retrieved = e.GetType().Name; }
+                // The answer is kept in lower case: one given in another case still resets the password.
+                var asking = Membership("passwordFormat", format, "enablePasswordRetrieval", format == "Hashed" ? "false" : "true");
+                Create(asking, "amy", "Pet?", "Rex");
+                string reset;
+                try { reset = asking.ValidateUser("amy", asking.ResetPassword("amy", "REX")).ToString(); }
+                catch (Exception e) { reset = e.GetType().Name; }
                 return new[] { provider.ValidateUser("ann", "secret12").ToString(), provider.ValidateUser("ann", "secret13").ToString(),
                     StoredPassword(Path.Combine(dataDirectory, "TortaTra.vdb4"), "ann") == "secret12" ? "stored plain" : "stored encoded",
-                    retrieved };
+                    retrieved, reset };
             }
         }
 
@@ -197,6 +206,19 @@ namespace VistaDB.Web.Tests
             var found = membership.FindUsersByName("E%", 1, 1, out int total);
             Assert.Equal(2, total);
             Assert.Equal("eli", found.Cast<MembershipUser>().Single().UserName);
+        }
+
+        [Fact]
+        public void AMemberNeedsNoEmailWhereEmailsNeedNotBeUnique()
+        {
+            var membership = Membership("requiresUniqueEmail", "false", "requiresQuestionAndAnswer", "false", "passwordFormat", "Clear");
+            membership.CreateUser("ivy", "secret12", null, null, null, true, null, out MembershipCreateStatus status);
+            Assert.Equal(MembershipCreateStatus.Success, status);
+
+            var ivy = membership.GetUser("ivy", false);
+            ivy.Comment = "no mail";
+            membership.UpdateUser(ivy);
+            Assert.Equal("no mail", membership.GetUser("ivy", false).Comment);
         }
 
         static string[] Sorted(string[] values)

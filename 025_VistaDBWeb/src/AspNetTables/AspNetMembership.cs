@@ -451,7 +451,7 @@ namespace VistaDB.Web.AspNetTables
                                                  IVistaDBDatabase db)
         {
             member[EMAIL].Value = user.Email;
-            member[LEMAIL].Value = user.Email.ToLower(db.Culture);
+            member[LEMAIL].Value = user.Email?.ToLower(db.Culture);
             member[COMMENT].Value = user.Comment;
             member[APPROVED].Value = user.IsApproved;
             member[LASTLOGIN].Value = user.LastLoginDate;
