@@ -107,11 +107,6 @@ namespace VistaDB.DDA
         string Name { get; }
     }
 
-    public interface IVistaDBConstraintInformation
-    {
-        string Name { get; }
-    }
-
     public interface IVistaDBIndexInformation
     {
         string Name { get; }
@@ -689,7 +684,7 @@ namespace VistaDB.DDA
         public string Definition => $"[{Name}] {Type}{(AllowNull ? "" : " NOT NULL")}";
     }
 
-    sealed class IndexInfo : IVistaDBIndexInformation, IVistaDBConstraintInformation
+    sealed class IndexInfo : IVistaDBIndexInformation
     {
         public IndexInfo(string name, string keyExpression, bool primary, bool unique)
         {

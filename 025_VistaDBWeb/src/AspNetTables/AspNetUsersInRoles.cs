@@ -70,8 +70,9 @@ namespace VistaDB.Web.AspNetTables {
                         return GetTable(false, db);
 
                     List<string> names = new List<string>();
-                    foreach (IVistaDBConstraintInformation info in schema.Indexes.Values)
-                        names.Add(info.Name);
+                    foreach (IVistaDBIndexInformation info in schema.Indexes.Values)
+                        if (info.FKConstraint)
+                            names.Add(info.Name);
                     foreach (string name in names)
                         schema.DropConstraint(name);
                     names.Clear();
